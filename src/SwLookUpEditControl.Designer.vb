@@ -1,0 +1,16 @@
+Partial Public Class SwLookUpEditControl
+
+    'Required by the Windows.Forms Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows.Forms Form Designer
+    'It can be modified using the Windows.Forms Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        components = New System.ComponentModel.Container()
+        Me.Properties.AppearanceFocused.BackColor = Color.FromArgb(255, 255, 128)
+
+    End Sub
+
+End Class

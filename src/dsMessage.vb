@@ -1,0 +1,2 @@
+Partial Public Class dsMessage
+End Class

@@ -1,0 +1,2 @@
+Partial Class dsPosition
+End Class

@@ -1,0 +1,2 @@
+Partial Class dsR_CBA
+End Class

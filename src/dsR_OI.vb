@@ -1,0 +1,8 @@
+Partial Class dsR_OI
+
+
+    Partial Class tblR_OIDataTable
+
+    End Class
+
+End Class

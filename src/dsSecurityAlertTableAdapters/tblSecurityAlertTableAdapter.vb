@@ -1,0 +1,6 @@
+Namespace dsSecurityAlertTableAdapters
+    Partial Public Class tblSecurityAlertTableAdapter
+        Inherits System.ComponentModel.Component
+
+    End Class
+End Namespace

@@ -1,0 +1,6 @@
+Partial Class dsSecurityChanges
+    Partial Class tblSecurityChangesDataTable
+
+    End Class
+
+End Class

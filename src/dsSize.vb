@@ -1,0 +1,6 @@
+Partial Class dsSize
+
+    Partial Class tblSizeDataTable
+    End Class
+
+End Class

@@ -1,0 +1,6 @@
+Partial Class dsStyle
+
+    Partial Public Class tblStyleDataTable
+    End Class
+
+End Class

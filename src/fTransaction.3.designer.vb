@@ -1,0 +1,4 @@
+Partial Class fTransaction
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class
