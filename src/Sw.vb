@@ -413,12 +413,12 @@ checkAgain:
     End Sub
 
     ''' <summary>
-    ''' The type is looked up as "ParkettX." plus the given name in this assembly. An unknown name
+    ''' The type is looked up as "QUAMENO." plus the given name in this assembly. An unknown name
     ''' returns Nothing.
     ''' </summary>
     Public Function LFDB(ByVal objectName As String) As Object
         Dim retval As Object = Nothing
-        Dim t As Type = System.Reflection.Assembly.GetExecutingAssembly.GetType("ParkettX." & objectName)
+        Dim t As Type = System.Reflection.Assembly.GetExecutingAssembly.GetType("QUAMENO." & objectName)
         If Not t Is Nothing Then
             retval = Activator.CreateInstance(t)
         End If
@@ -965,9 +965,9 @@ checkAgain:
         Try
             If Not cnnO.ConnectionString.Equals("") Then
                 Dim xDBstart As Integer
-                ' The file name is taken after the last backslash with ".quameno" removed, so "data
+                ' The file name is taken after the last path separator with ".quameno" removed, so "data
                 ' source=D:\Money\Home.quameno" titles the window "... - Home".
-                xDBstart = cnnO.ConnectionString.LastIndexOf("\")
+                xDBstart = cnnO.ConnectionString.LastIndexOfAny("\/".ToCharArray)
                 Dim fName As String = cnnO.ConnectionString.Substring(xDBstart + 1).Replace(".quameno", "")
                 If Not fName.Equals("") Then
                     x.Text = Business.xAppTitle & " - " & fName

@@ -180,7 +180,7 @@ Tmm:
         gvTAT.OptionsView.EnableAppearanceEvenRow = False
     End Sub
 
-    Private Sub grdTAT_EmbeddedNavigator_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.NavigatorButtonClickEventArgs) Handles grdTAT.ButtonClick
+    Private Sub grdTAT_EmbeddedNavigator_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.NavigatorButtonClickEventArgs) Handles grdTAT.EmbeddedNavigator.ButtonClick
         Try
             Select Case e.Button.ButtonType
                 ' The grid's own EndEdit is suppressed, and the row is saved only when the last

@@ -38,9 +38,9 @@ Partial Public Class fPosition
             If KalanSure > 60 Then
                 Dim Dak As Long = KalanSure \ 60
                 Dim Sn As Long = KalanSure - (Dak * 60)
-                strRet = Dak.ToString & ":" & Right("0" & Sn.ToString, 2)
+                strRet = Dak.ToString & ":" & Strings.Right("0" & Sn.ToString, 2)
             Else
-                strRet = "0:" & Right("0" & KalanSure.ToString, 2)
+                strRet = "0:" & Strings.Right("0" & KalanSure.ToString, 2)
             End If
             fMain.bsiTime.Caption = "Next Update : " & strRet
             fMain.bsiTime.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
@@ -194,7 +194,7 @@ Partial Public Class fPosition
             Dim cT As String = d.ToLongTimeString
             If cT.IndexOf(":") = 1 Then cT = "0" & cT
             If cT.IndexOf("PM") <> -1 Then
-                Dim H As Integer = (Sw.cIntX(Left(cT, 2)) Mod 12) + 12
+                Dim H As Integer = (Sw.cIntX(Strings.Left(cT, 2)) Mod 12) + 12
                 cT = H.ToString & cT.Substring(2, cT.Length - 2)
             ElseIf cT.IndexOf("AM") <> -1 AndAlso cT.StartsWith("12") Then
                 cT = "00" & cT.Substring(2, cT.Length - 2)

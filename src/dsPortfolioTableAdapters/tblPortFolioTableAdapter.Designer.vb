@@ -131,6 +131,7 @@ Namespace dsPortfolioTableAdapters
             tableMapping.ColumnMappings.Add("PFLastDate", "PFLastDate")
             tableMapping.ColumnMappings.Add("PFNote", "PFNote")
             tableMapping.ColumnMappings.Add("PFFirstDate", "PFFirstDate")
+            tableMapping.ColumnMappings.Add("DefSys", "DefSys")
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SQLite.SQLiteCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
@@ -261,7 +262,7 @@ Namespace dsPortfolioTableAdapters
             Me._commandCollection(0) = New Global.System.Data.SQLite.SQLiteCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT        PFID, Portfolio, lnkCurID, PFBalance, PFLastDate, PFNote, PFFirstD"& _ 
-                "ate"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            tblPortFolio"
+                "ate, DefSys"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            tblPortFolio"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SQLite.SQLiteCommand()
             Me._commandCollection(1).Connection = Me.Connection
