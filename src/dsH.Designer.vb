@@ -231,10 +231,6 @@ Public Class dsH
             Me.columnHID.AutoIncrementSeed = 1
             Me.columnHID.AllowDBNull = false
             Me.columnHID.Unique = true
-            Me.columnHDate.AllowDBNull = false
-            Me.columnBaseValue.AllowDBNull = false
-            Me.columnGain.AllowDBNull = false
-            Me.columnGainP.AllowDBNull = false
             Me.columnHChange.AllowDBNull = false
             Me.columnHChange.DefaultValue = CType(false,Boolean)
         End Sub
@@ -282,7 +278,11 @@ Public Class dsH
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property HDate() As Date
             Get
-                Return CType(Me(Me.tabletblH.HDateColumn),Date)
+                Try 
+                    Return CType(Me(Me.tabletblH.HDateColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'HDate' in table 'tblH' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tabletblH.HDateColumn) = value
@@ -292,7 +292,11 @@ Public Class dsH
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property BaseValue() As Double
             Get
-                Return CType(Me(Me.tabletblH.BaseValueColumn),Double)
+                Try 
+                    Return CType(Me(Me.tabletblH.BaseValueColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BaseValue' in table 'tblH' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tabletblH.BaseValueColumn) = value
@@ -302,7 +306,11 @@ Public Class dsH
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property Gain() As Double
             Get
-                Return CType(Me(Me.tabletblH.GainColumn),Double)
+                Try 
+                    Return CType(Me(Me.tabletblH.GainColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Gain' in table 'tblH' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tabletblH.GainColumn) = value
@@ -312,7 +320,11 @@ Public Class dsH
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property GainP() As Double
             Get
-                Return CType(Me(Me.tabletblH.GainPColumn),Double)
+                Try 
+                    Return CType(Me(Me.tabletblH.GainPColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'GainP' in table 'tblH' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tabletblH.GainPColumn) = value

@@ -257,8 +257,6 @@ Public Class dsPortfolio
             Me.columnPFID.Unique = true
             Me.columnPortfolio.AllowDBNull = false
             Me.columnPortfolio.MaxLength = 50
-            Me.columnlnkCurID.AllowDBNull = false
-            Me.columnPFBalance.AllowDBNull = false
             Me.columnPFBalance.DefaultValue = CType(0,Double)
             Me.columnDefSys.AllowDBNull = false
             Me.columnDefSys.DefaultValue = CType(0,Byte)
@@ -317,7 +315,11 @@ Public Class dsPortfolio
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property lnkCurID() As Byte
             Get
-                Return CType(Me(Me.tabletblPortFolio.lnkCurIDColumn),Byte)
+                Try 
+                    Return CType(Me(Me.tabletblPortFolio.lnkCurIDColumn),Byte)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'lnkCurID' in table 'tblPortFolio' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tabletblPortFolio.lnkCurIDColumn) = value
@@ -327,7 +329,11 @@ Public Class dsPortfolio
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property PFBalance() As Double
             Get
-                Return CType(Me(Me.tabletblPortFolio.PFBalanceColumn),Double)
+                Try 
+                    Return CType(Me(Me.tabletblPortFolio.PFBalanceColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PFBalance' in table 'tblPortFolio' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tabletblPortFolio.PFBalanceColumn) = value

@@ -10,7 +10,6 @@ Imports DevExpress.XtraReports.UI
 Imports DevExpress.XtraPrinting
 Imports DevExpress.XtraEditors
 Imports QUAMENO.Business
-Imports MSFLHelper.MSFL
 
 Partial Public Class fPosition
     Inherits DevExpress.XtraEditors.XtraForm

@@ -225,3 +225,15 @@ Partial Public Class fTransaction
 
 
 End Class
+
+''' <summary>
+''' fTransactionA's choices (rgC) as gv_CellValueChanged reads them: 1 Price (recommended) takes
+''' the Amount case, which derives the price; 2 derives the quantity; 3 Total Amount takes the
+''' Price case, which derives the amount; 4 Commission/Fee leaves the row as entered.
+''' </summary>
+Public Enum eRecalculationType
+    Amount = 1
+    Quantity = 2
+    Price = 3
+    None = 4
+End Enum

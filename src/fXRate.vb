@@ -208,8 +208,8 @@ Public Class fXRate
 
     Private Sub gv_RowCellStyle(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs) Handles gv.RowCellStyle
         ' -999997 is the auto filter row. The USD check runs second, so its colour wins.
-        If e.RowHandle = -999997 Then e.Appearance.BackColor = Drawing.Color.LightBlue
-        If cIntX(gv.GetRowCellValue(e.RowHandle, colXRID)) = 1 Then e.Appearance.BackColor = Drawing.Color.Salmon
+        If e.RowHandle = -999997 Then e.Appearance.BackColor = System.Drawing.Color.LightBlue
+        If cIntX(gv.GetRowCellValue(e.RowHandle, colXRID)) = 1 Then e.Appearance.BackColor = System.Drawing.Color.Salmon
     End Sub
 
     Private Sub OtherFormRefresh()

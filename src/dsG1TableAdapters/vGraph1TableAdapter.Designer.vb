@@ -4,7 +4,7 @@ Option Explicit On
 Namespace dsG1TableAdapters
     
     '''<summary>
-    '''Represents the connection and commands used to retrieve and save the allocation-by-type chart data (view vGraph1).
+    '''Represents the connection and commands used to retrieve the allocation-by-type chart data (view vGraph1).
     '''</summary>
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true),  _
@@ -73,8 +73,8 @@ Namespace dsG1TableAdapters
             Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
             tableMapping.SourceTable = "Table"
             tableMapping.DataSetTable = "vGraph1"
-            tableMapping.ColumnMappings.Add("Type", "[Type]")
-            tableMapping.ColumnMappings.Add("CurrentP", "[CurrentP]")
+            tableMapping.ColumnMappings.Add("[Type]", "[Type]")
+            tableMapping.ColumnMappings.Add("[CurrentP]", "[CurrentP]")
             Me._adapter.TableMappings.Add(tableMapping)
         End Sub
         
@@ -93,7 +93,7 @@ Namespace dsG1TableAdapters
             Me._commandCollection = New Global.System.Data.SQLite.SQLiteCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SQLite.SQLiteCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT Type, CurrentP FROM vGraph1"
+            Me._commandCollection(0).CommandText = "SELECT ""[Type]"", ""[CurrentP]"" FROM vGraph1"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         

@@ -4,7 +4,7 @@ Option Explicit On
 Namespace dsG2TableAdapters
     
     '''<summary>
-    '''Represents the connection and commands used to retrieve and save the target/current allocation chart data (view vG2).
+    '''Represents the connection and commands used to retrieve the target/current allocation chart data (view vG2).
     '''</summary>
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true),  _
@@ -73,9 +73,9 @@ Namespace dsG2TableAdapters
             Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
             tableMapping.SourceTable = "Table"
             tableMapping.DataSetTable = "vG2"
-            tableMapping.ColumnMappings.Add("Type", "[Type]")
-            tableMapping.ColumnMappings.Add("TP", "[TP]")
-            tableMapping.ColumnMappings.Add("CP", "[CP]")
+            tableMapping.ColumnMappings.Add("[Type]", "[Type]")
+            tableMapping.ColumnMappings.Add("[TP]", "[TP]")
+            tableMapping.ColumnMappings.Add("[CP]", "[CP]")
             Me._adapter.TableMappings.Add(tableMapping)
         End Sub
         
@@ -94,7 +94,7 @@ Namespace dsG2TableAdapters
             Me._commandCollection = New Global.System.Data.SQLite.SQLiteCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SQLite.SQLiteCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT Type, TP, CP FROM vG2"
+            Me._commandCollection(0).CommandText = "SELECT ""[Type]"", ""[TP]"", ""[CP]"" FROM vG2"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         

@@ -4,7 +4,7 @@ Option Explicit On
 Namespace dsMCATableAdapters
     
     '''<summary>
-    '''Represents the connection and commands used to retrieve and save the allocation-by-currency data (view vMCA).
+    '''Represents the connection and commands used to retrieve the allocation-by-currency data (view vMCA).
     '''</summary>
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true),  _
@@ -73,9 +73,9 @@ Namespace dsMCATableAdapters
             Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
             tableMapping.SourceTable = "Table"
             tableMapping.DataSetTable = "vMCA"
-            tableMapping.ColumnMappings.Add("Currency", "[Currency]")
-            tableMapping.ColumnMappings.Add("BV", "[BV]")
-            tableMapping.ColumnMappings.Add("BVP", "[BVP]")
+            tableMapping.ColumnMappings.Add("[Currency]", "[Currency]")
+            tableMapping.ColumnMappings.Add("[BV]", "[BV]")
+            tableMapping.ColumnMappings.Add("[BVP]", "[BVP]")
             Me._adapter.TableMappings.Add(tableMapping)
         End Sub
         
@@ -94,7 +94,7 @@ Namespace dsMCATableAdapters
             Me._commandCollection = New Global.System.Data.SQLite.SQLiteCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SQLite.SQLiteCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT Currency, BV, BVP FROM vMCA"
+            Me._commandCollection(0).CommandText = "SELECT ""[Currency]"", ""[BV]"", ""[BVP]"" FROM vMCA"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         

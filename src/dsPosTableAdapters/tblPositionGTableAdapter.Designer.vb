@@ -4,7 +4,7 @@ Option Explicit On
 Namespace dsPosTableAdapters
     
     '''<summary>
-    '''Represents the connection and commands used to retrieve and save the grouped positions (tblPositionG).
+    '''Represents the connection and commands used to retrieve the grouped positions (tblPositionG).
     '''</summary>
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true),  _

@@ -4,7 +4,7 @@ Option Explicit On
 Namespace dsPosTableAdapters
     
     '''<summary>
-    '''Represents the connection and commands used to retrieve and save the detail positions (tblPosition).
+    '''Represents the connection and commands used to retrieve the detail positions (tblPosition).
     '''</summary>
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true),  _

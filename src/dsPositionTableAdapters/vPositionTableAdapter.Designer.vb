@@ -4,7 +4,7 @@ Option Explicit On
 Namespace dsPositionTableAdapters
     
     '''<summary>
-    '''Represents the connection and commands used to retrieve and save positions (view vPosition).
+    '''Adapter for positions (view vPosition). The form only sets ClearBeforeFill; nothing fills it.
     '''</summary>
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true),  _

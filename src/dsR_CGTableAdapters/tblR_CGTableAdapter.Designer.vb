@@ -4,7 +4,7 @@ Option Explicit On
 Namespace dsR_CGTableAdapters
     
     '''<summary>
-    '''Represents the connection and commands used to retrieve and save the capital gain report rows (tblR_CG); FillByR reads the realised ones.
+    '''Represents the connection and commands used to retrieve the capital gain report rows (tblR_CG); FillByR reads the realised ones.
     '''</summary>
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true),  _

@@ -4,7 +4,7 @@ Option Explicit On
 Namespace dsR_CGUTableAdapters
     
     '''<summary>
-    '''Represents the connection and commands used to retrieve and save the unrealised capital gain rows of tblR_CG (Type 'U').
+    '''Represents the connection and commands used to retrieve the unrealised capital gain rows of tblR_CG (Type 'U').
     '''</summary>
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true),  _

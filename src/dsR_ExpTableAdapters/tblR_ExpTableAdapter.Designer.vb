@@ -4,7 +4,7 @@ Option Explicit On
 Namespace dsR_ExpTableAdapters
     
     '''<summary>
-    '''Represents the connection and commands used to retrieve and save the report rows of tblR_Exp.
+    '''Represents the connection and commands used to retrieve the report rows of tblR_Exp.
     '''</summary>
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true),  _

@@ -4,7 +4,7 @@ Option Explicit On
 Namespace dsR_TransferTableAdapters
     
     '''<summary>
-    '''Represents the connection and commands used to retrieve and save the report rows of tblR_Transfer.
+    '''Represents the connection and commands used to retrieve the report rows of tblR_Transfer.
     '''</summary>
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true),  _

@@ -455,8 +455,24 @@ Namespace DevExpress.XtraBars
                 ui = New ToolStripMenuItem()
             End If
             FillDropDown(ui, inStatusBar)
+            ' Popup comes before the menu opens, so handlers can refill it; an empty menu opens on click once filled.
+            AddHandler ui.DropDownOpening, Sub(s, e) OnPopup()
+            AddHandler ui.Click, Sub(s, e)
+                                     If ui.HasDropDownItems Then Return
+                                     OnPopup()
+                                     If ui.HasDropDownItems Then ui.ShowDropDown()
+                                 End Sub
+            AddHandler ui.DropDownClosed, Sub(s, e) RaiseEvent CloseUp(Me, EventArgs.Empty)
             Return ui
         End Function
+
+        Public Event Popup As EventHandler
+        Public Event CloseUp As EventHandler
+
+        Protected Overridable Sub OnPopup()
+            If Not Enabled Then Return
+            RaiseEvent Popup(Me, EventArgs.Empty)
+        End Sub
 
         Private Sub FillDropDown(ByVal ui As ToolStripDropDownItem, ByVal inStatusBar As Boolean)
             ui.DropDownItems.Clear()
@@ -645,7 +661,7 @@ Namespace DevExpress.XtraBars
                 m_strip.SendToBack()
             End If
             Dim f = TryCast(host, Form)
-            If f IsNot Nothing AndAlso Not status AndAlso TypeOf m_strip Is MenuStrip AndAlso (IsMainMenu OrElse f.MainMenuStrip Is Nothing) Then
+            If f IsNot Nothing AndAlso Not status AndAlso TypeOf m_strip Is MenuStrip AndAlso (IsMainMenu OrElse (f.IsMdiContainer AndAlso f.MainMenuStrip Is Nothing)) Then
                 f.MainMenuStrip = DirectCast(m_strip, MenuStrip)
             End If
         End Sub

@@ -485,7 +485,7 @@ Namespace DevExpress.XtraCharts
             If rows Is Nothing Then Return result
             Dim argMember = CleanMember(If(s.ArgumentDataMember <> "", s.ArgumentDataMember, m_template.ArgumentDataMember))
             Dim valSpec = If(s.ValueDataMembersSerializable <> "", s.ValueDataMembersSerializable, m_template.ValueDataMembersSerializable)
-            Dim valMembers = (From v In valSpec.Split(";"c) Select CleanMember(v) Where v <> "").ToArray()
+            Dim valMembers = (From v In valSpec.Split(";"c) Select m = CleanMember(v) Where m <> "").ToArray()
             If valMembers.Length = 0 Then Return result
             For Each row In rows
                 Dim ok = True
@@ -570,7 +570,7 @@ Namespace DevExpress.XtraCharts
             Dim total = pts.Sum(Function(p) Math.Max(0, p.Values(0)))
             Dim legendW = If(m_legend.Visible, Math.Min(180, area.Width \ 3), 0)
             Dim pieArea = New Rectangle(area.X, area.Y, area.Width - legendW, area.Height)
-            Dim d = Math.Min(pieArea.Width, pieArea.Height) - 40
+            Dim d = Math.Min(pieArea.Width - 170, pieArea.Height - 50)
             If d < 10 Then Return
             Dim rect As New Rectangle(pieArea.X + (pieArea.Width - d) \ 2, pieArea.Y + (pieArea.Height - d) \ 2, d, d)
             Dim lbl = TryCast(If(s.Label, m_template.Label), SeriesLabelBase)

@@ -100,6 +100,10 @@ Namespace DevExpress.XtraGrid.Columns
             End Set
         End Property
 
+        Friend Sub SetWidthSilently(ByVal value As Integer)
+            _width = value
+        End Sub
+
         Friend Sub SetVisibleState(ByVal vis As Boolean, ByVal index As Integer)
             _visible = vis
             _visibleIndex = index

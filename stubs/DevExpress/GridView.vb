@@ -1037,9 +1037,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             If GridControl IsNot Nothing Then GridControl.SyncSelection(Me)
         End Sub
 
-        Friend Sub SetSelectionFromGrid(ByVal handles As List(Of Integer))
+        Friend Sub SetSelectionFromGrid(ByVal rowHandles As List(Of Integer))
             _selected.Clear()
-            For Each h As Integer In handles
+            For Each h As Integer In rowHandles
                 Dim it As Object = GetRowObject(h)
                 If it IsNot Nothing Then _selected.Add(it)
             Next
@@ -1130,7 +1130,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Shared ReadOnly TextLikeEditors As String() = {"TextEdit", "MemoEdit", "ButtonEdit", "SpinEdit", "CalcEdit", "SwTextEdit"}
 
         ''' <summary>Display text of a value in a column: lookup-like editors first, then the column's DisplayFormat, then the editor, then a plain conversion; CustomColumnDisplayText has the last word.</summary>
-        Friend Function FormatCellText(ByVal rowHandle As Integer, ByVal column As GridColumn, ByVal value As Object, ByVal raiseEvent As Boolean) As String
+        Friend Function FormatCellText(ByVal rowHandle As Integer, ByVal column As GridColumn, ByVal value As Object, ByVal fireEvent As Boolean) As String
             Dim text As String = Nothing
             Dim ri As DevExpress.XtraEditors.Repository.RepositoryItem = column.ColumnEdit
             Dim textLike As Boolean = True
@@ -1154,7 +1154,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             End If
             If text Is Nothing AndAlso ri IsNot Nothing Then text = SafeRepositoryText(ri, value)
             If text Is Nothing Then text = DefaultText(value)
-            If raiseEvent Then
+            If fireEvent Then
                 Dim e As New CustomColumnDisplayTextEventArgs(rowHandle, column, value, text)
                 e.ListSourceRowIndex = GetDataSourceRowIndex(rowHandle)
                 RaiseEvent CustomColumnDisplayText(Me, e)

@@ -161,6 +161,7 @@ Namespace DevExpress.XtraTab
         Private m_prev As XtraTabPage
         Private m_syncing As Boolean
         Private m_pending As XtraTabPage
+        Private m_init As Integer
 
         Public Event SelectedPageChanged As TabPageChangedEventHandler
 
@@ -249,6 +250,8 @@ Namespace DevExpress.XtraTab
         Private Sub CheckSelectionChanged()
             Dim cur = SelectedTabPage
             If cur Is m_prev Then Return
+            ' No change events while the designer code sets the control up.
+            If m_init > 0 Then Return
             Dim prev = m_prev
             m_prev = cur
             OnSelectedPageChanged(New TabPageChangedEventArgs(prev, cur))
@@ -264,9 +267,12 @@ Namespace DevExpress.XtraTab
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            m_init += 1
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            If m_init > 0 Then m_init -= 1
+            If m_init = 0 Then m_prev = SelectedTabPage
         End Sub
     End Class
 

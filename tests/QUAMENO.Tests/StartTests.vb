@@ -1,0 +1,36 @@
+Imports DevExpress.XtraEditors
+
+Public Class StartTests
+
+    ''' <summary>
+    ''' The start with a new data file: registration (demo) and first-setup preferences show, the
+    ''' title names the file, and the preferences are saved.
+    ''' </summary>
+    <Fact>
+    Public Sub StartRunsChecksAndFirstSetup()
+        Dim xFile As String = NewDataFile()
+        Dim xShown As New List(Of String)
+        XtraMessageBox.Answers.Enqueue(DialogResult.OK)
+        WithDialogs(Sub(f)
+                        xShown.Add(f.Name)
+                        If TypeOf f Is fPreferences Then CType(f, fPreferences).btnOK.PerformClick() Else f.Close()
+                    End Sub,
+                    Sub() My.MyProject.Forms.fMain.Show())
+        Dim xMain As fMain = My.MyProject.Forms.fMain
+        Assert.Equal(New String() {"fRegistration", "fPreferences"}, xShown.ToArray)
+        Assert.True(Business.QUAMENO_isDemo)
+        Assert.Equal("Visual Money Manager (Lite) - Test", xMain.Text)
+        Assert.Equal(True, CBool(Scalar("SELECT FirstSetup FROM sysPref WHERE PrefID=1")))
+        xMain.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TestConnectionRefusesAFileThatIsNoDataFile()
+        NewDataFile()
+        Dim xOther As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(xOther, "not a data file")
+        XtraMessageBox.Answers.Enqueue(DialogResult.OK)
+        Assert.False(My.MyProject.Forms.fMain.TestConnection("data source=" & xOther))
+        Assert.Contains("not a Visual Money Manager data file", XtraMessageBox.Shown.Last)
+    End Sub
+End Class

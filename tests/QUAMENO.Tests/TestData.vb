@@ -1,0 +1,64 @@
+Imports System.IO
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Makes a fresh data file from src/QUAMENO.sql and points the program at it the way the start
+''' does (registry value DB, agreement accepted, Sw.cnnO opened).
+''' </summary>
+Public Module TestData
+
+    Public Function RepoRoot() As String
+        Dim xDir As New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+        Do Until File.Exists(Path.Combine(xDir.FullName, "src", "QUAMENO.sql"))
+            xDir = xDir.Parent
+        Loop
+        Return xDir.FullName
+    End Function
+
+    Public Function NewDataFile() As String
+        Dim xFile As String = Path.Combine(Path.GetTempPath(), "quameno-tests", Guid.NewGuid.ToString("N"), "Test.quameno")
+        Directory.CreateDirectory(Path.GetDirectoryName(xFile))
+        Using xCnn As New SQLite.SQLiteConnection("data source=" & xFile)
+            xCnn.Open()
+            Using xCmd As New SQLite.SQLiteCommand(File.ReadAllText(Path.Combine(RepoRoot(), "src", "QUAMENO.sql")), xCnn)
+                xCmd.ExecuteNonQuery()
+            End Using
+        End Using
+        Business.ChangeRegistryDB(xFile)
+        Business.MakeLicenseAgree()
+        If Sw.cnnO IsNot Nothing Then Sw.cnnO.Close()
+        Assert.True(Sw.SwMain())
+        DevExpress.XtraEditors.XtraMessageBox.Shown.Clear()
+        DevExpress.XtraEditors.XtraMessageBox.Answers.Clear()
+        Return xFile
+    End Function
+
+    Public Function Scalar(ByVal sql As String) As Object
+        Return Sw.ExecSqlDT(sql).Rows(0)(0)
+    End Function
+
+    ''' <summary>
+    ''' Runs body; every modal form it opens meanwhile is handed to onDialog (which closes it).
+    ''' </summary>
+    Public Sub WithDialogs(ByVal onDialog As Action(Of Form), ByVal body As Action)
+        Dim xTimer As New Timer With {.Interval = 100}
+        AddHandler xTimer.Tick, Sub()
+                                    For Each xF As Form In Application.OpenForms
+                                        If xF.Modal AndAlso xF.Visible Then onDialog(xF) : Exit For
+                                    Next
+                                End Sub
+        xTimer.Start()
+        Try
+            body()
+        Finally
+            xTimer.Dispose()
+        End Try
+    End Sub
+
+    Public Sub Pump()
+        For i As Integer = 1 To 5
+            Application.DoEvents()
+        Next
+    End Sub
+End Module
