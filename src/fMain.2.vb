@@ -175,7 +175,7 @@ Partial Public Class fMain
     Private Sub dlRateUpdate(ByVal tx As SQLite.SQLiteTransaction, ByVal xrid As Object, ByVal priceS As Double, ByVal inverse As Boolean, _
             ByVal lastUpd As String, ByVal src As String, ByVal cols As String, ByVal ParamArray srcValues() As Object)
         Dim xrusd As Double = priceS
-        If inverse Then xrusd = Math.Round(1 / priceS, 6)
+        If inverse Then xrusd = 1 / priceS
         Dim values As New List(Of Object)({xrusd, priceS, lastUpd, src, xrid})
         values.AddRange(srcValues)
         dlExec(tx, "Update tblXRate set XRUSD=@p0,PriceS=@p1," & _
@@ -202,8 +202,8 @@ Partial Public Class fMain
     End Function
 
     ''' <summary>
-    ''' Rows to update: with syms empty those of the given source or Multiple; otherwise those
-    ''' whose symbol is in syms ('A','B' or [A][B]).
+    ''' Rows to update: those of the given source or Multiple and, when syms is not empty, whose
+    ''' symbol is in syms ('A','B' or [A][B]).
     ''' </summary>
     Private Function dlPick(ByVal dt As DataTable, ByVal symCol As String, ByVal srcID As Integer, ByVal syms As String) As List(Of DataRow)
         Dim res As New List(Of DataRow)
@@ -216,12 +216,8 @@ Partial Public Class fMain
             wanted.UnionWith(syms.Substring(1, syms.Length - 2).Split(New String() {"','"}, StringSplitOptions.None))
         End If
         For Each r As DataRow In dt.Rows
-            If syms.Equals("") Then
-                Dim s As Integer = Sw.cIntX(r("lnkSourceID"))
-                If s = srcID Or s = dlMultiple Then res.Add(r)
-            ElseIf wanted.Contains(r(symCol).ToString.Trim) Then
-                res.Add(r)
-            End If
+            Dim s As Integer = Sw.cIntX(r("lnkSourceID"))
+            If (s = srcID Or s = dlMultiple) AndAlso (syms.Equals("") OrElse wanted.Contains(r(symCol).ToString.Trim)) Then res.Add(r)
         Next
         Return res
     End Function

@@ -137,7 +137,7 @@ Public Class fSecurity
         ElseIf TypeOf c Is SpinEdit Then
             CType(c, SpinEdit).EditValue = cDecX(v)
         ElseIf TypeOf c Is DateEdit Then
-            CType(c, DateEdit).EditValue = IIf(IsDBNull(v) OrElse v Is Nothing, Nothing, CDate(v))
+            CType(c, DateEdit).EditValue = If(IsDBNull(v) OrElse v Is Nothing, Nothing, CObj(CDate(v)))
         ElseIf TypeOf c Is LookUpEdit Then
             CType(c, LookUpEdit).EditValue = v
         Else
@@ -363,7 +363,8 @@ Public Class fSecurity
 #Region "METASTOCK"
 
     ''' <summary>
-    ''' Browses for the MetaStock folder, as fXRateE does: the folder must be a MetaStock
+    ''' Browses for the MetaStock folder (start: the current location, else sysPref FileLocation), as
+    ''' fXRateE does: the folder must be a MetaStock
     ''' directory; when SymbolM is not in it, Yes lists its securities to pick from.
     ''' </summary>
     Private Sub btnLocation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLocation.Click
@@ -372,7 +373,7 @@ Public Class fSecurity
             If tLocation.Text.Equals("") = False Then
                 NrBrowser.SelectedPath = tLocation.Text
             Else
-                Dim dLoc As String = getMSTKpath()
+                Dim dLoc As String = Sw.Dlookup("FileLocation", "sysPref", "PrefID=1").ToString
                 If dLoc.Equals("") = False AndAlso System.IO.Directory.Exists(dLoc) Then NrBrowser.SelectedPath = dLoc
             End If
             If NrBrowser.ShowDialog() = DialogResult.OK AndAlso NrBrowser.SelectedPath.Equals("") = False Then

@@ -161,6 +161,9 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property EnableImageTransparency As Boolean
         Public Property IsDefaultButton As Boolean
 
+        ''' <summary>True for the button an editor starts with; a designer's AddRange replaces it.</summary>
+        Friend fAutoDefault As Boolean
+
         Friend fIndex As Integer = -1
         ''' <summary>Position of the button in its editor's Buttons collection (-1 when in none).</summary>
         Public ReadOnly Property Index As Integer
@@ -178,6 +181,9 @@ Namespace DevExpress.XtraEditors.Controls
 
         Public Sub AddRange(ByVal buttons As EditorButton())
             If buttons Is Nothing Then Exit Sub
+            For i As Integer = Count - 1 To 0 Step -1
+                If Items(i).fAutoDefault Then RemoveAt(i)
+            Next
             For Each b In buttons
                 Add(b)
             Next
@@ -455,7 +461,7 @@ Namespace DevExpress.XtraEditors.Controls
     Public Class LookUpColumnInfoCollection
         Inherits NotifyingCollection(Of LookUpColumnInfo)
 
-        Public Overloads ReadOnly Property Item(ByVal fieldName As String) As LookUpColumnInfo
+        Default Public Overloads ReadOnly Property Item(ByVal fieldName As String) As LookUpColumnInfo
             Get
                 For Each c In Items
                     If String.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase) Then Return c
@@ -715,7 +721,7 @@ Namespace DevExpress.XtraEditors.Registrator
     Public Class EditorClassInfoCollection
         Inherits Collection(Of EditorClassInfo)
 
-        Public Overloads ReadOnly Property Item(ByVal name As String) As EditorClassInfo
+        Default Public Overloads ReadOnly Property Item(ByVal name As String) As EditorClassInfo
             Get
                 SyncLock Me
                     For Each ci In Items
@@ -747,6 +753,26 @@ Namespace DevExpress.XtraEditors.Registrator
     Public Class EditorRegistrationInfo
         Private Shared ReadOnly fDefault As New EditorRegistrationInfo()
         Private ReadOnly fEditors As New EditorClassInfoCollection()
+
+        Public Sub New()
+            Reg("TextEdit", GetType(DevExpress.XtraEditors.TextEdit), GetType(DevExpress.XtraEditors.Repository.RepositoryItemTextEdit))
+            Reg("MemoEdit", GetType(DevExpress.XtraEditors.MemoEdit), GetType(DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit))
+            Reg("ButtonEdit", GetType(DevExpress.XtraEditors.ButtonEdit), GetType(DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit))
+            Reg("ComboBoxEdit", GetType(DevExpress.XtraEditors.ComboBoxEdit), GetType(DevExpress.XtraEditors.Repository.RepositoryItemComboBox))
+            Reg("ImageComboBoxEdit", GetType(DevExpress.XtraEditors.ImageComboBoxEdit), GetType(DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox))
+            Reg("LookUpEdit", GetType(DevExpress.XtraEditors.LookUpEdit), GetType(DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit))
+            Reg("SpinEdit", GetType(DevExpress.XtraEditors.SpinEdit), GetType(DevExpress.XtraEditors.Repository.RepositoryItemSpinEdit))
+            Reg("DateEdit", GetType(DevExpress.XtraEditors.DateEdit), GetType(DevExpress.XtraEditors.Repository.RepositoryItemDateEdit))
+            Reg("TimeEdit", GetType(DevExpress.XtraEditors.TimeEdit), GetType(DevExpress.XtraEditors.Repository.RepositoryItemTimeEdit))
+            Reg("ColorEdit", GetType(DevExpress.XtraEditors.ColorEdit), GetType(DevExpress.XtraEditors.Repository.RepositoryItemColorEdit))
+            Reg("CheckEdit", GetType(DevExpress.XtraEditors.CheckEdit), GetType(DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit))
+            Reg("RadioGroup", GetType(DevExpress.XtraEditors.RadioGroup), GetType(DevExpress.XtraEditors.Repository.RepositoryItemRadioGroup))
+            Reg("PictureEdit", GetType(DevExpress.XtraEditors.PictureEdit), GetType(DevExpress.XtraEditors.Repository.RepositoryItemPictureEdit))
+        End Sub
+
+        Private Sub Reg(ByVal name As String, ByVal editorType As Type, ByVal itemType As Type)
+            fEditors.Add(New EditorClassInfo(name, editorType, itemType, Nothing, Nothing, True))
+        End Sub
 
         Public Shared ReadOnly Property [Default] As EditorRegistrationInfo
             Get

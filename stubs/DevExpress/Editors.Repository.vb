@@ -181,7 +181,7 @@ Namespace DevExpress.XtraEditors.Repository
         End Sub
 
         Private Sub CopyField(ByVal f As FieldInfo, ByVal item As RepositoryItem)
-            If f.Name = "fOwnerEdit" OrElse f.Name = "fInit" Then Exit Sub
+            If f.Name = "fOwnerEdit" OrElse f.Name = "fInit" OrElse f.Name.StartsWith("fKeyCache") Then Exit Sub
             If GetType([Delegate]).IsAssignableFrom(f.FieldType) Then Exit Sub
             Dim src As Object = f.GetValue(item)
             Dim dst As Object = f.GetValue(Me)
@@ -360,8 +360,16 @@ Namespace DevExpress.XtraEditors.Repository
         Public Event ButtonPressed As ButtonPressedEventHandler
 
         Public Sub New()
+            Dim b As New EditorButton(DefaultButtonKind())
+            b.fAutoDefault = True
+            fButtons.Add(b)
             AddHandler fButtons.CollectionChanged, AddressOf Buttons_Changed
         End Sub
+
+        ''' <summary>Kind of the button the editor starts with.</summary>
+        Protected Overridable Function DefaultButtonKind() As ButtonPredefines
+            Return ButtonPredefines.Ellipsis
+        End Function
 
         Private Sub Buttons_Changed(ByVal sender As Object, ByVal e As EventArgs)
             OnPropertiesChanged()
@@ -403,6 +411,10 @@ Namespace DevExpress.XtraEditors.Repository
     ''' <summary>Settings shared by editors with a drop-down.</summary>
     Public Class RepositoryItemPopupBase
         Inherits RepositoryItemButtonEdit
+
+        Protected Overrides Function DefaultButtonKind() As ButtonPredefines
+            Return ButtonPredefines.Combo
+        End Function
 
         Public Property PopupFormSize As Size
         Public Property PopupFormMinSize As Size
@@ -540,6 +552,7 @@ Namespace DevExpress.XtraEditors.Repository
             End Get
             Set(value As Object)
                 fDataSource = value
+                fKeyCache = Nothing
                 OnPropertiesChanged()
             End Set
         End Property
@@ -550,6 +563,7 @@ Namespace DevExpress.XtraEditors.Repository
             End Get
             Set(value As String)
                 fValueMember = IIf(value Is Nothing, "", value)
+                fKeyCache = Nothing
                 OnPropertiesChanged()
             End Set
         End Property
@@ -614,12 +628,48 @@ Namespace DevExpress.XtraEditors.Repository
             Return Convert.ToString(v)
         End Function
 
+        Private fKeyCache As Dictionary(Of Object, Object)
+        Private fKeyCacheList As IList
+        Private fKeyCacheCount As Integer
+
+        Private Shared Function CacheKey(ByVal v As Object) As Object
+            If v Is Nothing OrElse v Is DBNull.Value Then Return Nothing
+            If DevExpress.Utils.FormatInfo.IsNumericValue(v) Then
+                Try
+                    Return Convert.ToDecimal(v)
+                Catch ex As OverflowException
+                End Try
+            End If
+            Return Convert.ToString(v)
+        End Function
+
+        Private Sub List_Changed(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+            fKeyCache = Nothing
+        End Sub
+
         ''' <summary>The data source row whose ValueMember equals value, or Nothing.</summary>
         Public Function GetDataSourceRowByKeyValue(ByVal keyValue As Object) As Object
-            If keyValue Is Nothing OrElse keyValue Is DBNull.Value Then Return Nothing
-            For Each r In GetRows()
-                If RadioGroupItemCollection.ValuesEqual(GetRowValue(r), keyValue) Then Return r
-            Next
+            Dim key As Object = CacheKey(keyValue)
+            If key Is Nothing Then Return Nothing
+            Dim rows As IList = GetRows()
+            If fKeyCache Is Nothing OrElse fKeyCacheList IsNot rows OrElse fKeyCacheCount <> rows.Count Then
+                If fKeyCacheList IsNot rows Then
+                    Dim old As IBindingList = TryCast(fKeyCacheList, IBindingList)
+                    If old IsNot Nothing Then RemoveHandler old.ListChanged, AddressOf List_Changed
+                    Dim bl As IBindingList = TryCast(rows, IBindingList)
+                    If bl IsNot Nothing Then AddHandler bl.ListChanged, AddressOf List_Changed
+                End If
+                Dim cache As New Dictionary(Of Object, Object)
+                For Each r In rows
+                    Dim k As Object = CacheKey(GetRowValue(r))
+                    If k IsNot Nothing AndAlso Not cache.ContainsKey(k) Then cache(k) = r
+                Next
+                fKeyCacheList = rows
+                fKeyCacheCount = rows.Count
+                fKeyCache = cache
+            End If
+            Dim found As Object = Nothing
+            If fKeyCache.TryGetValue(key, found) Then Return found
             Return Nothing
         End Function
 
@@ -724,6 +774,10 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemSpinEdit
         Inherits RepositoryItemButtonEdit
 
+        Protected Overrides Function DefaultButtonKind() As ButtonPredefines
+            Return ButtonPredefines.SpinUp
+        End Function
+
         Private fMinValue As Decimal
         Private fMaxValue As Decimal
 
@@ -773,6 +827,10 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class RepositoryItemTimeEdit
         Inherits RepositoryItemButtonEdit
+
+        Protected Overrides Function DefaultButtonKind() As ButtonPredefines
+            Return ButtonPredefines.SpinUp
+        End Function
 
         Public Sub New()
             DisplayFormat.FormatType = FormatType.DateTime
@@ -851,7 +909,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property ShowToday As Boolean = True
         Public Property VistaDisplayMode As DefaultBoolean = DefaultBoolean.Default
         Public Property VistaEditTime As DefaultBoolean = DefaultBoolean.Default
-        Public Property VistaTimeProperties2 As Object
     End Class
 
     Public Class RepositoryItemColorEdit

@@ -219,6 +219,11 @@ Namespace DevExpress.XtraEditors
             End Select
         End Sub
 
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            Appearance_Changed(Me, EventArgs.Empty)
+        End Sub
+
         Public Shadows Property AutoSizeMode As LabelAutoSizeMode
             Get
                 Return fAutoSizeMode
@@ -617,6 +622,13 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
+        ''' <summary>The stored value, read without side effects.</summary>
+        Protected ReadOnly Property CurrentValue As Object
+            Get
+                Return fEditValue
+            End Get
+        End Property
+
         ''' <summary>Turns an assigned value into the form this editor stores (e.g. Decimal for a SpinEdit).</summary>
         Protected Overridable Function ConvertEditValue(ByVal value As Object) As Object
             Return value
@@ -625,6 +637,12 @@ Namespace DevExpress.XtraEditors
         Protected Friend Sub SetEditValue(ByVal value As Object, ByVal updateDisplay As Boolean)
             value = ConvertEditValue(value)
             If SameValue(fEditValue, value) Then
+                If updateDisplay Then Me.UpdateDisplay()
+                Exit Sub
+            End If
+            If fProperties.IsLoading Then
+                ' designer initialization (between BeginInit and EndInit): no events
+                fEditValue = value
                 If updateDisplay Then Me.UpdateDisplay()
                 Exit Sub
             End If
@@ -662,6 +680,11 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Protected Overridable Sub ApplyAppearance()
+        End Sub
+
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            OnPropertiesChanged()
         End Sub
 
         Public Overridable ReadOnly Property IsEditorActive As Boolean
@@ -1143,19 +1166,49 @@ Namespace DevExpress.XtraEditors
         ''' <summary>The push button for an editor button.</summary>
         Protected Overridable Function CreateButtonControl(ByVal button As EditorButton) As Control
             Dim pb As New Button()
-            pb.Text = ButtonText(button)
-            pb.Width = IIf(button.Width > 0, button.Width, Math.Max(20, TextRenderer.MeasureText(pb.Text, pb.Font).Width + 8))
+            Dim caption As String = ButtonText(button)
+            pb.AccessibleName = caption
+            pb.Width = IIf(button.Width > 0, button.Width, Math.Max(20, TextRenderer.MeasureText(caption, pb.Font).Width + 8))
             pb.Height = 20
+            ' the caption is drawn here: a 20 pixel high button is too low for its own text on Mono
+            AddHandler pb.Paint, Sub(s, pe)
+                                     Dim c As Control = CType(s, Control)
+                                     TextRenderer.DrawText(pe.Graphics, caption, c.Font, c.ClientRectangle, IIf(c.Enabled, SystemColors.ControlText, SystemColors.GrayText),
+                                                           TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine)
+                                 End Sub
             pb.Enabled = button.Enabled
             pb.TabStop = False
             pb.Tag = button
-            pb.FlatStyle = FlatStyle.System
             If Not String.IsNullOrEmpty(button.ToolTip) Then
                 Dim tt As New ToolTip()
                 tt.SetToolTip(pb, button.ToolTip)
             End If
             AddHandler pb.Click, AddressOf PushButton_Click
             Return pb
+        End Function
+
+        ''' <summary>A pair of up/down arrow buttons calling spin(True/False).</summary>
+        Protected Function CreateSpinButtons(ByVal spin As Action(Of Boolean)) As Control
+            Dim pnl As New Panel()
+            pnl.Size = New Size(16, 20)
+            For Each up In New Boolean() {True, False}
+                Dim b As New Button()
+                b.TabStop = False
+                b.FlatStyle = FlatStyle.Flat
+                b.FlatAppearance.BorderSize = 1
+                b.Size = New Size(16, 10)
+                b.Location = New Point(0, IIf(up, 0, 10))
+                Dim isUp As Boolean = up
+                AddHandler b.Paint, Sub(s, pe)
+                                        Dim cx As Integer = 8, cy As Integer = 5
+                                        Dim pts As Point() = IIf(isUp, New Point() {New Point(cx - 3, cy + 2), New Point(cx + 3, cy + 2), New Point(cx, cy - 2)},
+                                                                      New Point() {New Point(cx - 3, cy - 2), New Point(cx + 3, cy - 2), New Point(cx, cy + 2)})
+                                        pe.Graphics.FillPolygon(IIf(CType(s, Control).Enabled, Brushes.Black, Brushes.Gray), pts)
+                                    End Sub
+                AddHandler b.Click, Sub() spin(isUp)
+                pnl.Controls.Add(b)
+            Next
+            Return pnl
         End Function
 
         Private Sub PushButton_Click(ByVal sender As Object, ByVal e As EventArgs)
@@ -1351,11 +1404,16 @@ Namespace DevExpress.XtraEditors
             Return Convert.ToString(value)
         End Function
 
+        ''' <summary>True while typed text waits for validation.</summary>
+        Protected Overridable Function HasPendingInput() As Boolean
+            Return False
+        End Function
+
         Protected Friend Overrides Sub UpdateDisplay()
             Dim cb As ComboBox = InnerCombo
-            If cb Is Nothing Then Exit Sub
-            Dim i As Integer = FindIndexByValue(EditValue)
-            Dim s As String = FormatValue(EditValue, False)
+            If cb Is Nothing OrElse HasPendingInput() Then Exit Sub
+            Dim i As Integer = FindIndexByValue(CurrentValue)
+            Dim s As String = FormatValue(CurrentValue, False)
             fUpdating = True
             Try
                 If i >= 0 AndAlso i < cb.Items.Count Then
@@ -1371,7 +1429,7 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnEditValueChanged(ByVal e As EventArgs)
             MyBase.OnEditValueChanged(e)
-            Dim i As Integer = FindIndexByValue(EditValue)
+            Dim i As Integer = FindIndexByValue(CurrentValue)
             If i <> fLastIndex Then
                 fLastIndex = i
                 OnSelectedIndexChanged(EventArgs.Empty)
@@ -1435,6 +1493,7 @@ Namespace DevExpress.XtraEditors
             If InnerControl Is Nothing Then Exit Sub
             MyBase.OnPropertiesChanged()
             RefreshList()
+            fLastIndex = FindIndexByValue(CurrentValue)
         End Sub
     End Class
 
@@ -1574,6 +1633,22 @@ Namespace DevExpress.XtraEditors
             fRows = p.GetRows()
             MyBase.RefreshList()
         End Sub
+
+        Protected Overrides Function HasPendingInput() As Boolean
+            Return fPendingText
+        End Function
+
+        ''' <summary>Reading the value first commits text typed but not yet validated.</summary>
+        Public Overrides Property EditValue As Object
+            Get
+                If fPendingText Then DoValidate()
+                Return MyBase.EditValue
+            End Get
+            Set(value As Object)
+                fPendingText = False
+                MyBase.EditValue = value
+            End Set
+        End Property
 
         Protected Overrides Function GetListCount() As Integer
             If fRows Is Nothing Then Return 0
@@ -1836,27 +1911,7 @@ Namespace DevExpress.XtraEditors
             If button.Index <> 0 OrElse Not (button.Kind = ButtonPredefines.Ellipsis OrElse button.Kind = ButtonPredefines.SpinUp OrElse button.Kind = ButtonPredefines.SpinDown OrElse button.Kind = ButtonPredefines.Glyph) Then
                 Return MyBase.CreateButtonControl(button)
             End If
-            Dim pnl As New Panel()
-            pnl.Size = New Size(16, 20)
-            Dim bUp As New Button()
-            Dim bDown As New Button()
-            For Each b In New Button() {bUp, bDown}
-                b.TabStop = False
-                b.FlatStyle = FlatStyle.Flat
-                b.FlatAppearance.BorderSize = 1
-                b.Font = New Font(FontFamily.GenericSansSerif, 5.0F)
-                b.Size = New Size(16, 10)
-                b.Margin = New Padding(0)
-                b.Padding = New Padding(0)
-                pnl.Controls.Add(b)
-            Next
-            bUp.Text = "▲"
-            bDown.Text = "▼"
-            bUp.Location = New Point(0, 0)
-            bDown.Location = New Point(0, 10)
-            AddHandler bUp.Click, Sub() DoSpin(True)
-            AddHandler bDown.Click, Sub() DoSpin(False)
-            Return pnl
+            Return CreateSpinButtons(AddressOf DoSpin)
         End Function
     End Class
 
@@ -2038,23 +2093,7 @@ Namespace DevExpress.XtraEditors
         ''' <summary>The first button is the spin button.</summary>
         Protected Overrides Function CreateButtonControl(ByVal button As EditorButton) As Control
             If button.Index <> 0 Then Return MyBase.CreateButtonControl(button)
-            Dim pnl As New Panel()
-            pnl.Size = New Size(16, 20)
-            Dim bUp As New Button()
-            Dim bDown As New Button()
-            For Each b In New Button() {bUp, bDown}
-                b.TabStop = False
-                b.FlatStyle = FlatStyle.Flat
-                b.Font = New Font(FontFamily.GenericSansSerif, 5.0F)
-                b.Size = New Size(16, 10)
-                pnl.Controls.Add(b)
-            Next
-            bUp.Text = "▲"
-            bDown.Text = "▼"
-            bDown.Location = New Point(0, 10)
-            AddHandler bUp.Click, Sub() DoSpin(True)
-            AddHandler bDown.Click, Sub() DoSpin(False)
-            Return pnl
+            Return CreateSpinButtons(AddressOf DoSpin)
         End Function
     End Class
 

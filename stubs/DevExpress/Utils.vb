@@ -385,7 +385,7 @@ Namespace DevExpress.Utils
             Return ""
         End Function
 
-        Public Overloads ReadOnly Property Item(ByVal name As String) As Image
+        Default Public Overloads ReadOnly Property Item(ByVal name As String) As Image
             Get
                 For Each kv In fKeys
                     If String.Equals(kv.Value, name, StringComparison.OrdinalIgnoreCase) AndAlso kv.Key < Count Then Return MyBase.Item(kv.Key)
@@ -622,10 +622,6 @@ Namespace DevExpress.Utils
         End Sub
     End Class
 
-    Public Class SuperToolTip
-        Public Property Text As String
-    End Class
-
 #End Region
 
     ''' <summary>A small "please wait" window shown while long work runs; it shows itself when created.
@@ -657,7 +653,7 @@ Namespace DevExpress.Utils
             fTitle = title
             SetCaption(caption)
             Me.Show()
-            Application.DoEvents()
+            Me.Refresh()
         End Sub
 
         Public ReadOnly Property Caption As String

@@ -34,6 +34,18 @@ Public Module TestData
         Return xFile
     End Function
 
+    ''' <summary>
+    ''' A fresh data file past first setup, and the main window started on it (its registration
+    ''' dialog closed), ready for its menus.
+    ''' </summary>
+    Public Function OpenMain() As fMain
+        NewDataFile()
+        Sw.ExecSql("UPDATE sysPref SET FirstSetup=1 WHERE PrefID=1")
+        WithDialogs(Sub(f) f.Close(), Sub() My.MyProject.Forms.fMain.Show())
+        Pump()
+        Return My.MyProject.Forms.fMain
+    End Function
+
     Public Function Scalar(ByVal sql As String) As Object
         Return Sw.ExecSqlDT(sql).Rows(0)(0)
     End Function
