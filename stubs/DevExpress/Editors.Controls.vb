@@ -165,6 +165,13 @@ Namespace DevExpress.XtraEditors.Controls
         Friend fAutoDefault As Boolean
 
         Friend fIndex As Integer = -1
+
+        Public Function Clone() As EditorButton
+            Dim b As EditorButton = CType(MemberwiseClone(), EditorButton)
+            b.ChangedEvent = Nothing
+            b.fIndex = -1
+            Return b
+        End Function
         ''' <summary>Position of the button in its editor's Buttons collection (-1 when in none).</summary>
         Public ReadOnly Property Index As Integer
             Get
@@ -189,11 +196,12 @@ Namespace DevExpress.XtraEditors.Controls
             Next
         End Sub
 
+        ''' <summary>Replaces the buttons with copies of source's buttons.</summary>
         Public Sub Assign(ByVal source As EditorButtonCollection)
             Clear()
             If source Is Nothing Then Exit Sub
             For Each b In source
-                Add(b)
+                Add(b.Clone())
             Next
         End Sub
 

@@ -185,7 +185,9 @@ Namespace DevExpress.XtraEditors.Repository
             If GetType([Delegate]).IsAssignableFrom(f.FieldType) Then Exit Sub
             Dim src As Object = f.GetValue(item)
             Dim dst As Object = f.GetValue(Me)
-            If TypeOf dst Is AppearanceObject Then
+            If TypeOf dst Is EditorButtonCollection Then
+                CType(dst, EditorButtonCollection).Assign(CType(src, EditorButtonCollection))
+            ElseIf TypeOf dst Is AppearanceObject Then
                 CType(dst, AppearanceObject).Assign(CType(src, AppearanceObject))
             ElseIf TypeOf dst Is FormatInfo Then
                 CType(dst, FormatInfo).Assign(CType(src, FormatInfo))

@@ -30,6 +30,13 @@ Namespace DevExpress.XtraEditors
     ''' <summary>A plain WinForms form.</summary>
     Public Class XtraForm
         Inherits Form
+
+        ' A modal dialog that disposes itself from its own button is closed first, so that the
+        ' windows the modal loop disabled are enabled again (Mono skips that for a disposed dialog).
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing AndAlso Modal AndAlso Visible Then Close()
+            MyBase.Dispose(disposing)
+        End Sub
     End Class
 
     Public Class XtraUserControl
@@ -2363,8 +2370,8 @@ Namespace DevExpress.XtraEditors
             fPanel.RowStyles.Clear()
             fPanel.ColumnStyles.Clear()
             Dim items As RadioGroupItemCollection = Properties.Items
-            Dim cols As Integer = Math.Max(1, Properties.Columns)
-            If Properties.Columns <= 0 Then cols = 1
+            Dim cols As Integer = ColumnCount()
+            fBuiltCols = cols
             Dim rows As Integer = Math.Max(1, CInt(Math.Ceiling(items.Count / cols)))
             fPanel.ColumnCount = cols
             fPanel.RowCount = rows
@@ -2388,6 +2395,24 @@ Namespace DevExpress.XtraEditors
                 fPanel.Controls.Add(rb, i Mod cols, i \ cols)
             Next
             fPanel.ResumeLayout()
+        End Sub
+
+        Private fBuiltCols As Integer
+
+        ''' <summary>Properties.Columns, or (when 0) one column if the items fit one under another, else one row.</summary>
+        Private Function ColumnCount() As Integer
+            Dim n As Integer = Properties.Items.Count
+            If Properties.Columns > 0 Then Return Properties.Columns
+            If n = 0 OrElse Height >= n * 17 Then Return 1
+            Return n
+        End Function
+
+        Protected Overrides Sub OnSizeChanged(ByVal e As EventArgs)
+            MyBase.OnSizeChanged(e)
+            If fPanel IsNot Nothing AndAlso MyBase.Properties IsNot Nothing AndAlso ColumnCount() <> fBuiltCols Then
+                RebuildButtons()
+                UpdateDisplay()
+            End If
         End Sub
 
         Private Sub Radio_Click(ByVal sender As Object, ByVal e As EventArgs)

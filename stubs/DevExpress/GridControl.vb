@@ -129,7 +129,7 @@ Namespace DevExpress.XtraGrid
             all.AddRange(_buttons.CustomButtons)
             For Each b As NavigatorButtonBase In all
                 If Not b.Visible Then Continue For
-                Dim btn As New Button()
+                Dim btn As New NavigatorStripButton()
                 btn.Text = ButtonText(b)
                 btn.Tag = b
                 btn.FlatStyle = FlatStyle.Flat
@@ -155,6 +155,13 @@ Namespace DevExpress.XtraGrid
         ''' <summary>Clicks a navigator button: ButtonClick is raised (navigator, then grid); unless Handled the grid performs the action.</summary>
         Public Sub PerformClick(ByVal button As NavigatorButtonBase)
             If button Is Nothing OrElse Not button.Enabled Then Return
+            Dim v As ColumnView = TryCast(_owner.MainView, ColumnView)
+            If v IsNot Nothing Then
+                ' a click on the navigator posts the open editor; EndEdit validates and commits the row first
+                ' (what the form's Validate() does to a focused grid), so ValidateRow/RowUpdated precede ButtonClick
+                If button.ButtonType <> NavigatorButtonType.CancelEdit AndAlso button.ButtonType <> NavigatorButtonType.Remove Then v.CloseEditor()
+                If button.ButtonType = NavigatorButtonType.EndEdit Then v.UpdateCurrentRow()
+            End If
             Dim e As New NavigatorButtonClickEventArgs(button)
             RaiseEvent ButtonClick(Me, e)
             _owner.RaiseButtonClick(e)
@@ -171,6 +178,14 @@ Namespace DevExpress.XtraGrid
             Catch
                 _label.Text = cur & " / " & n
             End Try
+        End Sub
+    End Class
+
+    ''' <summary>A navigator button that does not take the focus from the grid.</summary>
+    Friend Class NavigatorStripButton
+        Inherits Button
+        Public Sub New()
+            SetStyle(ControlStyles.Selectable, False)
         End Sub
     End Class
 
@@ -473,7 +488,10 @@ Namespace DevExpress.XtraGrid
             Try
                 View.HideEditor()
                 Surface.Columns.Clear()
+                Dim grouped As List(Of GridColumn) = View.GroupedColumns()
+                Dim showGrouped As Boolean = GView Is Nothing OrElse GView.OptionsView.ShowGroupedColumns
                 For Each c As GridColumn In View.VisibleColumns
+                    If Not showGrouped AndAlso grouped.Contains(c) Then Continue For
                     Dim dc As New DataGridViewTextBoxColumn()
                     dc.Tag = c
                     dc.HeaderText = c.GetCaption
@@ -741,7 +759,7 @@ Namespace DevExpress.XtraGrid
 
         Private Shared Function HAlign(ByVal ap As DevExpress.Utils.AppearanceObject) As String
             Try
-                Return Convert.ToString(ap.TextOptions.HAlignment)
+                Return ap.TextOptions.HAlignment.ToString()
             Catch
                 Return ""
             End Try
@@ -955,7 +973,7 @@ Namespace DevExpress.XtraGrid
             Dim firstClick As Boolean = False
             Dim g As GridView = GView
             If g IsNot Nothing Then
-                Dim m As String = Convert.ToString(g.OptionsBehavior.EditorShowMode)
+                Dim m As String = g.OptionsBehavior.EditorShowMode.ToString()
                 firstClick = (m = "MouseDown" OrElse m = "MouseUp" OrElse m = "Click")
             End If
             If (_mouseDownWasCurrent OrElse firstClick OrElse d.Kind = ColumnView.RowKind.NewItem OrElse d.Kind = ColumnView.RowKind.AutoFilter) AndAlso View.FocusedRowHandle = d.Handle Then
@@ -1049,6 +1067,17 @@ Namespace DevExpress.XtraGrid
             OnMouseDown(me2)
         End Sub
 #End Region
+
+        ''' <summary>Leaving the grid (or the form's Validate()) posts the editor and validates/commits the focused row.</summary>
+        Protected Overrides Sub OnValidating(ByVal e As CancelEventArgs)
+            MyBase.OnValidating(e)
+            Dim v As ColumnView = View
+            If v Is Nothing Then Return
+            Try
+                v.UpdateCurrentRow()
+            Catch
+            End Try
+        End Sub
 
         Protected Overrides Sub Dispose(ByVal disposing As Boolean)
             If disposing Then

@@ -81,9 +81,53 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private _list As IList
         Private _bindingList As IBindingList
         Private _props As PropertyDescriptorCollection
-        Friend Rows As New List(Of Integer)
-        Friend Display As New List(Of DisplayRow)
-        Friend Groups As New List(Of GroupInfo)
+        Private ReadOnly _rows As New List(Of Integer)
+        Private ReadOnly _display As New List(Of DisplayRow)
+        Private ReadOnly _groups As New List(Of GroupInfo)
+        Private _dirty As Boolean
+        Private _building As Boolean
+        Private _scheduled As Boolean
+
+        ''' <summary>List indexes of the data rows in view order (row handle = position).</summary>
+        Friend ReadOnly Property Rows As List(Of Integer)
+            Get
+                EnsureBuilt()
+                Return _rows
+            End Get
+        End Property
+
+        Friend ReadOnly Property Display As List(Of DisplayRow)
+            Get
+                EnsureBuilt()
+                Return _display
+            End Get
+        End Property
+
+        Friend ReadOnly Property Groups As List(Of GroupInfo)
+            Get
+                EnsureBuilt()
+                Return _groups
+            End Get
+        End Property
+
+        ''' <summary>Rebuilds now when the list changed since the last build.</summary>
+        Friend Sub EnsureBuilt()
+            If _dirty AndAlso Not _building Then Rebuild(True)
+        End Sub
+
+        Private Sub ScheduleRefresh()
+            Dim g As DevExpress.XtraGrid.GridControl = GridControl
+            If _scheduled OrElse g Is Nothing OrElse Not g.IsHandleCreated Then Return
+            _scheduled = True
+            Try
+                g.BeginInvoke(New MethodInvoker(Sub()
+                                                    _scheduled = False
+                                                    If _updateCount = 0 Then EnsureBuilt()
+                                                End Sub))
+            Catch
+                _scheduled = False
+            End Try
+        End Sub
         Private _focused As Integer = DevExpress.XtraGrid.GridControl.InvalidRowHandle
         Private _focusedColumn As GridColumn
         Private _newRow As Object
@@ -156,6 +200,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Set(ByVal value As Integer)
                 _groupCount = Math.Max(0, value)
                 RefreshData()
+                ColumnLayoutChanged()
             End Set
         End Property
 
@@ -230,6 +275,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Friend Sub SortInfoChanged()
             RefreshData()
+            ColumnLayoutChanged()
         End Sub
 
         Friend Sub SortChangedFromColumn(ByVal col As GridColumn)
@@ -281,7 +327,10 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Public Sub RefreshData()
-            If _updateCount > 0 OrElse InitCount > 0 Then Return
+            If _updateCount > 0 OrElse InitCount > 0 OrElse _building Then
+                _dirty = True
+                Return
+            End If
             Rebuild(True)
         End Sub
 
@@ -361,8 +410,8 @@ Namespace DevExpress.XtraGrid.Views.Base
                     _rowDirty = False
                 End If
             End If
-            If _updateCount > 0 OrElse InitCount > 0 Then Return
-            Rebuild(True)
+            _dirty = True
+            ScheduleRefresh()
         End Sub
 
         Private Function ListContains(ByVal item As Object) As Boolean
@@ -495,11 +544,31 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         ''' <summary>Recomputes row handles, groups and summaries from the list and refreshes the grid.</summary>
         Friend Sub Rebuild(ByVal raiseLayout As Boolean)
+            If _building Then
+                _dirty = True
+                Return
+            End If
+            _building = True
+            Try
+                RebuildCore(raiseLayout)
+            Finally
+                _building = False
+            End Try
+            Dim oldFocused As Integer = _lastOldFocused
+            If GridControl IsNot Nothing Then GridControl.ViewDataChanged(Me)
+            If _focused <> oldFocused Then RaiseFocusedRowChanged(oldFocused, _focused)
+            If raiseLayout Then RaiseEvent Layout(Me, EventArgs.Empty)
+        End Sub
+
+        Private _forceFocusIndex As Integer = -1
+
+        Private Sub RebuildCore(ByVal raiseLayout As Boolean)
+            _dirty = False
             Dim focusedItem As Object = GetRowObject(_focused)
             Dim oldFocused As Integer = _focused
-            Rows.Clear()
-            Display.Clear()
-            Groups.Clear()
+            _rows.Clear()
+            _display.Clear()
+            _groups.Clear()
             If _list IsNot Nothing Then
                 Dim idx As New List(Of Integer)
                 For i As Integer = 0 To _list.Count - 1
@@ -564,7 +633,10 @@ Namespace DevExpress.XtraGrid.Views.Base
             ' keep the focus on the same item where it still exists
             If _focused >= 0 OrElse _focused = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                 Dim h As Integer = FindHandle(focusedItem)
-                If h = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
+                If _forceFocusIndex >= 0 Then
+                    h = If(Rows.Count = 0, DevExpress.XtraGrid.GridControl.InvalidRowHandle, Math.Min(_forceFocusIndex, Rows.Count - 1))
+                    _forceFocusIndex = -1
+                ElseIf h = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                     If Rows.Count = 0 Then
                         h = DevExpress.XtraGrid.GridControl.InvalidRowHandle
                     ElseIf oldFocused >= 0 Then
@@ -577,10 +649,10 @@ Namespace DevExpress.XtraGrid.Views.Base
             ElseIf _focused = DevExpress.XtraGrid.GridControl.NewItemRowHandle AndAlso nip = NewItemRowPosition.None AndAlso _newRow Is Nothing Then
                 _focused = If(Rows.Count > 0, 0, DevExpress.XtraGrid.GridControl.InvalidRowHandle)
             End If
-            If GridControl IsNot Nothing Then GridControl.ViewDataChanged(Me)
-            If _focused <> oldFocused Then RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(oldFocused, _focused))
-            If raiseLayout Then RaiseEvent Layout(Me, EventArgs.Empty)
+            _lastOldFocused = oldFocused
         End Sub
+
+        Private _lastOldFocused As Integer
 
         Private Sub BuildGroups(ByVal gcols As List(Of GridColumn), ByVal level As Integer, ByVal first As Integer, ByVal last As Integer)
             Dim col As GridColumn = gcols(level)
@@ -922,7 +994,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 _focused = value
                 _selected.Clear()
                 If GridControl IsNot Nothing Then GridControl.SyncFocus(Me)
-                RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, value))
+                RaiseFocusedRowChanged(prev, value)
             End Set
         End Property
 
@@ -935,12 +1007,34 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return True
         End Function
 
+        Private Sub RaiseFocusedRowChanged(ByVal prev As Integer, ByVal focused As Integer)
+            SyncPosition()
+            RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, focused))
+        End Sub
+
+        ''' <summary>Keeps the bound BindingSource/CurrencyManager on the focused data row, as the form code reads bs.Current.</summary>
+        Private Sub SyncPosition()
+            If _list Is Nothing OrElse GridControl Is Nothing Then Return
+            Dim li As Integer = GetDataSourceRowIndex(_focused)
+            If li < 0 Then Return
+            Try
+                Dim bs As BindingSource = TryCast(GridControl.DataSource, BindingSource)
+                If bs IsNot Nothing AndAlso String.IsNullOrEmpty(GridControl.DataMember) Then
+                    If bs.Position <> li AndAlso li < bs.Count Then bs.Position = li
+                ElseIf GridControl.DataSource IsNot Nothing AndAlso GridControl.BindingContext IsNot Nothing Then
+                    Dim cm As BindingManagerBase = GridControl.BindingContext(GridControl.DataSource, GridControl.DataMember)
+                    If cm IsNot Nothing AndAlso cm.Position <> li AndAlso li < cm.Count Then cm.Position = li
+                End If
+            Catch
+            End Try
+        End Sub
+
         Friend Sub SetFocusFromGrid(ByVal handle As Integer, ByVal col As GridColumn)
             If handle <> _focused Then
                 Dim prev As Integer = _focused
                 _focused = handle
                 If Not OptionsMultiSelect() Then _selected.Clear()
-                RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, handle))
+                RaiseFocusedRowChanged(prev, handle)
             End If
             If col IsNot Nothing AndAlso col IsNot _focusedColumn Then
                 Dim prevC As GridColumn = _focusedColumn
@@ -1175,7 +1269,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             If fi Is Nothing Then Return False
             Dim ft As String = ""
             Try
-                ft = Convert.ToString(fi.FormatType)
+                ft = fi.FormatType.ToString()
             Catch
             End Try
             Return ft <> "None" AndAlso ft <> "" AndAlso ft <> "0" AndAlso Not String.IsNullOrEmpty(Convert.ToString(fi.FormatString))
@@ -1299,7 +1393,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             _focused = DevExpress.XtraGrid.GridControl.NewItemRowHandle
             RaiseEvent InitNewRow(Me, EventArgs.Empty)
             Rebuild(False)
-            If prev <> _focused Then RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, _focused))
+            If prev <> _focused Then RaiseFocusedRowChanged(prev, _focused)
             Return True
         End Function
 
@@ -1340,7 +1434,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Dim ie As New InvalidRowExceptionEventArgs(rowHandle, it, txt)
                 RaiseEvent InvalidRowException(Me, ie)
                 If GridControl IsNot Nothing Then GridControl.InvalidateGrid()
-                Select Case Convert.ToString(ie.ExceptionMode)
+                Select Case ie.ExceptionMode.ToString()
                     Case "NoAction"
                         Return False
                     Case "Ignore"
@@ -1379,7 +1473,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Dim prev As Integer = _focused
                 _focused = h
                 If GridControl IsNot Nothing Then GridControl.SyncFocus(Me)
-                RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, h))
+                RaiseFocusedRowChanged(prev, h)
             End If
             RaiseEvent RowUpdated(Me, New RowObjectEventArgs(h, it))
             Return True
@@ -1433,7 +1527,9 @@ Namespace DevExpress.XtraGrid.Views.Base
                     _rowDirty = False
                 End If
             End If
+            Dim keep As Integer = If(rowHandle = _focused, rowHandle, -1)
             DeleteItem(it)
+            If keep >= 0 Then _forceFocusIndex = keep
             RefreshData()
         End Sub
 
@@ -1973,11 +2069,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Function
 
         Friend Overrides Function CanAddRows() As Boolean
-            Return IsEditable() AndAlso Convert.ToString(_optionsBehavior.AllowAddRows) <> "False"
+            Return IsEditable() AndAlso _optionsBehavior.AllowAddRows.ToString() <> "False"
         End Function
 
         Friend Overrides Function CanDeleteRows() As Boolean
-            Return IsEditable() AndAlso Convert.ToString(_optionsBehavior.AllowDeleteRows) <> "False"
+            Return IsEditable() AndAlso _optionsBehavior.AllowDeleteRows.ToString() <> "False"
         End Function
 
         Friend Overrides Function OptionsMultiSelect() As Boolean

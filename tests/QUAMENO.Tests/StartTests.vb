@@ -15,10 +15,11 @@ Public Class StartTests
                         xShown.Add(f.Name)
                         If TypeOf f Is fPreferences Then CType(f, fPreferences).btnOK.PerformClick() Else f.Close()
                     End Sub,
-                    Sub() My.MyProject.Forms.fMain.Show())
-        Dim xMain As fMain = My.MyProject.Forms.fMain
+                    Sub() Forms.fMain.Show())
+        Dim xMain As fMain = Forms.fMain
         Assert.Equal(New String() {"fRegistration", "fPreferences"}, xShown.ToArray)
         Assert.True(Business.QUAMENO_isDemo)
+        Assert.True(xMain.Enabled)
         Assert.Equal("Visual Money Manager (Lite) - Test", xMain.Text)
         Assert.Equal(True, CBool(Scalar("SELECT FirstSetup FROM sysPref WHERE PrefID=1")))
         xMain.Close()
@@ -30,7 +31,7 @@ Public Class StartTests
         Dim xOther As String = IO.Path.GetTempFileName()
         IO.File.WriteAllText(xOther, "not a data file")
         XtraMessageBox.Answers.Enqueue(DialogResult.OK)
-        Assert.False(My.MyProject.Forms.fMain.TestConnection("data source=" & xOther))
+        Assert.False(Forms.fMain.TestConnection("data source=" & xOther))
         Assert.Contains("not a Visual Money Manager data file", XtraMessageBox.Shown.Last)
     End Sub
 End Class

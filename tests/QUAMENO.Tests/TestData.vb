@@ -6,22 +6,21 @@ Imports System.IO
 ''' Makes a fresh data file from src/QUAMENO.sql and points the program at it the way the start
 ''' does (registry value DB, agreement accepted, Sw.cnnO opened).
 ''' </summary>
-Public Module TestData
+Friend Module TestData
 
-    Public Function RepoRoot() As String
-        Dim xDir As New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
-        Do Until File.Exists(Path.Combine(xDir.FullName, "src", "QUAMENO.sql"))
-            xDir = xDir.Parent
-        Loop
-        Return xDir.FullName
-    End Function
+    ''' <summary>The program's default form instances (My.Forms), which its forms refresh each other through.</summary>
+    Friend ReadOnly Property Forms As Global.QUAMENO.My.MyProject.MyForms
+        Get
+            Return Global.QUAMENO.My.MyProject.Forms
+        End Get
+    End Property
 
     Public Function NewDataFile() As String
         Dim xFile As String = Path.Combine(Path.GetTempPath(), "quameno-tests", Guid.NewGuid.ToString("N"), "Test.quameno")
         Directory.CreateDirectory(Path.GetDirectoryName(xFile))
         Using xCnn As New SQLite.SQLiteConnection("data source=" & xFile)
             xCnn.Open()
-            Using xCmd As New SQLite.SQLiteCommand(File.ReadAllText(Path.Combine(RepoRoot(), "src", "QUAMENO.sql")), xCnn)
+            Using xCmd As New SQLite.SQLiteCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "QUAMENO.sql")), xCnn)
                 xCmd.ExecuteNonQuery()
             End Using
         End Using
@@ -41,9 +40,9 @@ Public Module TestData
     Public Function OpenMain() As fMain
         NewDataFile()
         Sw.ExecSql("UPDATE sysPref SET FirstSetup=1 WHERE PrefID=1")
-        WithDialogs(Sub(f) f.Close(), Sub() My.MyProject.Forms.fMain.Show())
+        WithDialogs(Sub(f) f.Close(), Sub() Forms.fMain.Show())
         Pump()
-        Return My.MyProject.Forms.fMain
+        Return Forms.fMain
     End Function
 
     Public Function Scalar(ByVal sql As String) As Object
