@@ -199,6 +199,21 @@ Namespace DevExpress.XtraGrid
             DoubleBuffered = True
         End Sub
 
+        ''' <summary>A rebind moves the current cell; the view's focus is put back instead of following it.</summary>
+        Protected Overrides Sub OnBindingContextChanged(ByVal e As EventArgs)
+            If Owner Is Nothing Then
+                MyBase.OnBindingContextChanged(e)
+                Return
+            End If
+            Owner.Syncing += 1
+            Try
+                MyBase.OnBindingContextChanged(e)
+            Finally
+                Owner.Syncing -= 1
+            End Try
+            If Owner.MainView IsNot Nothing Then Owner.SyncFocus(Owner.MainView)
+        End Sub
+
         Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
             Dim k As Keys = keyData And Keys.KeyCode
             If (k = Keys.Enter OrElse k = Keys.F2) AndAlso (keyData And (Keys.Control Or Keys.Alt)) = 0 Then
@@ -219,7 +234,8 @@ Namespace DevExpress.XtraGrid
         Implements System.ComponentModel.ISupportInitialize
 
         Public Const NewItemRowHandle As Integer = -2147483647
-        Public Const AutoFilterRowHandle As Integer = -2147483646
+        ' The program compares its focused row with -999997 as the auto filter row ("Filter row!").
+        Public Const AutoFilterRowHandle As Integer = -999997
         Public Const InvalidRowHandle As Integer = Integer.MinValue
 
         Friend ReadOnly Surface As New GridSurface()
@@ -231,7 +247,7 @@ Namespace DevExpress.XtraGrid
         Private _dataSource As Object
         Private _dataMember As String = ""
         Private _useNavigator As Boolean
-        Private _syncing As Integer
+        Friend Syncing As Integer
         Private _initCount As Integer
         Private _mouseDownWasCurrent As Boolean
         Private _footerRowHandled As New HashSet(Of Integer)
@@ -262,8 +278,8 @@ Namespace DevExpress.XtraGrid
             _footer.Height = 22
             _footer.Visible = False
             _footer.BackColor = SystemColors.Control
-            Controls.Add(_navigator)
             Controls.Add(_footer)
+            Controls.Add(_navigator)
             Controls.Add(Surface)
             Surface.BringToFront()
             Size = New Size(400, 200)
@@ -484,7 +500,7 @@ Namespace DevExpress.XtraGrid
         ''' <summary>Rebuilds the surface's columns from the view's visible columns.</summary>
         Friend Sub ViewLayoutChanged(ByVal v As BaseView)
             If v IsNot _mainView OrElse View Is Nothing Then Return
-            _syncing += 1
+            Syncing += 1
             Try
                 View.HideEditor()
                 Surface.Columns.Clear()
@@ -514,7 +530,7 @@ Namespace DevExpress.XtraGrid
                     End If
                 End If
             Finally
-                _syncing -= 1
+                Syncing -= 1
             End Try
             ViewDataChanged(v)
         End Sub
@@ -522,7 +538,7 @@ Namespace DevExpress.XtraGrid
         ''' <summary>Makes the surface show the view's display rows and focus.</summary>
         Friend Sub ViewDataChanged(ByVal v As BaseView)
             If v IsNot _mainView OrElse View Is Nothing Then Return
-            _syncing += 1
+            Syncing += 1
             Try
                 If View.ActiveEditor IsNot Nothing Then View.HideEditor()
                 Dim n As Integer = View.Display.Count
@@ -536,7 +552,7 @@ Namespace DevExpress.XtraGrid
                 _footer.Invalidate()
                 SyncFocus(v)
             Finally
-                _syncing -= 1
+                Syncing -= 1
             End Try
             _navigator.UpdateText()
         End Sub
@@ -558,7 +574,7 @@ Namespace DevExpress.XtraGrid
 
         Friend Sub SyncFocus(ByVal v As BaseView)
             If v IsNot _mainView OrElse View Is Nothing Then Return
-            _syncing += 1
+            Syncing += 1
             Try
                 Dim r As Integer = DisplayIndexOf(View.FocusedRowHandle)
                 Dim c As Integer = SurfaceColumnOf(View.FocusedColumn)
@@ -583,14 +599,14 @@ Namespace DevExpress.XtraGrid
                     End Try
                 End If
             Finally
-                _syncing -= 1
+                Syncing -= 1
             End Try
             _navigator.UpdateText()
         End Sub
 
         Friend Sub SyncSelection(ByVal v As BaseView)
             If v IsNot _mainView OrElse View Is Nothing Then Return
-            _syncing += 1
+            Syncing += 1
             Try
                 Dim sel As Integer() = View.GetSelectedRows()
                 Surface.ClearSelection()
@@ -600,7 +616,7 @@ Namespace DevExpress.XtraGrid
                 Next
             Catch
             Finally
-                _syncing -= 1
+                Syncing -= 1
             End Try
         End Sub
 
@@ -628,9 +644,15 @@ Namespace DevExpress.XtraGrid
                 rect = Surface.GetCellDisplayRectangle(c, r, False)
             End If
             If rect.IsEmpty Then rect = New Rectangle(0, 0, 120, 20)
-            ed.Bounds = rect
-            Surface.Controls.Add(ed)
-            ed.BringToFront()
+            Syncing += 1
+            Try
+                ed.Bounds = rect
+                Surface.Controls.Add(ed)
+                ed.BringToFront()
+            Finally
+                Syncing -= 1
+            End Try
+            SyncFocus(v)
             ed.Focus()
         End Sub
 
@@ -646,7 +668,7 @@ Namespace DevExpress.XtraGrid
 
         Friend Sub BestFit(ByVal v As ColumnView)
             If v IsNot _mainView Then Return
-            _syncing += 1
+            Syncing += 1
             Try
                 Surface.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
                 For Each dc As DataGridViewColumn In Surface.Columns
@@ -655,7 +677,7 @@ Namespace DevExpress.XtraGrid
                 Next
             Catch
             Finally
-                _syncing -= 1
+                Syncing -= 1
             End Try
         End Sub
 
@@ -920,7 +942,7 @@ Namespace DevExpress.XtraGrid
         Private _revertPending As Boolean
 
         Private Sub Surface_CurrentCellChanged(ByVal sender As Object, ByVal e As EventArgs)
-            If _syncing > 0 OrElse View Is Nothing OrElse Surface.CurrentCell Is Nothing Then Return
+            If Syncing > 0 OrElse View Is Nothing OrElse Surface.CurrentCell Is Nothing Then Return
             Dim d As ColumnView.DisplayRow = RowAt(Surface.CurrentCell.RowIndex)
             Dim c As GridColumn = ColumnAt(Surface.CurrentCell.ColumnIndex)
             If d Is Nothing Then Return
@@ -947,7 +969,7 @@ Namespace DevExpress.XtraGrid
         End Sub
 
         Private Sub Surface_SelectionChanged(ByVal sender As Object, ByVal e As EventArgs)
-            If _syncing > 0 OrElse View Is Nothing Then Return
+            If Syncing > 0 OrElse View Is Nothing Then Return
             Dim l As New List(Of Integer)
             For Each r As DataGridViewRow In Surface.SelectedRows
                 Dim d As ColumnView.DisplayRow = RowAt(r.Index)
@@ -1007,7 +1029,7 @@ Namespace DevExpress.XtraGrid
         End Sub
 
         Private Sub Surface_ColumnWidthChanged(ByVal sender As Object, ByVal e As DataGridViewColumnEventArgs)
-            If _syncing > 0 Then Return
+            If Syncing > 0 Then Return
             Dim c As GridColumn = TryCast(e.Column.Tag, GridColumn)
             If c IsNot Nothing Then c.SetWidthSilently(e.Column.Width)
             _footer.Invalidate()
@@ -1067,6 +1089,11 @@ Namespace DevExpress.XtraGrid
             OnMouseDown(me2)
         End Sub
 #End Region
+
+        Protected Overrides Sub OnGotFocus(ByVal e As EventArgs)
+            MyBase.OnGotFocus(e)
+            If Surface.CanFocus Then Surface.Focus()
+        End Sub
 
         ''' <summary>Leaving the grid (or the form's Validate()) posts the editor and validates/commits the focused row.</summary>
         Protected Overrides Sub OnValidating(ByVal e As CancelEventArgs)

@@ -723,9 +723,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Function
 
         Friend Function GetGroup(ByVal rowHandle As Integer) As GroupInfo
-            Dim i As Integer = -rowHandle - 1
-            If rowHandle < 0 AndAlso i >= 0 AndAlso i < Groups.Count Then Return Groups(i)
-            Return Nothing
+            If rowHandle >= 0 OrElse rowHandle < -Groups.Count Then Return Nothing
+            Return Groups(-rowHandle - 1)
         End Function
 
         Public Sub ExpandAllGroups()
