@@ -122,7 +122,7 @@ Public Class SwRegistry
         Dim mNewKey As Microsoft.Win32.RegistryKey
 
         Try
-            mKey = Microsoft.Win32.RegistryKey.OpenRemoteBaseKey(pRegistryRoot, String.Empty).OpenSubKey(pPath.Split("\")(0), True)
+            mKey = Microsoft.Win32.RegistryKey.OpenBaseKey(pRegistryRoot, Microsoft.Win32.RegistryView.Default).OpenSubKey(pPath.Split("\")(0), True)
 
             For mCount As Short = 1 To pPath.Split("\").Length - 1
                 mNewKey = mKey.OpenSubKey(pPath.Split("\")(mCount), True)

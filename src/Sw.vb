@@ -858,9 +858,8 @@ checkAgain:
                     xHour = x.Substring(9, 2)
                     xMinute = x.Substring(12, 2)
                 End If
-                ' A "12:xx pm" input yields hour 24, which the Date constructor rejects, so it is
-                ' folded to 0 here.
-                If xHour = 24 Then xHour = 0
+                ' A "12:xx pm" input yields hour 24, which is noon.
+                If xHour = 24 Then xHour = 12
                 Dim msDateX As DateTime = New Date(xYear, xMonth, xDay, xHour, xMinute, 0)
                 msDate = msDateX
             Else
@@ -941,13 +940,9 @@ checkAgain:
             End If
             If Not xHour.Equals("") Then
                 If xTime_Pref.Equals("12h (11:30 PM)") Then
-                    xFullDate = xFullDate & " " & xHour & ":" & xMinute & xAP
+                    xFullDate = xFullDate & " " & msDate.ToString("h:mm tt", Globalization.CultureInfo.InvariantCulture)
                 Else
-                    If xAP.Equals("PM") Then
-                        xFullDate = xFullDate & " " & xHour & ":" & xMinute
-                    Else
-                        xFullDate = xFullDate & " " & (CInt(xHour) + 12).ToString & ":" & xMinute
-                    End If
+                    xFullDate = xFullDate & " " & msDate.ToString("HH:mm")
                 End If
             End If
             ' Uppercasing makes the "DD MMM YY" month name read like "31 JAN 2012".

@@ -327,7 +327,7 @@ Partial Class fMain
         Me.ClientSize = New System.Drawing.Size(1000, 700)
         Me.IsMdiContainer = True
         Me.Name = "fMain"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Visual Money Manager (Lite)"
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)

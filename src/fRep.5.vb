@@ -144,10 +144,7 @@ Partial Public Class fRep
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Only a double click opens the transfer tab. The other tabs also answer their button click.
-    ''' </summary>
-    Private Sub tTF_ButtonClick() Handles tTF.DoubleClick
+    Private Sub tTF_ButtonClick() Handles tTF.DoubleClick, tTF.ButtonClick
         tp2.PageVisible = True
         xtc.SelectedTabPage = tp2
     End Sub
@@ -167,27 +164,27 @@ Partial Public Class fRep
         xtc.SelectedTabPage = tp7
     End Sub
 
-    Private Sub tExpense_ButtonClick()
+    Private Sub tExpense_ButtonClick() Handles tExpense.DoubleClick, tExpense.ButtonClick
         tp8.PageVisible = True
         xtc.SelectedTabPage = tp8
     End Sub
 
-    Private Sub tFee_ButtonClick()
+    Private Sub tFee_ButtonClick() Handles tFee.DoubleClick, tFee.ButtonClick
         tp9.PageVisible = True
         xtc.SelectedTabPage = tp9
     End Sub
 
-    Private Sub tTaxes_ButtonClick()
+    Private Sub tTaxes_ButtonClick() Handles tTaxes.DoubleClick, tTaxes.ButtonClick
         tp11.PageVisible = True
         xtc.SelectedTabPage = tp11
     End Sub
 
-    Private Sub tTradComm_ButtonClick()
+    Private Sub tTradComm_ButtonClick() Handles tTradComm.DoubleClick, tTradComm.ButtonClick
         tp12.PageVisible = True
         xtc.SelectedTabPage = tp12
     End Sub
 
-    Private Sub tTradOF_ButtonClick()
+    Private Sub tTradOF_ButtonClick() Handles tTradOF.DoubleClick, tTradOF.ButtonClick
         tp13.PageVisible = True
         xtc.SelectedTabPage = tp13
     End Sub
@@ -195,7 +192,7 @@ Partial Public Class fRep
     ''' <summary>
     ''' Unrealised and realised gains share tab tp6.
     ''' </summary>
-    Private Sub tUCG_ButtonClick()
+    Private Sub tUCG_ButtonClick() Handles tUCG.DoubleClick, tUCG.ButtonClick
         tp6.PageVisible = True
         xtc.SelectedTabPage = tp6
     End Sub
@@ -334,11 +331,7 @@ Partial Public Class fRep
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Without a Handles clause this routine runs only if it is attached elsewhere. The same
-    ''' applies to the other RowCellStyle routines that lack one.
-    ''' </summary>
-    Private Sub gvTF_RowCellStyle(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs)
+    Private Sub gvTF_RowCellStyle(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs) Handles gvTF.RowCellStyle
         Try
             If e.Column Is colTrAmt Then
                 ' CellValue is an Object, so this is a late-bound comparison. A DBNull cell
@@ -350,7 +343,7 @@ Partial Public Class fRep
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub gvDiv_RowCellStyle(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs)
+    Private Sub gvDiv_RowCellStyle(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs) Handles gvDiv.RowCellStyle
         Try
             If e.Column Is GridColumn15 Then
                 If e.CellValue < 0 Then
@@ -360,7 +353,7 @@ Partial Public Class fRep
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub GridView1_RowCellStyle(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs)
+    Private Sub GridView1_RowCellStyle(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs) Handles GridView1.RowCellStyle
         Try
             If e.Column Is GridColumn30 Then
                 If e.CellValue < 0 Then
@@ -402,7 +395,7 @@ Partial Public Class fRep
         End Try
     End Sub
 
-    Private Sub GridView2_RowCellStyle(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs)
+    Private Sub GridView2_RowCellStyle(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs) Handles GridView2.RowCellStyle
         Try
             If e.Column Is GridColumn45 Then
                 If e.CellValue < 0 Then
@@ -413,7 +406,7 @@ Partial Public Class fRep
         End Try
     End Sub
 
-    Private Sub GridView3_RowCellStyle(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs)
+    Private Sub GridView3_RowCellStyle(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs) Handles GridView3.RowCellStyle
         Try
             If e.Column Is GridColumn60 Then
                 If e.CellValue < 0 Then
@@ -424,7 +417,7 @@ Partial Public Class fRep
         End Try
     End Sub
 
-    Private Sub GridView4_RowCellStyle(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs)
+    Private Sub GridView4_RowCellStyle(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs) Handles GridView4.RowCellStyle
         Try
             If e.Column Is GridColumn75 Then
                 If e.CellValue < 0 Then
@@ -435,7 +428,7 @@ Partial Public Class fRep
         End Try
     End Sub
 
-    Private Sub GridView5_RowCellStyle(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs)
+    Private Sub GridView5_RowCellStyle(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs) Handles GridView5.RowCellStyle
         Try
             If e.Column Is GridColumn90 Then
                 If e.CellValue < 0 Then
@@ -482,16 +475,16 @@ Partial Public Class fRep
     ''' <summary>
     ''' This is the only routine shown that makes tp14 visible. Printing tp14 uses link 14.
     ''' </summary>
-    Private Sub tCBA_ButtonClick()
+    Private Sub tCBA_ButtonClick() Handles tCBA.DoubleClick, tCBA.ButtonClick
         tp14.PageVisible = True
         xtc.SelectedTabPage = tp14
     End Sub
 
-    Private Sub tCapGain_ButtonClick(sender As System.Object, e As System.EventArgs) Handles tCapGain.DoubleClick, tUCG.DoubleClick
+    Private Sub tCapGain_ButtonClick(sender As System.Object, e As System.EventArgs) Handles tCapGain.DoubleClick
 
     End Sub
 
-    Private Sub tCapGain_ButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles tCapGain.ButtonClick, tUCG.ButtonClick
+    Private Sub tCapGain_ButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles tCapGain.ButtonClick
     End Sub
 
 End Class

@@ -70,6 +70,17 @@ Partial Public Class fTransaction
         End If
     End Sub
 
+    ''' <summary>
+    ''' Choosing a portfolio in lnkPFID loads it; btnFilter beside it loads the chosen one again.
+    ''' </summary>
+    Private Sub lnkPFID_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lnkPFID.EditValueChanged
+        lnkPFID_EditValueChanged(sender, e, 0)
+    End Sub
+
+    Private Sub btnFilter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFilter.Click
+        lnkPFID_EditValueChanged(sender, e, 0)
+    End Sub
+
     Private Sub lnkPFID_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs, Optional ByVal xRef As Integer = 0)
         ' Edit-value changes are ignored until vLoad is set.
         If vLoad Then

@@ -1381,9 +1381,14 @@ Namespace DevExpress.XtraGrid.Views.Base
             If _focused <> DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
                 If Not LeaveRow() Then Return False
             End If
+            Dim xCount As Integer = _list.Count
             _addingNew = True
             Try
                 _newRow = _bindingList.AddNew()
+            Catch ex As ArgumentException When _list.Count > xCount
+                ' An AddingNew handler that adds the row to the view itself and hands it back: .NET's
+                ' BindingSource keeps that row, Mono's adds it once more and throws. The handler's row is the new row.
+                _newRow = _list(_list.Count - 1)
             Finally
                 _addingNew = False
             End Try
@@ -1492,9 +1497,9 @@ Namespace DevExpress.XtraGrid.Views.Base
                 If _newRow IsNot Nothing Then
                     Dim can As ICancelAddNew = TryCast(_list, ICancelAddNew)
                     Dim li As Integer = ListIndexOf(_newRow)
-                    If can IsNot Nothing AndAlso li >= 0 Then
-                        can.CancelNew(li)
-                    Else
+                    If can IsNot Nothing AndAlso li >= 0 Then can.CancelNew(li)
+                    ' a row Mono's BindingSource did not add itself (see BeginNewRow) is still there: cancel it on the row
+                    If can Is Nothing OrElse li < 0 OrElse ListIndexOf(_newRow) >= 0 Then
                         Dim eo As IEditableObject = TryCast(_newRow, IEditableObject)
                         If eo IsNot Nothing Then eo.CancelEdit()
                     End If

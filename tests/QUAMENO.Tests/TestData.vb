@@ -16,6 +16,9 @@ Friend Module TestData
     End Property
 
     Public Function NewDataFile() As String
+        For Each xF As Form In Application.OpenForms.Cast(Of Form).ToList
+            xF.Dispose()
+        Next
         Dim xFile As String = Path.Combine(Path.GetTempPath(), "quameno-tests", Guid.NewGuid.ToString("N"), "Test.quameno")
         Directory.CreateDirectory(Path.GetDirectoryName(xFile))
         Using xCnn As New SQLite.SQLiteConnection("data source=" & xFile)
@@ -65,6 +68,22 @@ Friend Module TestData
         Finally
             xTimer.Dispose()
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Answers an open or save file dialog (the window Mono shows for it) with a file name.
+    ''' </summary>
+    Public Sub AnswerFileDialog(ByVal f As Form, ByVal fileName As String)
+        Dim xControls As New List(Of Control)
+        Dim xAdd As Action(Of Control) = Sub(c)
+                                              xControls.Add(c)
+                                              For Each xC As Control In c.Controls
+                                                  xAdd(xC)
+                                              Next
+                                          End Sub
+        xAdd(f)
+        xControls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+        xControls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open" Or b.Text.Replace("&", "") = "Save").PerformClick()
     End Sub
 
     Public Sub Pump()
