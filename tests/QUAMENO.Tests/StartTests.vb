@@ -26,6 +26,24 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub EveryMenuOpensItsFormWithoutAnError()
+        Dim xMain As fMain = OpenMain()
+        Dim xItems As New Dictionary(Of DevExpress.XtraBars.BarItem, String) From {
+            {xMain.bbiPortFolio, "fPortFolio"}, {xMain.bbiTransaction, "fTransaction"}, {xMain.bbiPosition, "fPosition"},
+            {xMain.bbiRep, "fRep"}, {xMain.bbiSecurityList, "fSecurityList"}, {xMain.bbiXRate, "fXRate"},
+            {xMain.bbiSecurityChanges, "fSecurityChanges"}, {xMain.bbiAlerts, "fAlerts"}, {xMain.bbiSecurityTypes, "fSecurityTypes"},
+            {xMain.bbiSector, "fSector"}, {xMain.bbiRegion, "fRegion"}, {xMain.bbiSize, "fSize"}, {xMain.bbiStyle, "fStyle"},
+            {xMain.mnuImportS, "fImportSecurities"}, {xMain.mnuImportT, "fImportTransactions"}}
+        For Each xItem In xItems
+            xItem.Key.PerformClick()
+            Pump()
+            Assert.Equal(xItem.Value, xMain.ActiveMdiChild.Name)
+        Next
+        Assert.Empty(XtraMessageBox.Shown)
+        xMain.Close()
+    End Sub
+
+    <Fact>
     Public Sub TestConnectionRefusesAFileThatIsNoDataFile()
         NewDataFile()
         Dim xOther As String = IO.Path.GetTempFileName()
