@@ -621,3 +621,13 @@ INSERT INTO tblXRate (XRID, XR, Country, Description, XRUSD, lnkSourceID, Symbol
   (28, 'BRL', 'Brazil', 'Brazilian Real', NULL, 3, 'BRLUSD=X'),
   (29, 'ARS', 'Argentina', 'Argentine Peso', NULL, 3, 'ARSUSD=X'),
   (30, 'AED', 'United Arab Emirates', 'UAE Dirham', NULL, 3, 'AEDUSD=X');
+
+-- Payment frequencies of fSecurity's lnkFreqID lookup (Sw.SwFillLookupHelper).
+INSERT INTO sysCmbData (Frm, Cmb, CmbValue, CmbText) VALUES
+  ('fSecurity', 'lnkFreqID', 1, 'Annual'),
+  ('fSecurity', 'lnkFreqID', 2, 'Semi-Annual'),
+  ('fSecurity', 'lnkFreqID', 4, 'Quarterly'),
+  ('fSecurity', 'lnkFreqID', 12, 'Monthly');
+
+-- The base currency's rate shows as 1 in the X-Rates list (PriceS).
+UPDATE tblXRate SET PriceS = 1 WHERE XRID = 1;

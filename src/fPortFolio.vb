@@ -227,15 +227,16 @@ Public Class fPortFolio
                             Exit Select
                         End If
                     End If
-                    ' The row is deleted straight in the database by PFID. e.Handled stays False
-                    ' on this path, so the navigator still removes the row from the grid
-                    ' afterwards.
+                    ' The row is deleted straight in the database by PFID, then taken out of the
+                    ' grid here and accepted.
                     TblPortFolioTableAdapter.DeleteQuery(xPortFolioID)
                     Dim s As String
                     s = "Delete from tblTransaction where lnkPFID=" & xPortFolioID
                     ExecSql(s)
+                    gv.DeleteRow(gv.FocusedRowHandle)
+                    e.Handled = True
                     ' Nothing is passed to the adapter's Update on this path, because the database
-                    ' row is already gone.
+                    ' row is already gone; accepting the deletion keeps a later Update from sending it.
                     DsPortfolio.AcceptChanges()
 
                     If isLoaded("fTransaction") Then

@@ -94,11 +94,12 @@ Partial Public Class fPosition
             vDT = Sw.ExecSqlDT(vSQL)
             If vDT.Rows.Count > 0 Then
                 For i = 0 To vDT.Rows.Count - 1
-                    Dim vType As String = Replace(Sw.Dlookup("TypeName", "tblSecurityTypes", "ID=" & vDT.Rows(i).Item(1)), "'", "''")
-                    Dim vSector As String = Replace(Sw.Dlookup("SectorCode", "tblSector", "SectorID=" & vDT.Rows(i).Item(2)), "'", "''")
-                    Dim vSize As String = Replace(Sw.Dlookup("Size", "tblSize", "SizeID=" & vDT.Rows(i).Item(3)), "'", "''")
-                    ' The most specific level wins, and a target row whose type name cannot be
-                    ' found adds nothing.
+                    Dim vType As String = Sw.Dlookup("TypeName", "tblSecurityTypes", "ID=" & vDT.Rows(i).Item(1)).Replace("'", "''")
+                    Dim vSector As String = Sw.Dlookup("SectorCode", "tblSector", "SectorID=" & vDT.Rows(i).Item(2)).Replace("'", "''")
+                    Dim vSize As String = Sw.Dlookup("Size", "tblSize", "SizeID=" & vDT.Rows(i).Item(3)).Replace("'", "''")
+                    ' String.Replace keeps an empty lookup (no sector or size) as "", where
+                    ' Strings.Replace gives Nothing. The most specific level wins, and a target row
+                    ' whose type name cannot be found adds nothing.
                     If Not vType.Equals("") And Not vSector.Equals("") And Not vSize.Equals("") Then
                         If Sw.Dcount("*", "tblTAA", "Type='" & vType & "' and Sector='" & vSector & "' and Size='" & vSize & "'") = 0 Then
                             vSQL = "Insert into tblTAA (Type,Sector,Size,TargetedP,CurrentP,XOrder,Current) values ('" & vType & "','" & vSector & "','" & vSize & "'," & vDT.Rows(i).Item(4).ToString.Replace(",", ".") & ",0,1,0)"

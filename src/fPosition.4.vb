@@ -154,10 +154,11 @@ Partial Public Class fPosition
             Else
                 Tmm += " and lnkSizeID is null"
             End If
-            ' On a duplicate, e.Valid stays False and the sub exits before xValid is copied into
-            ' it.
+            ' On a duplicate, e.Valid and xValid are both False, so the navigator's EndEdit does
+            ' not save the row either.
             If Sw.Dcount("*", "tblTargets", Tmm) > 0 Then
                 e.Valid = False
+                xValid = False
                 Dim xView As DevExpress.XtraGrid.Views.Base.ColumnView = CType(sender, DevExpress.XtraGrid.Views.Base.ColumnView)
                 Dim col As DevExpress.XtraGrid.Columns.GridColumn = xView.Columns("Target")
                 xView.SetColumnError(col, "Target already defined!", DevExpress.XtraEditors.DXErrorProvider.ErrorType.Warning)

@@ -320,11 +320,12 @@ Partial Public Class fPosition
 
             Dim SUMtT As Double = Sw.Dsum("Targeted", "tblTAA", "")
             ' Cash absorbs the gap so that Targeted sums to PFVAL. For example, with PFVAL 100000
-            ' and targets summing to 90000, cash Targeted becomes 10000 and TargetedP becomes 10.
+            ' and targets summing to 90000, cash Targeted becomes 10000 and TargetedP becomes 10;
+            ' targets summing to 110000 make it -10000 and -10.
             If SUMtT > PFVAL Then
                 Dim DiffX As Double = SUMtT - PFVAL
                 sqlu = "Update tblTAA set Targeted=-" & DiffX.ToString.Replace(",", ".") & " where Type='CASH';"
-                sqlu &= "Update tblTAA set TargetedP=Targeted/" & PFVAL.ToString.Replace(",", ".") & " where Type='CASH';"
+                sqlu &= "Update tblTAA set TargetedP=(Targeted/" & PFVAL.ToString.Replace(",", ".") & ")*100 where Type='CASH';"
                 sqlu &= "Update tblTAA set Rebalancing=round(TargetedP-CurrentP,2) where Type='CASH'"
                 Sw.ExecSql(sqlu)
             ElseIf SUMtT < PFVAL Then

@@ -121,9 +121,11 @@ Public Class fRegion
                 Else
                     Dim msgResult As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show("Confirm Delete?", "", Windows.Forms.MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                     If msgResult = System.Windows.Forms.DialogResult.Yes Then
-                        ' The record is deleted in the database by its ID. The Yes branch leaves
-                        ' e.Handled unset, so the navigator also removes the row from the grid.
+                        ' The record is deleted in the database by its ID, then taken out of the
+                        ' grid and accepted here, so no later Update sends its delete again.
                         Me.TblRegionTableAdapter.DeleteQuery(xRegID)
+                        gv.DeleteRow(gv.FocusedRowHandle)
+                        e.Handled = True
                         Me.DsRegion.AcceptChanges()
 
                         Dim xIsLoaded As Boolean

@@ -118,9 +118,11 @@ Public Class fSector
                             , "", MessageBoxButtons.YesNo, _
                              MessageBoxIcon.Question, _
                              MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
-                    ' The row is deleted in the database by its ID. e.Handled stays False, so the
-                    ' navigator then removes the row from the grid as well.
+                    ' The row is deleted in the database by its ID, then taken out of the grid and
+                    ' accepted here, so no later Update sends its delete again.
                     Me.TblSectorTableAdapter.DeleteQuery(sectorID)
+                    gv.DeleteRow(gv.FocusedRowHandle)
+                    e.Handled = True
                     Me.DsSector.AcceptChanges()
                     If Sw.isLoaded("fTransaction") Then fTransaction.DataRefresh()
                     If Sw.isLoaded("fSecurity") Then fSecurity.FormComboData()

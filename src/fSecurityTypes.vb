@@ -107,8 +107,9 @@ Public Class fSecurityTypes
                         fSecurityList.SecurityFormRefresh()
                     End If
                 End If
-            ' Here the delete goes straight to the database by ID. e.Handled is left False on this
-            ' path so the navigator still removes the row from the grid.
+            ' Here the delete goes straight to the database by ID. The row then leaves the grid and
+            ' is accepted before the navigator is told the click is handled, so no later Update
+            ' sends its delete again.
             Case DevExpress.XtraEditors.NavigatorButtonType.Remove
                 Dim VDrw As DataRowView = TblSecurityTypesBindingSource.Current
                 Dim vID As Integer = VDrw("ID")
@@ -126,6 +127,8 @@ Public Class fSecurityTypes
                         Exit Sub
                     End If
                     TblSecurityTypesTableAdapter.DeleteQuery(vID)
+                    gv.DeleteRow(gv.FocusedRowHandle)
+                    e.Handled = True
                     DsSecTypes.AcceptChanges()
                     If Sw.isLoaded("fTransaction") Then
                         fTransaction.DataRefresh()

@@ -93,9 +93,11 @@ Public Class fSize
                 If XtraMessageBox.Show("Confirm Delete?", "", _
                 MessageBoxButtons.YesNo, MessageBoxIcon.Question, _
                 MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
-                    ' Deletes straight in the database by ID; Handled stays False, so the
-                    ' navigator still removes the row from the grid afterwards.
+                    ' Deletes straight in the database by ID, then takes the row out of the grid
+                    ' and accepts it here, so no later Update sends its delete again.
                     TblSizeTableAdapter.DeleteQuery(xSizeID)
+                    gv.DeleteRow(gv.FocusedRowHandle)
+                    e.Handled = True
                     Me.DsSize.AcceptChanges()
                     If Sw.isLoaded("fTransaction") Then fTransaction.DataRefresh()
                     If Sw.isLoaded("fSecurity") Then fSecurity.FormComboData()

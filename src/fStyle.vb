@@ -123,9 +123,11 @@ Public Class fStyle
                 End If
                 Dim drx As DialogResult = XtraMessageBox.Show("Confirm Delete?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If drx = DialogResult.Yes Then
-                    ' Deletes in the database by ID. Handled stays False, so the navigator's own
-                    ' Remove then takes the row out of the grid.
+                    ' Deletes in the database by ID, then takes the row out of the grid and accepts
+                    ' it here, so no later Update sends its delete again.
                     Me.TblStyleTableAdapter.DeleteQuery(xID)
+                    gv.DeleteRow(gv.FocusedRowHandle)
+                    e.Handled = True
                     Me.DsStyle.AcceptChanges()
                     If Sw.isLoaded("fTransaction") = True Then
                         My.Forms.fTransaction.DataRefresh()

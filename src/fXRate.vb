@@ -697,6 +697,7 @@ Public Class fXRate
             fMain.bsiDownload.Caption = "Downloading..."
             fMain.bsiDownload.Visibility = BarItemVisibility.Always
             fMain.xYahooFinanceXR("")
+            DataRefresh()
             fMain.bsiDownload.Caption = "Last update from Yahoo Finance : " & Today.ToShortDateString & " " & Now.ToLongTimeString
             pStop_Click(sender, e)
         Catch ex As Exception
@@ -827,6 +828,7 @@ Public Class fXRate
             SwHata(ex)
         Finally
             Cursor = Cursors.Default
+            DataRefresh()
         End Try
     End Sub
 

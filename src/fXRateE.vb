@@ -313,8 +313,9 @@ Public Class fXRateE
             tLastUpdate.Text = ""
             lnkSourceID.Text = ""
             tPriceFactor.EditValue = ""
-            MS_PriceFactor.EditValue = ""
-            Y_PriceFactor.EditValue = ""
+            ' The price factors start at 1 (the column default): InsertSQL writes them as numbers.
+            MS_PriceFactor.EditValue = 1
+            Y_PriceFactor.EditValue = 1
             SymbolM.Text = ""
             MS_Date.EditValue = ""
             MS_Open.EditValue = ""

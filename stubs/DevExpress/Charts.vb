@@ -458,20 +458,18 @@ Namespace DevExpress.XtraCharts
             Return TryCast(source, IList)
         End Function
 
+        ''' <summary>A member names a column as it is ("[Type]" in the views' datasets) or without its brackets.</summary>
         Private Shared Function GetField(ByVal row As Object, ByVal member As String) As Object
-            If row Is Nothing OrElse member = "" Then Return Nothing
+            If row Is Nothing OrElse CleanMember(member) = "" Then Return Nothing
             Try
-                If TypeOf row Is DataRowView Then
-                    Dim drv = DirectCast(row, DataRowView)
-                    If drv.Row.Table.Columns.Contains(member) Then Return drv(member)
-                    Return Nothing
-                End If
+                If TypeOf row Is DataRowView Then row = DirectCast(row, DataRowView).Row
                 If TypeOf row Is DataRow Then
                     Dim dr = DirectCast(row, DataRow)
                     If dr.Table.Columns.Contains(member) Then Return dr(member)
+                    If dr.Table.Columns.Contains(CleanMember(member)) Then Return dr(CleanMember(member))
                     Return Nothing
                 End If
-                Dim pd = TypeDescriptor.GetProperties(row).Find(member, True)
+                Dim pd = TypeDescriptor.GetProperties(row).Find(CleanMember(member), True)
                 If pd IsNot Nothing Then Return pd.GetValue(row)
             Catch
             End Try
@@ -483,14 +481,14 @@ Namespace DevExpress.XtraCharts
             Dim result As New List(Of SeriesPoint)
             Dim rows = GetRows(If(s.DataSource, m_dataSource))
             If rows Is Nothing Then Return result
-            Dim argMember = CleanMember(If(s.ArgumentDataMember <> "", s.ArgumentDataMember, m_template.ArgumentDataMember))
+            Dim argMember = If(s.ArgumentDataMember <> "", s.ArgumentDataMember, m_template.ArgumentDataMember)
             Dim valSpec = If(s.ValueDataMembersSerializable <> "", s.ValueDataMembersSerializable, m_template.ValueDataMembersSerializable)
-            Dim valMembers = (From v In valSpec.Split(";"c) Select m = CleanMember(v) Where m <> "").ToArray()
+            Dim valMembers = (From v In valSpec.Split(";"c) Select m = v.Trim() Where CleanMember(m) <> "").ToArray()
             If valMembers.Length = 0 Then Return result
             For Each row In rows
                 Dim ok = True
                 For Each f In s.DataFilters
-                    If Not f.Matches(GetField(row, CleanMember(f.ColumnName))) Then
+                    If Not f.Matches(GetField(row, f.ColumnName)) Then
                         ok = False
                         Exit For
                     End If
@@ -570,11 +568,12 @@ Namespace DevExpress.XtraCharts
             Dim total = pts.Sum(Function(p) Math.Max(0, p.Values(0)))
             Dim legendW = If(m_legend.Visible, Math.Min(180, area.Width \ 3), 0)
             Dim pieArea = New Rectangle(area.X, area.Y, area.Width - legendW, area.Height)
-            Dim d = Math.Min(pieArea.Width - 170, pieArea.Height - 50)
-            If d < 10 Then Return
-            Dim rect As New Rectangle(pieArea.X + (pieArea.Width - d) \ 2, pieArea.Y + (pieArea.Height - d) \ 2, d, d)
             Dim lbl = TryCast(If(s.Label, m_template.Label), SeriesLabelBase)
             Dim showLabels = lbl Is Nothing OrElse lbl.Visible
+            ' room around the pie only for labels drawn outside it
+            Dim d = If(showLabels, Math.Min(pieArea.Width - 170, pieArea.Height - 50), Math.Min(pieArea.Width, pieArea.Height) - 10)
+            If d < 10 Then Return
+            Dim rect As New Rectangle(pieArea.X + (pieArea.Width - d) \ 2, pieArea.Y + (pieArea.Height - d) \ 2, d, d)
             Dim po = If(s.PointOptions, m_template.PointOptions)
             Dim start As Single = -90
             Dim colors As New List(Of Color)

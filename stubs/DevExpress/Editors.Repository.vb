@@ -939,7 +939,7 @@ Namespace DevExpress.XtraEditors.Repository
             Return GetColorDisplayText(c)
         End Function
 
-        ''' <summary>A colour from a stored value (Color, Integer ARGB, or a colour name).</summary>
+        ''' <summary>A colour from a stored value (Color, Integer ARGB, an HTML "#RRGGBB" or a colour name).</summary>
         Public Shared Function ToColor(ByVal value As Object) As Color
             If value Is Nothing OrElse value Is DBNull.Value Then Return Color.Empty
             If TypeOf value Is Color Then Return CType(value, Color)
@@ -947,6 +947,12 @@ Namespace DevExpress.XtraEditors.Repository
             Dim s As String = Convert.ToString(value)
             Dim n As Integer
             If Integer.TryParse(s, n) Then Return Color.FromArgb(n)
+            If s.StartsWith("#") Then
+                Try
+                    Return ColorTranslator.FromHtml(s)
+                Catch
+                End Try
+            End If
             Return Color.FromName(s)
         End Function
 

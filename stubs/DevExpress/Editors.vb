@@ -37,6 +37,13 @@ Namespace DevExpress.XtraEditors
             If disposing AndAlso Modal AndAlso Visible Then Close()
             MyBase.Dispose(disposing)
         End Sub
+
+        ' An MDI child that takes the focus becomes the active child, as on Windows (Mono leaves the
+        ' other child active, and neither gets Activated/Deactivate).
+        Protected Overrides Sub WndProc(ByRef m As Message)
+            If m.Msg = &H7 AndAlso IsMdiChild AndAlso MdiParent.ActiveMdiChild IsNot Me Then Activate() ' WM_SETFOCUS
+            MyBase.WndProc(m)
+        End Sub
     End Class
 
     Public Class XtraUserControl

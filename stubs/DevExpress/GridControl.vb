@@ -816,6 +816,11 @@ Namespace DevExpress.XtraGrid
                     Case ColumnView.RowKind.GroupFooter
                         ap.BackColor = Color.FromArgb(235, 235, 235)
                 End Select
+                ' a colour column shows its colour
+                If TypeOf c.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemColorEdit AndAlso (d.Kind = ColumnView.RowKind.Data OrElse d.Kind = ColumnView.RowKind.NewItem) Then
+                    Dim xC As Color = DevExpress.XtraEditors.Repository.RepositoryItemColorEdit.ToColor(value)
+                    If xC.A = 255 Then ap.BackColor = xC
+                End If
                 If Not ap.BackColor.IsEmpty Then
                     e.CellStyle.BackColor = ap.BackColor
                     e.CellStyle.SelectionBackColor = Blend(ap.BackColor, Surface.DefaultCellStyle.SelectionBackColor)
@@ -1090,10 +1095,33 @@ Namespace DevExpress.XtraGrid
         End Sub
 #End Region
 
+        ''' <summary>Data the view took in while the grid had no window (a hidden tab page) is shown once it gets one.</summary>
+        Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            If View IsNot Nothing Then View.EnsureBuilt()
+        End Sub
+
         Protected Overrides Sub OnGotFocus(ByVal e As EventArgs)
             MyBase.OnGotFocus(e)
             If Surface.CanFocus Then Surface.Focus()
         End Sub
+
+        ''' <summary>Esc ends the in-place edit, then drops the row's changes; only then does it reach the form (its CancelButton).</summary>
+        Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
+            Dim v As ColumnView = View
+            If keyData = Keys.Escape AndAlso v IsNot Nothing Then
+                If v.ActiveEditor IsNot Nothing Then
+                    v.HideEditor()
+                    FocusGrid()
+                    Return True
+                End If
+                If v.IsRowModified Then
+                    v.CancelUpdateCurrentRow()
+                    Return True
+                End If
+            End If
+            Return MyBase.ProcessDialogKey(keyData)
+        End Function
 
         ''' <summary>Leaving the grid (or the form's Validate()) posts the editor and validates/commits the focused row.</summary>
         Protected Overrides Sub OnValidating(ByVal e As CancelEventArgs)

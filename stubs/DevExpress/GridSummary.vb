@@ -19,7 +19,7 @@ Namespace DevExpress.XtraGrid
         ''' <summary>The total computed by the view for this item (column footer summaries).</summary>
         Public Property SummaryValue As Object
 
-        ''' <summary>The value formatted with DisplayFormat ("{0:n2}" style or a plain .NET format).</summary>
+        ''' <summary>The value formatted with DisplayFormat, a composite format ("{0:n2}"); one without a placeholder is shown as it is ("100%").</summary>
         Public Function GetDisplayText(ByVal value As Object) As String
             Return FormatSummary(DisplayFormat, value)
         End Function
@@ -28,9 +28,7 @@ Namespace DevExpress.XtraGrid
             If value Is Nothing OrElse IsDBNull(value) Then Return ""
             Try
                 If String.IsNullOrEmpty(fmt) Then Return Convert.ToString(value)
-                If fmt.Contains("{") Then Return String.Format(fmt, value)
-                If TypeOf value Is IFormattable Then Return DirectCast(value, IFormattable).ToString(fmt, Nothing)
-                Return Convert.ToString(value)
+                Return String.Format(fmt, value)
             Catch
                 Return Convert.ToString(value)
             End Try

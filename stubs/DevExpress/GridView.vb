@@ -362,6 +362,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Protected Overrides Sub OnEndInit()
+            ' the columns added while initializing reach the grid's surface now
+            ColumnLayoutChanged()
             RefreshData()
         End Sub
 #End Region
@@ -649,6 +651,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             ElseIf _focused = DevExpress.XtraGrid.GridControl.NewItemRowHandle AndAlso nip = NewItemRowPosition.None AndAlso _newRow Is Nothing Then
                 _focused = If(Rows.Count > 0, 0, DevExpress.XtraGrid.GridControl.InvalidRowHandle)
             End If
+            ' a reload puts the bound position back to the first row; it follows the kept focus again
+            SyncPosition()
             _lastOldFocused = oldFocused
         End Sub
 

@@ -25,29 +25,29 @@ Public Class StatementTests
         f.btnSearch.PerformClick()
 
         Assert.Empty(XtraMessageBox.Shown)
-        Assert.Equal(1000D, f.tOBal.EditValue)
-        Assert.Equal(0D, f.tPPUCG.EditValue)
-        Assert.Equal(5000D, f.tTF.EditValue)
-        Assert.Equal(6000D, f.tEB.EditValue)
-        Assert.Equal(50D, f.tDividend.EditValue)
-        Assert.Equal(0D, f.tInterest.EditValue)
+        Assert.Equal(1000D, CDec(f.tOBal.EditValue))
+        Assert.Equal(0D, CDec(f.tPPUCG.EditValue))
+        Assert.Equal(5000D, CDec(f.tTF.EditValue))
+        Assert.Equal(6000D, CDec(f.tEB.EditValue))
+        Assert.Equal(50D, CDec(f.tDividend.EditValue))
+        Assert.Equal(0D, CDec(f.tInterest.EditValue))
         ' realized: 40 sold for 1792 net, cost 40 x 40.1 = 1604; unrealized: 60 x (50 - 40.1)
         Assert.Equal(188D, Round2(f.tCapGain.EditValue))
         Assert.Equal(594D, Round2(f.tUCG.EditValue))
-        Assert.Equal(0D, f.tOtherIncome.EditValue)
-        Assert.Equal(0D, f.tCBA.EditValue)
-        Assert.Equal(0D, f.tExpense.EditValue)
-        Assert.Equal(25D, f.tFee.EditValue)
-        Assert.Equal(15D, f.tTaxes.EditValue)
-        Assert.Equal(18D, f.tTradComm.EditValue)
-        Assert.Equal(0D, f.tTradOF.EditValue)
+        Assert.Equal(0D, CDec(f.tOtherIncome.EditValue))
+        Assert.Equal(0D, CDec(f.tCBA.EditValue))
+        Assert.Equal(0D, CDec(f.tExpense.EditValue))
+        Assert.Equal(25D, CDec(f.tFee.EditValue))
+        Assert.Equal(15D, CDec(f.tTaxes.EditValue))
+        Assert.Equal(18D, CDec(f.tTradComm.EditValue))
+        Assert.Equal(0D, CDec(f.tTradOF.EditValue))
         Assert.Equal(832D, Round2(f.tTotIncome.EditValue))
-        Assert.Equal(25D, f.tExpenseST.EditValue)
-        Assert.Equal(40D, f.tTotExp.EditValue)
+        Assert.Equal(25D, CDec(f.tExpenseST.EditValue))
+        Assert.Equal(40D, CDec(f.tTotExp.EditValue))
         Assert.Equal(807D, Round2(f.tProf1.EditValue))
         Assert.Equal(792D, Round2(f.tProf2.EditValue))
-        Assert.Equal(13.45D, f.tProf1P.EditValue)
-        Assert.Equal(13.2D, f.tProf2P.EditValue)
+        Assert.Equal(13.45D, CDec(f.tProf1P.EditValue))
+        Assert.Equal(13.2D, CDec(f.tProf2P.EditValue))
         ' the ending balance is the second snapshot's value
         Assert.Equal(6792D, Round2(f.tEndBalance.EditValue))
         Assert.Equal(6792D, CDec(Scalar("SELECT BaseValue FROM tblH WHERE HDate='2024-01-31 23:59:59'")))
@@ -95,7 +95,9 @@ Public Class StatementTests
         ' the withdrawal's amount is drawn red on the transfer tab, the deposit's not
         f.xtc.SelectedTabPage = f.tp2
         Pump()
-        Assert.True(RedPixels(f.grdTF) > 0)
+        Assert.Equal(Color.Red, CellColor(f.grdTF, 1, "TrAmt"))
+        Assert.NotEqual(Color.Red, CellColor(f.grdTF, 0, "TrAmt"))
+        Assert.NotEqual(Color.Red, CellColor(f.grdTF, 1, "Amt"))
         Forms.fMain.Close()
     End Sub
 
@@ -136,6 +138,9 @@ Public Class StatementTests
     <Fact>
     Public Sub PeriodChecksAndRunWithoutStart()
         Dim f As fRep = OpenStatements(AddressOf MainScenario)
+        For i As Integer = 1 To 3
+            XtraMessageBox.Answers.Enqueue(DialogResult.OK)
+        Next
         f.btnSearch.PerformClick()
         Assert.Equal("Please type parameters!", XtraMessageBox.Shown.Last)
         f.tStart.ItemIndex = 1
@@ -152,9 +157,9 @@ Public Class StatementTests
         f.tEnd.ItemIndex = 1
         f.btnSearch.PerformClick()
         Assert.Equal(3, XtraMessageBox.Shown.Count)
-        Assert.Equal(0D, f.tOBal.EditValue)
+        Assert.Equal(0D, CDec(f.tOBal.EditValue))
         ' both deposits: 1000 before the first snapshot and 5000 after
-        Assert.Equal(6000D, f.tTF.EditValue)
+        Assert.Equal(6000D, CDec(f.tTF.EditValue))
         Assert.Equal(6792D, Round2(f.tEndBalance.EditValue))
         Forms.fMain.Close()
     End Sub
@@ -182,8 +187,8 @@ Public Class StatementTests
         f.tStart.ItemIndex = 0
         f.tEnd.ItemIndex = 1
         f.btnSearch.PerformClick()
-        Assert.Equal(1000D, f.tOBal.EditValue)
-        Assert.Equal(5000D, f.tTF.EditValue)
+        Assert.Equal(1000D, CDec(f.tOBal.EditValue))
+        Assert.Equal(5000D, CDec(f.tTF.EditValue))
         Assert.Equal(6792D, Round2(f.tEndBalance.EditValue))
 
         ' unticking All unticks every portfolio: nothing to report on
@@ -191,8 +196,8 @@ Public Class StatementTests
         Assert.False(f.lstPF.GetItemChecked(1))
         CType(f.lstPF, CheckedListBox).SetItemChecked(2, True)
         f.btnSearch.PerformClick()
-        Assert.Equal(2000D, f.tOBal.EditValue)
-        Assert.Equal(0D, f.tTF.EditValue)
+        Assert.Equal(2000D, CDec(f.tOBal.EditValue))
+        Assert.Equal(0D, CDec(f.tTF.EditValue))
         Assert.Equal(2000D, Round2(f.tEndBalance.EditValue))
         Forms.fMain.Close()
     End Sub
@@ -292,19 +297,19 @@ Public Class StatementTests
         Return Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name = "PrintPreview").ToList
     End Function
 
-    ''' <summary>How many clearly red pixels the control draws.</summary>
-    Private Shared Function RedPixels(ByVal ctl As Control) As Integer
-        Using xBmp As New Bitmap(ctl.Width, ctl.Height)
-            ctl.DrawToBitmap(xBmp, New Rectangle(0, 0, ctl.Width, ctl.Height))
-            Dim n As Integer = 0
-            For x As Integer = 0 To xBmp.Width - 1
-                For y As Integer = 0 To xBmp.Height - 1
-                    Dim c As Color = xBmp.GetPixel(x, y)
-                    If c.R > 180 AndAlso c.G < 80 AndAlso c.B < 80 Then n += 1
-                Next
-            Next
-            Return n
-        End Using
+    ''' <summary>The colour the grid draws a cell's text with (read from the row's formatting).</summary>
+    Private Shared Function CellColor(ByVal grid As Control, ByVal row As Integer, ByVal fieldName As String) As Color
+        Dim xSurface As DataGridView = grid.Controls.OfType(Of DataGridView).Single
+        Dim xColor As Color = Color.Empty
+        Dim xRead As DataGridViewCellFormattingEventHandler = Sub(s, e) xColor = e.CellStyle.ForeColor
+        AddHandler xSurface.CellFormatting, xRead
+        Try
+            Dim xCol = xSurface.Columns.Cast(Of DataGridViewColumn).First(Function(c) CType(c.Tag, DevExpress.XtraGrid.Columns.GridColumn).FieldName = fieldName)
+            Dim xText As Object = xSurface.Rows(row).Cells(xCol.Index).FormattedValue
+        Finally
+            RemoveHandler xSurface.CellFormatting, xRead
+        End Try
+        Return xColor
     End Function
 #End Region
 End Class
