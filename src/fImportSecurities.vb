@@ -81,21 +81,21 @@ Public Class fImportSecurities
                 For i = i2 To headers.Length - 2
 
                     oneRow = headers(i)
+                    ' Drops that leading line feed, or any other control character, before the
+                    ' quote check, so quoted rows after the first are recognised too.
+                    If Asc(oneRow) < 32 Then
+                        oneRow = oneRow.Remove(0, 1)
+                    End If
 
                     If oneRow.StartsWith("""") And oneRow.EndsWith("""") Then
                         oneRow = oneRow.Replace(""",""", "~")
-                        oneRow = oneRow.Remove(0, 2)
+                        oneRow = oneRow.Remove(0, 1)
                         oneRow = oneRow.Remove(oneRow.Length - 1, 1)
                         tempArray = oneRow.Split("~")
                         ' Rows.Add throws when a line has more fields than the header line has
                         ' columns. Fewer fields leave the rest empty.
                         dt.Rows.Add(tempArray)
                     Else
-                        ' Drops that leading line feed, or any other control character, before
-                        ' splitting on commas.
-                        If Asc(oneRow) < 32 Then
-                            oneRow = oneRow.Remove(0, 1)
-                        End If
                         htArray = oneRow.Split(",")
                         dt.Rows.Add(htArray)
                     End If
@@ -293,14 +293,21 @@ Public Class fImportSecurities
 
                 End If
 
+                ' A chosen type or currency column holds names, looked up per row. "Fill with ..."
+                ' takes index 0 in these lists, so a column's cell index is one lower.
                 If cmbType.SelectedItem <> "Fill with ..." And cmbSource.SelectedIndex = 0 Then
-                    nstype = cmbType.EditValue
+                    If cmbType.SelectedIndex > 0 Then type = row.Cells(cmbType.SelectedIndex - 1).Value
+                    nstype = Sw.cIntX(Sw.ExecSqlScalar("Select ID From TblSecurityTypes WHERE TypeName='" & SqlText(type) & "'"))
                 Else
                     nstype = cmbTypeList.EditValue
                 End If
 
-                If cmbType.SelectedItem <> "Fill with ..." And cmbSource.SelectedIndex = 0 Then
-                    nsCurrcency = Sw.ExecSqlScalar("Select ID From TblSecurityTypes WHERE TypeName='" & type & "'")
+                If cmbCurrency.SelectedItem <> "Fill with ..." And cmbSource.SelectedIndex = 0 Then
+                    If cmbCurrency.SelectedIndex > 0 Then currency = row.Cells(cmbCurrency.SelectedIndex - 1).Value
+                    Using xCmd As New SQLite.SQLiteCommand("Select CurID From vCurrency WHERE Currency=@Currency", Sw.cnnO)
+                        xCmd.Parameters.AddWithValue("@Currency", currency)
+                        nsCurrcency = Sw.cIntX(xCmd.ExecuteScalar())
+                    End Using
                 Else
                     nsCurrcency = cmbCurrencyList.EditValue
                 End If

@@ -102,18 +102,19 @@ Partial Public Class fImportTransactions
                 Line = Lines(I)
 
                 Debug.Print(Line)
+                ' Drops only one leading control character (code below 32), the line feed left by
+                ' the split, before the quote check; on an empty line Asc throws and the import
+                ' ends in the catch.
+                If Asc(Line) < 32 Then Line = Line.Remove(0, 1)
                 If Line.StartsWith("""") And Line.EndsWith("""") Then
                     ' Quoted fields are joined on quote-separator-quote and then split on "~", so
                     ' a "~" inside a value adds an extra field.
                     Line = Line.Replace("""" & cFieldSeparator.EditValue & """", "~"c)
-                    Line = Line.Remove(0, 2)
+                    Line = Line.Remove(0, 1)
                     Line = Line.Remove(Line.Length - 1, 1)
                     Dim aLine() As String = Line.Split("~"c)
                     dt.Rows.Add(aLine)
                 Else
-                    ' Drops only one leading control character (code below 32); on an empty line
-                    ' Asc throws and the import ends in the catch.
-                    If Asc(Line) < 32 Then Line = Line.Remove(0, 1)
                     Dim aLine() As String = Line.Split(CType(cFieldSeparator.EditValue, Char))
                     ' A row with more fields than the header makes Rows.Add throw and the import
                     ' ends in the catch; a row with fewer leaves the remaining columns unset.

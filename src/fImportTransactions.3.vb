@@ -256,7 +256,8 @@ Partial Public Class fImportTransactions
                 If Not cmbCurrencyFill.Visible Then
                     Dim tCur As String
 
-                    tCur = CStr(ROW.Cells(cmbCurrency.SelectedIndex).Value)
+                    ' Shifted by one like status and lot, for the "Fill with ..." entry.
+                    tCur = CStr(ROW.Cells(cmbCurrency.SelectedIndex - 1).Value)
                     xCurID = CInt(ExecSqlScalar("Select CurID From vCurrency WHERE Currency='" & Replace(tCur, "'", "''") & "'"))
 
                 End If

@@ -7,6 +7,12 @@ Imports DevExpress.XtraEditors
 ''' </summary>
 Public Class ImportTests
 
+    Public Sub New()
+        ' fActMap is a dialog kept as a default instance from test to test, and its table adapter
+        ' keeps the data file it was first opened on; each test starts with a new one.
+        Forms.fActMap = Nothing
+    End Sub
+
     ''' <summary>
     ''' A CSV with a header row; symbol and description from columns, type and currency filled with
     ''' fixed values; Select All; the existing symbol is overwritten on Yes, the others are added.
@@ -78,6 +84,259 @@ Public Class ImportTests
         xMain.Close()
     End Sub
 
+    ''' <summary>
+    ''' CSV rules: quoted rows (commas inside quotes kept) and plain rows in one file; the header
+    ''' option turns the header back into a row and the columns into "Column n"; type and currency
+    ''' from columns holding their names; No on an existing symbol leaves it as it was.
+    ''' </summary>
+    <Fact>
+    Public Sub SecurityCsvQuotesHeaderAndColumnsForTypeAndCurrency()
+        Dim xMain As fMain = OpenMain()
+        Sw.ExecSql("INSERT INTO tblSecurity (Symbol, Description, lnkTypeID, lnkSourceID, lnkCurrencyID, Price) VALUES ('AAA', 'Old', 1, 4, 1, 7)")
+        Dim xCsv As String = NewFile("sec.csv", "Symbol,Name,Kind,Cur" & vbCrLf & """DDD"",""Delta, Ltd"",""Bond"",""EUR""" & vbCrLf & "AAA,Alpha,Fund,GBP" & vbCrLf & "EEE,Epsilon,Stock,JPY" & vbCrLf)
+        xMain.bbiSecurityList.PerformClick()
+        xMain.mnuImportS.PerformClick()
+        Dim xF As fImportSecurities = Forms.fImportSecurities
+        WithDialogs(Sub(f) AnswerDialog(f, xCsv), Sub() xF.btnLocation.PerformClick())
+        Assert.Equal("DDD|Delta, Ltd|Bond|EUR", String.Join("|", xF.DataGridView1.Rows(0).Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value)))
+        xF.cFirst.Checked = False
+        Assert.Equal(4, xF.DataGridView1.RowCount)
+        Assert.Equal({"Fill with ...", "Column 1", "Column 2", "Column 3", "Column 4"}, xF.cmbType.Properties.Items.Cast(Of Object).ToArray)
+        Assert.Equal("Name", xF.DataGridView1.Rows(0).Cells(1).Value)
+        xF.cFirst.Checked = True
+        Assert.Equal(3, xF.DataGridView1.RowCount)
+        Assert.Equal({"Symbol", "Name", "Kind", "Cur"}, xF.cmbSymbol.Properties.Items.Cast(Of Object).ToArray)
+        xF.cmbSymbol.SelectedIndex = 0
+        xF.cmbDescription.SelectedIndex = 1
+        xF.cmbType.SelectedIndex = 3
+        xF.cmbCurrency.SelectedIndex = 4
+        xF.SimpleButton1.PerformClick()
+        XtraMessageBox.Answers.Enqueue(DialogResult.OK)
+        WithDialogs(Sub(f) AnswerMsgBox(f, "No"), Sub() xF.SimpleButton2.PerformClick())
+        Assert.Equal("AAA:Old:1:4:1:7|DDD:Delta, Ltd:2:3:2:0|EEE:Epsilon:1:3:4:0", Securities())
+        xMain.Close()
+    End Sub
+
+    ''' <summary>
+    ''' A ';' separated, quoted CSV imported from the transactions window: columns mapped, status,
+    ''' lot and rate filled, the file's actions mapped in fActMap; the rows go to the portfolio with
+    ''' amounts computed per action, an unknown symbol becomes a security, balances are recalculated.
+    ''' </summary>
+    <Fact>
+    Public Sub ImportTransactionsFromCsv()
+        Dim xMain As fMain = OpenMain()
+        AddPortfolioAndSecurity()
+        Dim xCsv As String = NewFile("tx.csv", String.Join(vbCrLf, {
+            """Date"";""Action"";""Symbol"";""Description"";""Qty"";""Price"";""Amount"";""Comm"";""Cur""",
+            """03/01/2024"";""DEP"";"""";""Cash in"";""0"";""0"";""1000"";""0"";""USD""",
+            """03/15/2024"";""BUY"";""AAA"";"""";""10"";""12,5"";""0"";""1"";""USD""",
+            """04/02/2024"";""BUY"";""NEWCO"";""New Company"";""5"";""20"";""0"";""0"";""USD""",
+            """04/10/2024"";""SELL"";""aaa"";"""";""4"";""15"";""0"";""1"";""USD""", ""}))
+        xMain.bbiTransaction.PerformClick()
+        Pump()
+        Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Always, xMain.mnuImportT.Visibility)
+        xMain.mnuImportT.PerformClick()
+        Dim xF As fImportTransactions = Forms.fImportTransactions
+        xF.cFieldSeparator.EditValue = ";"
+        WithDialogs(Sub(f) AnswerDialog(f, xCsv), Sub() xF.btnLocation.PerformClick())
+        Assert.Equal(4, xF.DataGridView1.RowCount)
+        Assert.Equal("03/15/2024|BUY|AAA||10|12,5|0|1|USD", String.Join("|", xF.DataGridView1.Rows(1).Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value)))
+        MapColumns(xF)
+        MapActions(xF, New Dictionary(Of String, Integer) From {{"DEP", 3}, {"BUY", 1}, {"SELL", 2}})
+        xF.SimpleButton1.PerformClick()
+        XtraMessageBox.Answers.Enqueue(DialogResult.No)
+        XtraMessageBox.Answers.Enqueue(DialogResult.OK)
+        xF.SimpleButton2.PerformClick()
+        Assert.StartsWith("Import completed!" & vbNewLine & "New security(ies) added", XtraMessageBox.Shown.Last)
+        Assert.Equal("2024-03-01:3:0:0:0:0:1000:1000:Cash in|2024-03-15:1:1:10:12.5:1:-126:874:Alpha|2024-04-02:1:2:5:20:0:-100:774:New Company|2024-04-10:2:1:4:15:1:59:833:Alpha", Transactions())
+        Assert.Equal("NEWCO:New Company:1:3:1:20", String.Join(":", Sw.ExecSqlDT("SELECT Symbol, Description, lnkTypeID, lnkSourceID, lnkCurrencyID, Price FROM tblSecurity WHERE SID=2").Rows(0).ItemArray))
+        Assert.Equal(6.0, CDbl(Scalar("SELECT ShareBal FROM tblTransaction WHERE TDate LIKE '2024-04-10%'")))
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblTransaction WHERE lnkPFID<>1 OR lnkStatusID<>1 OR lnkLotID<>1 OR XRate<>1 OR lnkCurID<>1")))
+        Assert.False(xF.Visible)
+        xMain.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Date rules on a plain ',' file: fixed-width "XXXXXX" dates read year first with a two-digit
+    ''' year in the 2000s (the sample shows the pattern); on a quoted ';' file "XX XX XX" dates read
+    ''' day first with a four-digit year.
+    ''' </summary>
+    <Fact>
+    Public Sub DateFormatsOnCommaAndSemicolonFiles()
+        Dim xMain As fMain = OpenMain()
+        AddPortfolioAndSecurity()
+        xMain.bbiTransaction.PerformClick()
+        Dim xF As fImportTransactions = LoadFile(xMain, ",", "Date,Action,Symbol,Description,Qty,Price,Amount,Comm,Cur" & vbCrLf & "240315,DEP,,Cash,0,0,500,0,USD" & vbCrLf & "240401,BUY,AAA,,2,10,0,0,USD" & vbCrLf)
+        xF.cmbDateFormat.SelectedIndex = 2
+        xF.cmbDateOrder.SelectedIndex = 2
+        xF.cmbYearFormat.SelectedIndex = 0
+        Assert.Equal((Now.Year Mod 100).ToString("00") & "1231", xF.lSample.Text)
+        Import(xF)
+        Assert.Equal("Import completed!", XtraMessageBox.Shown.Last)
+
+        xF = LoadFile(xMain, ";", """Date"";""Action"";""Symbol"";""Description"";""Qty"";""Price"";""Amount"";""Comm"";""Cur""" & vbCrLf & """05 04 2024"";""SELL"";""AAA"";"""";""1"";""12"";""0"";""0"";""USD""" & vbCrLf)
+        xF.cmbDateFormat.SelectedIndex = 1
+        xF.cmbDateOrder.SelectedIndex = 1
+        Assert.Equal("31 12 " & Now.Year, xF.lSample.Text)
+        Import(xF)
+        Assert.Equal("2024-03-15:3:0:0:0:0:500:500:Cash|2024-04-01:1:1:2:10:0:-20:480:Alpha|2024-04-05:2:1:1:12:0:12:492:Alpha", Transactions())
+        xMain.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Checks before writing: a selected row with an action not mapped in fActMap stops the whole
+    ''' import; a bad date (31 February) ends it with an error at that row; with only the good row
+    ''' selected the import goes through.
+    ''' </summary>
+    <Fact>
+    Public Sub UnknownActionAndBadDateStopTheImport()
+        Dim xMain As fMain = OpenMain()
+        AddPortfolioAndSecurity()
+        xMain.bbiTransaction.PerformClick()
+        Dim xF As fImportTransactions = LoadFile(xMain, ",", "Date,Action,Symbol,Description,Qty,Price,Amount,Comm,Cur" & vbCrLf & "03/15/2024,BUY,AAA,,2,10,0,0,USD" & vbCrLf & "02/31/2024,BUY,AAA,,1,10,0,0,USD" & vbCrLf & "03/20/2024,XFER,AAA,,1,10,0,0,USD" & vbCrLf)
+        xF.SimpleButton1.PerformClick()
+        XtraMessageBox.Answers.Enqueue(DialogResult.OK)
+        xF.SimpleButton2.PerformClick()
+        Assert.Equal("Unknown Action found for selected rows!", XtraMessageBox.Shown.Last)
+
+        xF.DataGridView1.ClearSelection()
+        xF.DataGridView1.Rows(1).Selected = True
+        Import(xF, False)
+        Assert.Equal("Error occured!" & vbNewLine & "Year, Month, and Day parameters describe an un-representable DateTime.", XtraMessageBox.Shown.Last)
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblTransaction")))
+
+        xF.DataGridView1.ClearSelection()
+        xF.DataGridView1.Rows(0).Selected = True
+        Import(xF, False)
+        Assert.Equal("Import completed!", XtraMessageBox.Shown.Last)
+        Assert.Equal("2024-03-15:1:1:2:10:0:-20:-20:Alpha", Transactions())
+        xMain.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Templates: an empty name is refused (No leaves without saving), a named one keeps the
+    ''' mapping and the action map; loaded in a new window on the same file it restores both
+    ''' (the action map through "..."); Delete removes it after the confirmation.
+    ''' </summary>
+    <Fact>
+    Public Sub TemplatesSaveLoadAndDelete()
+        Dim xMain As fMain = OpenMain()
+        AddPortfolioAndSecurity()
+        Dim xCsv As String = NewFile("tx.csv", "Date,Action,Symbol,Description,Qty,Price,Amount,Comm,Cur" & vbCrLf & "03/15/2024,BUY,AAA,,10,12.5,0,1,USD" & vbCrLf & "04/10/2024,SELL,AAA,,4,15,0,1,USD" & vbCrLf)
+        xMain.bbiTransaction.PerformClick()
+        xMain.mnuImportT.PerformClick()
+        Dim xF As fImportTransactions = Forms.fImportTransactions
+        WithDialogs(Sub(f) AnswerDialog(f, xCsv), Sub() xF.btnLocation.PerformClick())
+        MapColumns(xF)
+        MapActions(xF, New Dictionary(Of String, Integer) From {{"BUY", 1}, {"SELL", 2}})
+
+        XtraMessageBox.Answers.Enqueue(DialogResult.No)
+        WithDialogs(Sub(f) AnswerInputBox(f, ""), Sub() xF.SimpleButton3.PerformClick())
+        Assert.Equal("Null value can't be done!Retry?", XtraMessageBox.Shown.Last)
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblTransImportTemp")))
+        WithDialogs(Sub(f) AnswerInputBox(f, "Broker"), Sub() xF.SimpleButton3.PerformClick())
+        Dim xID As Long = CLng(Scalar("SELECT ID FROM tblTransImportTemp WHERE Name='Broker'"))
+        Assert.Equal("True:0:MM DD YY:XX/XX/XX:/:4:1:0:Executed:0:AVERAGE:0:2:3:4:5:7:-1:-1:-1:9:6", String.Join(":", Sw.ExecSqlDT("SELECT FirstLine,Skiplines,DateOrder,DateFormat,DateSeparator,YearFormat,MAction,MStatus,MStatusFill,MLot,MLotFill,MDate,MSymbol,MDescription,MQuantity,MPrice,MCommission,MAccruedInterest,MOtherFee,MTaxWithheld,MCurrency,MAmount FROM tblTransImportTemp").Rows(0).ItemArray))
+        Assert.Equal("BUY=1|SELL=2", String.Join("|", Sw.ExecSqlDT("SELECT ACT1 || '=' || ACT2 FROM tblTransImportTempD WHERE lnkID=" & xID & " ORDER BY ACT1").Rows.Cast(Of DataRow).Select(Function(r) r(0))))
+        xF.Close()
+
+        xMain.mnuImportT.PerformClick()
+        xF = Forms.fImportTransactions
+        WithDialogs(Sub(f) AnswerDialog(f, xCsv), Sub() xF.btnLocation.PerformClick())
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblActMap")))
+        xF.cmbTemplate.EditValue = xID
+        xF.SimpleButton4.PerformClick()
+        Assert.Equal({2, 4, 9, 0}, {xF.cmbSymbol.SelectedIndex, xF.cmbQuantity.SelectedIndex, xF.cmbCurrency.SelectedIndex, xF.cmbStatus.SelectedIndex})
+        Assert.Equal("4 Digit", xF.cmbYearFormat.Text)
+        Assert.True(xF.cmbStatusFill.Visible)
+        Assert.Equal(1L, CLng(xF.cmbStatusFill.EditValue))
+        WithDialogs(Sub(f) CType(f, fActMap).btnOk.PerformClick(), Sub() xF.bActionMap.PerformClick())
+        Assert.Equal("BUY=1|SELL=2", String.Join("|", Sw.ExecSqlDT("SELECT Their || '=' || Our FROM tblActMap ORDER BY Their").Rows.Cast(Of DataRow).Select(Function(r) r(0))))
+
+        XtraMessageBox.Answers.Enqueue(DialogResult.Yes)
+        xF.btnDelete.PerformClick()
+        Assert.Equal("Confirm delete?", XtraMessageBox.Shown.Last)
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblTransImportTemp")))
+        xMain.Close()
+    End Sub
+
+    ''' <summary>Opens the import window from fMain, loads the file with the separator, maps the columns and BUY/SELL/DEP.</summary>
+    Private Shared Function LoadFile(ByVal xMain As fMain, ByVal sep As String, ByVal text As String) As fImportTransactions
+        Dim xCsv As String = NewFile("tx.csv", text)
+        xMain.mnuImportT.PerformClick()
+        Dim xF As fImportTransactions = Forms.fImportTransactions
+        xF.cFieldSeparator.EditValue = sep
+        WithDialogs(Sub(f) AnswerDialog(f, xCsv), Sub() xF.btnLocation.PerformClick())
+        MapColumns(xF)
+        MapActions(xF, New Dictionary(Of String, Integer) From {{"DEP", 3}, {"BUY", 1}, {"SELL", 2}})
+        Return xF
+    End Function
+
+    ''' <summary>Import with the selected rows; no template; the closing message confirmed.</summary>
+    Private Shared Sub Import(ByVal xF As fImportTransactions, Optional ByVal selectAll As Boolean = True)
+        If selectAll Then xF.SimpleButton1.PerformClick()
+        XtraMessageBox.Answers.Enqueue(DialogResult.No)
+        XtraMessageBox.Answers.Enqueue(DialogResult.OK)
+        xF.SimpleButton2.PerformClick()
+    End Sub
+
+    Private Shared Sub AddPortfolioAndSecurity()
+        Sw.ExecSql("INSERT INTO tblPortFolio (PFID, Portfolio, lnkCurID) VALUES (1, 'Main', 1)")
+        Sw.ExecSql("INSERT INTO tblSecurity (SID, Symbol, Description, lnkTypeID, lnkCurrencyID, PriceFactor) VALUES (1, 'AAA', 'Alpha', 1, 1, 1)")
+    End Sub
+
+    ''' <summary>The columns of the test files: Date, Action, Symbol, Description, Qty, Price, Amount, Comm, Cur; status, lot and rate filled.</summary>
+    Private Shared Sub MapColumns(ByVal xF As fImportTransactions)
+        xF.cmbPortfolio.EditValue = 1L
+        xF.cmbDate.SelectedIndex = 0
+        xF.cmbDateOrder.SelectedIndex = 0
+        xF.cmbDateFormat.SelectedIndex = 0
+        xF.cmbDateSeparator.SelectedIndex = 0
+        xF.cmbYearFormat.SelectedIndex = 1
+        xF.cmbAction.SelectedIndex = 1
+        xF.cmbSymbol.SelectedIndex = 2
+        xF.cmbDescription.SelectedIndex = 3
+        xF.cmbQuantity.SelectedIndex = 4
+        xF.cmbPrice.SelectedIndex = 5
+        xF.cmbAmount.SelectedIndex = 6
+        xF.cmbFee.SelectedIndex = 7
+        xF.cmbCurrency.SelectedIndex = 9
+        xF.cmbStatus.SelectedIndex = 0
+        xF.cmbStatusFill.EditValue = 1L
+        xF.cmbLot.SelectedIndex = 0
+        xF.cmbLotFill.EditValue = 1L
+        xF.cmbXRate.SelectedIndex = 0
+    End Sub
+
+    ''' <summary>Opens fActMap from the "..." button and picks our action for each of the file's actions, saving each row.</summary>
+    Private Shared Sub MapActions(ByVal xF As fImportTransactions, ByVal map As Dictionary(Of String, Integer))
+        Dim xDone As Boolean = False
+        WithDialogs(Sub(f)
+                        If xDone Then Return
+                        xDone = True
+                        Dim xA As fActMap = CType(f, fActMap)
+                        For h As Integer = 0 To xA.gv.RowCount - 1
+                            Dim xTheir As String = CStr(xA.gv.GetRowCellValue(h, "Their"))
+                            If Not map.ContainsKey(xTheir) Then Continue For
+                            xA.gv.FocusedRowHandle = h
+                            xA.gv.SetRowCellValue(h, "Our", CLng(map(xTheir)))
+                            xA.grd.EmbeddedNavigator.PerformClick(xA.grd.EmbeddedNavigator.Buttons.EndEdit)
+                        Next
+                        xA.btnOk.PerformClick()
+                    End Sub, Sub() xF.bActionMap.PerformClick())
+    End Sub
+
+    ''' <summary>TDate:Action:SID:Qty:Price:Fee:Amount:Balance:Description of the transactions by date.</summary>
+    Private Shared Function Transactions() As String
+        Return String.Join("|", Sw.ExecSqlDT("SELECT substr(TDate,1,10), lnkActionID, lnkSID, Quantity, Price, Fee, Amount, Balance, TDescription FROM tblTransaction ORDER BY TDate, TID").Rows.Cast(Of DataRow).Select(Function(r) String.Join(":", r.ItemArray.Select(Function(v) Convert.ToString(v, Globalization.CultureInfo.InvariantCulture)))))
+    End Function
+
+    ''' <summary>Types the text into the input box and presses OK.</summary>
+    Private Shared Sub AnswerInputBox(ByVal f As Form, ByVal text As String)
+        f.Controls.OfType(Of TextBox).First.Text = text
+        f.Controls.OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
+    End Sub
+
     Private Shared Function Securities() As String
         Return String.Join("|", Sw.ExecSqlDT("SELECT Symbol, Description, lnkTypeID, lnkSourceID, lnkCurrencyID, Price FROM tblSecurity ORDER BY Symbol").Rows.Cast(Of DataRow).Select(Function(r) String.Join(":", r.ItemArray.Select(Function(v) Convert.ToString(v, Globalization.CultureInfo.InvariantCulture)))))
     End Function
@@ -102,7 +361,7 @@ Public Class ImportTests
 
     ''' <summary>Presses the named button of a plain message box; returns the message.</summary>
     Private Shared Function AnswerMsgBox(ByVal f As Form, ByVal button As String) As String
-        Dim xText As String = String.Join(" ", f.Controls.OfType(Of Control).Where(Function(c) Not TypeOf c Is Button).Select(Function(c) c.Text))
+        Dim xText As String = CStr(f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
         f.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = button).PerformClick()
         Return xText
     End Function

@@ -25,6 +25,31 @@ Public Class SecurityTests
         Raise(grd, "OnKeyDown", New KeyEventArgs(k))
     End Sub
 
+    ''' <summary>
+    ''' Like WithDialogs, for dialogs that open dialogs: each modal form, the innermost first, is handed
+    ''' to onDialog once.
+    ''' </summary>
+    Private Shared Sub WithNestedDialogs(ByVal onDialog As Action(Of Form), ByVal body As Action)
+        Dim xBusy As New HashSet(Of Form)
+        Dim xTimer As New Timer With {.Interval = 100}
+        AddHandler xTimer.Tick, Sub()
+                                    Dim xF As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(o) o.Modal AndAlso o.Visible AndAlso Not xBusy.Contains(o))
+                                    If xF Is Nothing Then Exit Sub
+                                    xBusy.Add(xF)
+                                    Try
+                                        onDialog(xF)
+                                    Finally
+                                        xBusy.Remove(xF)
+                                    End Try
+                                End Sub
+        xTimer.Start()
+        Try
+            body()
+        Finally
+            xTimer.Dispose()
+        End Try
+    End Sub
+
     Private Shared Sub Focus(ByVal gv As GridView, ByVal field As String, ByVal value As Object)
         gv.FocusedRowHandle = gv.LocateByValue(0, field, value)
     End Sub
@@ -101,6 +126,7 @@ Public Class SecurityTests
         Assert.Equal("BBB", xOpened)
 
         Focus(f.gv, "Symbol", "AAA")
+        XtraMessageBox.Answers.Enqueue(DialogResult.OK)
         f.btnDeleteSecurity.PerformClick()
         Assert.Equal(HasTransactions, XtraMessageBox.Shown.Last)
         Focus(f.gv, "Symbol", "BBB")
@@ -149,10 +175,10 @@ Public Class SecurityTests
                         xS.DescriptionY.Text = "Gov Y"
                         xS.btnOK.PerformClick()
                     End Sub, Sub() f.btnAppendSecurity.PerformClick())
-        Dim r As DataRow = Sw.ExecSqlDT("SELECT * FROM tblSecurity WHERE Symbol='GOV'").Rows(0)
-        Dim xSaved As String = String.Join("|", {"Description", "lnkTypeID", "lnkCurrencyID", "lnkSourceID", "Price", "PriceFactor", "FixPrice", "Interest",
+        Dim xSID As Long = Scalar("SELECT SID FROM tblSecurity WHERE Symbol='GOV'")
+        Dim xSaved As String = Scalar("SELECT " & String.Join(" || '|' || ", {"Description", "lnkTypeID", "lnkCurrencyID", "lnkSourceID", "Price", "PriceFactor", "FixPrice", "Interest",
             "PaymentDate", "ExpirationDate", "lnkSectorID", "lnkSizeID", "lnkStyleID", "lnkRegID", "GrID", "Note", "SymbolM", "MS_ForVal", "Location",
-            "DescriptionM", "SymbolY", "DescriptionY"}.Select(Function(c) Convert.ToString(r(c), Globalization.CultureInfo.InvariantCulture)))
+            "DescriptionM", "SymbolY", "DescriptionY"}) & " FROM tblSecurity WHERE SID=" & xSID).ToString
         Assert.Equal("Government bond|2|2|3|101.5|0.01|1|4.25|2024-06-30 00:00:00|2030-06-30 00:00:00|2|1|1|1|7|long|GOVM|2|/data/ms|Gov M|GOV.Y|Gov Y", xSaved)
 
         ' opened again: the fields are loaded; a new symbol is logged, Cancel keeps the row
@@ -164,7 +190,6 @@ Public Class SecurityTests
                         xS.btnOK.PerformClick()
                     End Sub, Sub() DoubleClick(f.grd))
         Assert.Equal("Government bond|2|101.5|True|GOV.Y|2030", xLoaded)
-        Dim xSID As Long = r("SID")
         Assert.Equal("GOV>GOV2:" & xSID, Scalar("SELECT ExSymbol || '>' || NewSymbol || ':' || lnkSID FROM tblSecurityChanges").ToString)
         WithDialogs(Sub(d)
                         Dim xS As fSecurity = d
@@ -190,6 +215,7 @@ Public Class SecurityTests
         WithDialogs(Sub(d)
                         Dim xS As fSecurity = d
                         Dim xTry = Sub()
+                                       XtraMessageBox.Answers.Enqueue(DialogResult.OK)
                                        xS.btnOK.PerformClick()
                                        xShown.Add(If(xS.IsDisposed, "saved", XtraMessageBox.Shown.Last))
                                    End Sub
@@ -232,7 +258,7 @@ Public Class SecurityTests
         Dim xAlerts As String = "SELECT ifnull(group_concat(a, ';'), '') FROM (SELECT XField || XOp || XValue || ':' || XAction AS a FROM tblSecurityAlert WHERE lnkSID=2 ORDER BY AlertID)"
         Dim xSteps As New List(Of String)
         Dim xN As Integer = 0
-        WithDialogs(Sub(d)
+        WithNestedDialogs(Sub(d)
                         If TypeOf d Is fSecurityAlert Then
                             Dim xA As fSecurityAlert = d
                             xN += 1
@@ -252,17 +278,20 @@ Public Class SecurityTests
                             Exit Sub
                         End If
                         Dim xS As fSecurity = d
+                        xS.xtc.SelectedTabPage = xS.tpAlerts
+                        xS.btnAlertAdd.PerformClick()
                         xS.btnAlertAdd.PerformClick()
                         xSteps.Add("rows " & xS.gvAlert.RowCount)
-                        xSteps.Add(xS.gvAlert.GetFocusedRowCellValue(xS.colXField).ToString)
+                        xSteps.Add(CStr(xS.gvAlert.GetFocusedRowCellValue(xS.colXField)))
                         xS.btnAlertEdit.PerformClick()
                         xS.btnOK.PerformClick()
                     End Sub, Sub() DoubleClick(f.grd))
         Assert.Equal({"Y_Bid<12.5:4", "Y_Bid<12.5:4", "rows 1", "Y_Bid", "Yh.Bid<12.5:Message List Only", "Y_Bid>=20.0:1"}, xSteps)
         xSteps.Clear()
 
-        WithDialogs(Sub(d)
+        WithNestedDialogs(Sub(d)
                         Dim xS As fSecurity = d
+                        xS.xtc.SelectedTabPage = xS.tpAlerts
                         XtraMessageBox.Answers.Enqueue(DialogResult.Yes)
                         xS.btnAlertDelete.PerformClick()
                         xSteps.Add(xS.gvAlert.RowCount & " " & Scalar(xAlerts).ToString)

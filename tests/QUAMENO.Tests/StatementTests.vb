@@ -172,7 +172,7 @@ Public Class StatementTests
     Public Sub StatementOfOnePortfolio()
         Dim f As fRep = OpenStatements(Sub()
                                            MainScenario()
-                                           ' Side: 2000 cash in both snapshots, and a 700 deposit in the period
+                                           ' Side: 2000 cash in both snapshots; 700 in and out again in the period
                                            Sw.ExecSql("INSERT INTO tblPortFolio (PFID, Portfolio, lnkCurID) VALUES (2, 'Side', 1)")
                                            Trans(2, "2023-12-20", 3, 0, 0, 0, 0, 2000)
                                            Trans(2, "2024-01-12", 3, 0, 0, 0, 0, 700)
@@ -191,7 +191,7 @@ Public Class StatementTests
         Assert.Equal(5000D, CDec(f.tTF.EditValue))
         Assert.Equal(6792D, Round2(f.tEndBalance.EditValue))
 
-        ' unticking All unticks every portfolio: nothing to report on
+        ' unticking All unticks every portfolio; then Side alone
         CType(f.lstPF, CheckedListBox).SetItemChecked(0, False)
         Assert.False(f.lstPF.GetItemChecked(1))
         CType(f.lstPF, CheckedListBox).SetItemChecked(2, True)
