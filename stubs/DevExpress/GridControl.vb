@@ -214,6 +214,18 @@ Namespace DevExpress.XtraGrid
             If Owner.MainView IsNot Nothing Then Owner.SyncFocus(Owner.MainView)
         End Sub
 
+        ''' <summary>
+        ''' Mono's DataGridView can fail painting a row while RowCount is being replaced under a
+        ''' nested message loop (a message box); that paint is skipped and done again.
+        ''' </summary>
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            Try
+                MyBase.OnPaint(e)
+            Catch ex As NullReferenceException
+                BeginInvoke(New MethodInvoker(AddressOf Invalidate))
+            End Try
+        End Sub
+
         Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
             Dim k As Keys = keyData And Keys.KeyCode
             If (k = Keys.Enter OrElse k = Keys.F2) AndAlso (keyData And (Keys.Control Or Keys.Alt)) = 0 Then

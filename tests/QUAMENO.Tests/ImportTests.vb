@@ -38,11 +38,10 @@ Public Class ImportTests
         xF.cmbCurrency.SelectedIndex = 0
         xF.cmbCurrencyList.EditValue = 2L
         xF.SimpleButton1.PerformClick()
-        XtraMessageBox.Answers.Enqueue(DialogResult.OK)
         Dim xAsked As New List(Of String)
-        WithDialogs(Sub(f) xAsked.Add(AnswerMsgBox(f, "Yes")), Sub() xF.SimpleButton2.PerformClick())
-        Assert.Equal({"Symbol ""AAA"" already exists, overwrite?"}, xAsked.ToArray)
-        Assert.Equal("Import completed", XtraMessageBox.Shown.Last)
+        WithDialogs(Sub(f) xAsked.Add(AnswerMsgBox(f, If(xAsked.Count = 0, "Yes", "OK"))), Sub() xF.SimpleButton2.PerformClick())
+        Assert.Equal({"Symbol ""AAA"" already exists, overwrite?", "Import completed"}, xAsked.ToArray)
+        Assert.True(xMain.Visible)
         Assert.Equal("AAA:Alpha Inc:2:3:2:7|BBB:Beta Corp:2:3:2:0|CCC:Gamma Fund:2:3:2:0", Securities())
         Assert.Equal("BBB", Scalar("SELECT SymbolY FROM tblSecurity WHERE Symbol='BBB'"))
         Assert.False(xF.Visible)

@@ -30,23 +30,32 @@ Public Class SecurityTests
     ''' to onDialog once.
     ''' </summary>
     Private Shared Sub WithNestedDialogs(ByVal onDialog As Action(Of Form), ByVal body As Action)
+        ' a timer does not tick again while its own tick runs, so each dialog being handled gets a
+        ' timer of its own for the dialogs it opens
         Dim xBusy As New HashSet(Of Form)
-        Dim xTimer As New Timer With {.Interval = 100}
-        AddHandler xTimer.Tick, Sub()
-                                    Dim xF As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(o) o.Modal AndAlso o.Visible AndAlso Not xBusy.Contains(o))
-                                    If xF Is Nothing Then Exit Sub
-                                    xBusy.Add(xF)
-                                    Try
-                                        onDialog(xF)
-                                    Finally
-                                        xBusy.Remove(xF)
-                                    End Try
-                                End Sub
-        xTimer.Start()
+        Dim xNew As Func(Of Timer) = Nothing
+        xNew = Function()
+                   Dim xTimer As New Timer With {.Interval = 100}
+                   AddHandler xTimer.Tick, Sub()
+                                               Dim xF As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(o) o.Modal AndAlso o.Visible AndAlso Not xBusy.Contains(o))
+                                               If xF Is Nothing Then Exit Sub
+                                               xBusy.Add(xF)
+                                               Dim xInner As Timer = xNew()
+                                               Try
+                                                   onDialog(xF)
+                                               Finally
+                                                   xInner.Dispose()
+                                                   xBusy.Remove(xF)
+                                               End Try
+                                           End Sub
+                   xTimer.Start()
+                   Return xTimer
+               End Function
+        Dim xOuter As Timer = xNew()
         Try
             body()
         Finally
-            xTimer.Dispose()
+            xOuter.Dispose()
         End Try
     End Sub
 
