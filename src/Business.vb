@@ -155,14 +155,14 @@ Public Module Business
 
         Dim i As Integer = 0
         For Each r As DataRow In xdt.Rows
-            If i > 5 Then
+            If i >= 5 Then
                 SwMsgI("You have more then 5 messages.Please check Message List Form")
                 Exit Sub
             End If
             Try
 
                 For Each x As DevExpress.XtraBars.Alerter.AlertForm In fMain.AlertControl1.AlertFormList
-                    If x.Info.Text = r("Msg") Then GoTo NextMessage
+                    If x.Info.Caption = r("Msg") Then GoTo NextMessage
                 Next
                 fMain.AlertControl1.Show(fMain.FindForm, r("Msg"), "", String.Empty, Nothing, r("MsgID"))
             Catch ex As Exception

@@ -349,4 +349,78 @@ Public Class SecurityTests
         Assert.Equal(0, f.gv.DataRowCount)
         xMain.Close()
     End Sub
+
+    Private Shared Function LayoutItem(ByVal xMain As fMain, ByVal caption As String) As DevExpress.XtraBars.BarItem
+        Return xMain.mnuLayout.ItemLinks.Cast(Of DevExpress.XtraBars.BarItemLink).Select(Function(l) l.Item).First(Function(i) i.Caption = caption)
+    End Function
+
+    ''' <summary>Answers the program's MsgBox with Yes and its InputBox with the text.</summary>
+    Private Shared Sub AnswerBox(ByVal d As Form, ByVal text As String)
+        Dim xAll As New List(Of Control)
+        Dim xAdd As Action(Of Control) = Sub(c)
+                                              xAll.Add(c)
+                                              For Each xC As Control In c.Controls
+                                                  xAdd(xC)
+                                              Next
+                                          End Sub
+        xAdd(d)
+        Dim xText As TextBox = xAll.OfType(Of TextBox).FirstOrDefault
+        If xText IsNot Nothing Then xText.Text = text
+        xAll.OfType(Of Button).First(Function(b) {"Yes", "OK"}.Contains(b.Text.Replace("&", ""))).PerformClick()
+    End Sub
+
+    Private Shared Function Layout(ByVal f As fSecurityList) As String
+        Return String.Join(" ", f.colPrice.Width, f.colNote.Visible, f.colSymbol.VisibleIndex, f.colSymbol.SortOrder)
+    End Function
+
+    ''' <summary>
+    ''' Layout menu of the security list: Save as stores the grid's layout under a name, choosing it
+    ''' restores column width, visibility, order and sort, Reset returns to the form's own layout,
+    ''' Default applies it when the list opens, Delete removes it in fGrdLyt.
+    ''' </summary>
+    <Fact>
+    Public Sub GridLayoutsAreSavedChosenDefaultedResetAndDeleted()
+        Dim xMain As fMain = OpenMain()
+        AddSecurities()
+        Dim f As fSecurityList = OpenList(xMain)
+        Assert.Equal({"Reset", "Default", "Save as", "Delete"}, xMain.mnuLayout.ItemLinks.Cast(Of DevExpress.XtraBars.BarItemLink).Select(Function(l) l.Item.Caption))
+        Dim xOwn As String = Layout(f)
+        f.colPrice.Width = 150
+        f.colNote.Visible = False
+        f.colSymbol.VisibleIndex = 0
+        f.colSymbol.SortOrder = DevExpress.Data.ColumnSortOrder.Descending
+        Dim xWide As String = Layout(f)
+        Assert.Equal("150 False 0 Descending", xWide)
+        WithDialogs(Sub(d) AnswerBox(d, "Wide"), Sub() LayoutItem(xMain, "Save as").PerformClick())
+        Assert.Equal("fSecurityList grd 0", Scalar("SELECT Frm || ' ' || Grd || ' ' || Def FROM sysGrdLyt WHERE UserLabel='Wide'").ToString)
+        Assert.Equal("BBB", f.gv.GetRowCellValue(0, f.colSymbol))
+
+        LayoutItem(xMain, "Reset").PerformClick()
+        Assert.Equal(xOwn, Layout(f))
+        Assert.Equal("AAA", f.gv.GetRowCellValue(0, f.colSymbol))
+        LayoutItem(xMain, "Wide").PerformClick()
+        Assert.Equal(xWide, Layout(f))
+
+        XtraMessageBox.Answers.Enqueue(DialogResult.Yes)
+        XtraMessageBox.Answers.Enqueue(DialogResult.OK)
+        LayoutItem(xMain, "Default").PerformClick()
+        Assert.Equal("Layout set as default!", XtraMessageBox.Shown.Last)
+        Assert.True(CBool(Scalar("SELECT Def FROM sysGrdLyt WHERE UserLabel='Wide'")))
+        f.Close()
+        f = OpenList(xMain)
+        Assert.Equal(xWide, Layout(f))
+
+        Dim xListed As String = ""
+        WithNestedDialogs(Sub(d)
+                              Dim xL As fGrdLyt = d
+                              xListed = xL.Lst.Text
+                              XtraMessageBox.Answers.Enqueue(DialogResult.Yes)
+                              XtraMessageBox.Answers.Enqueue(DialogResult.OK)
+                              xL.cmdSil.PerformClick()
+                              xL.Close()
+                          End Sub, Sub() LayoutItem(xMain, "Delete").PerformClick())
+        Assert.Equal("Wide", xListed)
+        Assert.Equal(0L, Scalar("SELECT count(*) FROM sysGrdLyt"))
+        xMain.Close()
+    End Sub
 End Class

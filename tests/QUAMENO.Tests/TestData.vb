@@ -19,6 +19,9 @@ Friend Module TestData
         For Each xF As Form In Application.OpenForms.Cast(Of Form).ToList
             xF.Dispose()
         Next
+        ' The last test's drawing objects are finalized here, not while the next one draws.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         Dim xFile As String = Path.Combine(Path.GetTempPath(), "quameno-tests", Guid.NewGuid.ToString("N"), "Test.quameno")
         Directory.CreateDirectory(Path.GetDirectoryName(xFile))
         Using xCnn As New SQLite.SQLiteConnection("data source=" & xFile)
