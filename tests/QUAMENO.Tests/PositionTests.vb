@@ -362,7 +362,7 @@ Public Class PositionTests
     <Fact>
     Public Sub PrintPreviewsTheGridShown()
         Dim xF As fPosition = OpenPosition()
-        Dim xPreviews = Function() Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Name = "PrintPreview").ToList()
+        Dim xPreviews = Function() Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Name = "PrintPreview" AndAlso Not f.IsDisposed).ToList()
         xF.btnPrint.PerformClick()
         Pump()
         Dim xP1 = xPreviews().Single()

@@ -294,7 +294,7 @@ Public Class StatementTests
 
     ''' <summary>The stand-in's print previews that are open.</summary>
     Private Shared Function Previews() As List(Of Form)
-        Return Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name = "PrintPreview").ToList
+        Return Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name = "PrintPreview" AndAlso Not x.IsDisposed).ToList
     End Function
 
     ''' <summary>The colour the grid draws a cell's text with (read from the row's formatting).</summary>

@@ -15,10 +15,29 @@ Friend Module TestData
         End Get
     End Property
 
+    ReadOnly xUIErrors As New List(Of Exception)
+    Dim xHooked As Boolean
+
+    ''' <summary>
+    ''' Without Application.Run, Mono leaves a closed message box as the thread's main form, and a
+    ''' drop-down created later fails on it; that one error is passed over. Any other error of the
+    ''' UI thread fails the next test (Mono would otherwise end the process on it).
+    ''' </summary>
+    Private Sub HookUIErrors()
+        If xHooked Then Assert.Empty(xUIErrors) : Exit Sub
+        xHooked = True
+        AddHandler Application.ThreadException, Sub(s, e)
+                                                     Dim xOd = TryCast(e.Exception, ObjectDisposedException)
+                                                     If xOd Is Nothing OrElse Not xOd.ObjectName.EndsWith("MessageBoxForm") Then xUIErrors.Add(e.Exception)
+                                                 End Sub
+    End Sub
+
     Public Function NewDataFile() As String
+        HookUIErrors()
         For Each xF As Form In Application.OpenForms.Cast(Of Form).ToList
             xF.Dispose()
         Next
+        Pump()
         ' The last test's drawing objects are finalized here, not while the next one draws.
         GC.Collect()
         GC.WaitForPendingFinalizers()
