@@ -696,6 +696,17 @@ checkAgain:
     End Function
 
     ''' <summary>
+    ''' A command on cnnO whose values are bound to @p0, @p1, ... in order (Nothing is NULL).
+    ''' </summary>
+    Public Function SwCmd(ByVal sql As String, ByVal ParamArray vals() As Object) As SQLite.SQLiteCommand
+        Dim c As New SQLite.SQLiteCommand(sql, cnnO)
+        For i As Integer = 0 To vals.Length - 1
+            c.Parameters.AddWithValue("@p" & i, If(vals(i) Is Nothing, DBNull.Value, vals(i)))
+        Next
+        Return c
+    End Function
+
+    ''' <summary>
     ''' Returns Nothing when the query fails, so callers must check before reading Rows.
     ''' </summary>
     Public Function ExecSqlDT(ByVal sql As String) As DataTable

@@ -185,18 +185,14 @@ Partial Public Class fMain
 
     ''' <summary>Runs one statement inside tx; values become @p0, @p1, ... (Nothing = NULL).</summary>
     Private Sub dlExec(ByVal tx As SQLite.SQLiteTransaction, ByVal sql As String, ByVal ParamArray values() As Object)
-        Using cmd As New SQLite.SQLiteCommand(sql, cnnO)
+        Using cmd As SQLite.SQLiteCommand = SwCmd(sql, values)
             cmd.Transaction = tx
-            For i As Integer = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, If(values(i) Is Nothing, DBNull.Value, values(i)))
-            Next
             cmd.ExecuteNonQuery()
         End Using
     End Sub
 
     Private Function dlSourceID(ByVal name As String) As Integer
-        Using cmd As New SQLite.SQLiteCommand("Select SourceID from tblSource where SourceName=@p0", cnnO)
-            cmd.Parameters.AddWithValue("@p0", name)
+        Using cmd As SQLite.SQLiteCommand = SwCmd("Select SourceID from tblSource where SourceName=@p0", name)
             Return Sw.cIntX(cmd.ExecuteScalar())
         End Using
     End Function

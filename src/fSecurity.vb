@@ -487,32 +487,21 @@ Public Class fSecurity
 
 #Region "SQL WITH PARAMETERS"
 
-    ''' <summary>
-    ''' A command on Sw.cnnO whose values are bound to @p0, @p1, ... in order.
-    ''' </summary>
-    Private Function Cmd(ByVal sql As String, ByVal vals() As Object) As SQLite.SQLiteCommand
-        Dim c As New SQLite.SQLiteCommand(sql, Sw.cnnO)
-        For i As Integer = 0 To vals.Length - 1
-            c.Parameters.AddWithValue("@p" & i, vals(i))
-        Next
-        Return c
-    End Function
-
     Private Sub ExecP(ByVal sql As String, ByVal ParamArray vals() As Object)
-        Using c As SQLite.SQLiteCommand = Cmd(sql, vals)
+        Using c As SQLite.SQLiteCommand = Sw.SwCmd(sql, vals)
             c.ExecuteNonQuery()
         End Using
     End Sub
 
     Private Function ScalarP(ByVal sql As String, ByVal ParamArray vals() As Object) As Object
-        Using c As SQLite.SQLiteCommand = Cmd(sql, vals)
+        Using c As SQLite.SQLiteCommand = Sw.SwCmd(sql, vals)
             Return c.ExecuteScalar()
         End Using
     End Function
 
     Private Function DTP(ByVal sql As String, ByVal ParamArray vals() As Object) As DataTable
         Dim dt As New DataTable
-        Using c As SQLite.SQLiteCommand = Cmd(sql, vals)
+        Using c As SQLite.SQLiteCommand = Sw.SwCmd(sql, vals)
             Using rdr As SQLite.SQLiteDataReader = c.ExecuteReader()
                 dt.Load(rdr)
             End Using
