@@ -321,6 +321,7 @@ Partial Public Class fImportTransactions
                 If preOtherFee = "" Then preOtherFee = "0"
                 If preAci = "" Then preAci = "0"
                 If preTaxWithHeld = "" Then preTaxWithHeld = "0"
+                If preAmount = "" Then preAmount = "0"
 
                 ' carpan is the per-action multiplier from CarpanKontrol. Example: price 12.5 ×
                 ' quantity 10 × 1 gives 125.

@@ -9,11 +9,12 @@ Partial Public Class fRep
     Private Sub btnSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSearch.Click
         Try
             If tEnd.Text.Equals("") Then Sw.SwMsgE("Please type parameters!") : Exit Sub
+            Dim sDate As Date
             If Not tStart.Text.Equals("") And Not tEnd.Text.Equals("") Then
                 If tStart.EditValue = tEnd.EditValue Then Sw.SwMsgE("Please select different dates!") : Exit Sub
                 ' Both snapshot dates are read from tblH so the order check compares real dates
                 ' rather than snapshot ids.
-                Dim sDate As Date = Convert.ToDateTime(Sw.ExecSqlScalar("Select HDate from tblH where HID=" & tStart.EditValue))
+                sDate = Convert.ToDateTime(Sw.ExecSqlScalar("Select HDate from tblH where HID=" & tStart.EditValue))
                 Dim eDate As Date = Convert.ToDateTime(Sw.ExecSqlScalar("Select HDate from tblH where HID=" & tEnd.EditValue))
                 ' Equal dates are also rejected here, since the range must have a start strictly
                 ' before its end.
@@ -38,7 +39,7 @@ Partial Public Class fRep
                         tPPUCG.EditValue = 0
                         StartDate = Sw.ExecSqlScalar("Select min(TDate) from tblTransaction")
                     Else
-                        StartDate = Sw.SqlTar(tStart.GetColumnValue("HDate"))
+                        StartDate = Sw.SqlTar(sDate)
                         cotPF = 0
                         ' This count includes item 0, which SelPFs and SelPFnames never pass on.
                         For r As Integer = 0 To lstPF.ItemCount - 1

@@ -263,6 +263,7 @@ Namespace DevExpress.XtraGrid
         Private _initCount As Integer
         Private _mouseDownWasCurrent As Boolean
         Private _footerRowHandled As New HashSet(Of Integer)
+        Private ReadOnly _errorCells As New List(Of DataGridViewCell)
 
         Public Event ButtonClick As NavigatorButtonClickEventHandler
 
@@ -313,7 +314,6 @@ Namespace DevExpress.XtraGrid
             AddHandler Surface.Click, AddressOf Surface_Click
             AddHandler Surface.MouseDown, AddressOf Surface_MouseDown
             AddHandler Surface.Scroll, AddressOf Surface_Scroll
-            AddHandler Surface.CellErrorTextNeeded, AddressOf Surface_CellErrorTextNeeded
             AddHandler _footer.Paint, AddressOf Footer_Paint
         End Sub
 
@@ -501,6 +501,7 @@ Namespace DevExpress.XtraGrid
         End Property
 
         Friend Sub InvalidateGrid()
+            ShowColumnErrors()
             Surface.Invalidate()
             _footer.Invalidate()
         End Sub
@@ -613,6 +614,7 @@ Namespace DevExpress.XtraGrid
             Finally
                 Syncing -= 1
             End Try
+            ShowColumnErrors()
             _navigator.UpdateText()
         End Sub
 
@@ -782,13 +784,31 @@ Namespace DevExpress.XtraGrid
             End Try
         End Sub
 
-        Private Sub Surface_CellErrorTextNeeded(ByVal sender As Object, ByVal e As DataGridViewCellErrorTextNeededEventArgs)
-            Dim d As ColumnView.DisplayRow = RowAt(e.RowIndex)
-            Dim c As GridColumn = ColumnAt(e.ColumnIndex)
-            If d Is Nothing OrElse c Is Nothing Then Return
-            If d.Handle = View.FocusedRowHandle AndAlso (d.Kind = ColumnView.RowKind.Data OrElse d.Kind = ColumnView.RowKind.NewItem) Then
-                e.ErrorText = View.GetColumnError(c)
+        ''' <summary>Sets the focused row's column errors as its surface cells' ErrorText and clears them elsewhere (Mono never raises CellErrorTextNeeded).</summary>
+        Private Sub ShowColumnErrors()
+            If _errorCells.Count > 0 Then
+                ' Mono hides an error icon's tooltip only while the icon is there: hide it before the icons go
+                Dim hideTip As Reflection.MethodInfo = GetType(DataGridView).GetMethod("MouseLeftErrorIcon", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                If hideTip IsNot Nothing Then hideTip.Invoke(Surface, New Object() {Nothing})
             End If
+            For Each cell As DataGridViewCell In _errorCells
+                Try
+                    cell.ErrorText = ""
+                Catch
+                End Try
+            Next
+            _errorCells.Clear()
+            If View Is Nothing Then Return
+            Dim r As Integer = DisplayIndexOf(View.FocusedRowHandle)
+            Dim d As ColumnView.DisplayRow = RowAt(r)
+            If d Is Nothing OrElse r >= Surface.RowCount OrElse Not (d.Kind = ColumnView.RowKind.Data OrElse d.Kind = ColumnView.RowKind.NewItem) Then Return
+            For c As Integer = 0 To Surface.Columns.Count - 1
+                Dim t As String = View.GetColumnError(ColumnAt(c))
+                If Not String.IsNullOrEmpty(t) Then
+                    Surface(c, r).ErrorText = t
+                    _errorCells.Add(Surface(c, r))
+                End If
+            Next
         End Sub
 
         Private Shared Function HAlign(ByVal ap As DevExpress.Utils.AppearanceObject) As String

@@ -119,7 +119,7 @@ Public Class ImportTests
     ''' <summary>
     ''' A ';' separated, quoted CSV imported from the transactions window: columns mapped, status,
     ''' lot and rate filled, the file's actions mapped in fActMap; the rows go to the portfolio with
-    ''' amounts computed per action, an unknown symbol becomes a security, balances are recalculated.
+    ''' amounts computed per action (an empty Amount cell too), an unknown symbol becomes a security, balances are recalculated.
     ''' </summary>
     <Fact>
     Public Sub ImportTransactionsFromCsv()
@@ -129,7 +129,7 @@ Public Class ImportTests
             """Date"";""Action"";""Symbol"";""Description"";""Qty"";""Price"";""Amount"";""Comm"";""Cur""",
             """03/01/2024"";""DEP"";"""";""Cash in"";""0"";""0"";""1000"";""0"";""USD""",
             """03/15/2024"";""BUY"";""AAA"";"""";""10"";""12,5"";""0"";""1"";""USD""",
-            """04/02/2024"";""BUY"";""NEWCO"";""New Company"";""5"";""20"";""0"";""0"";""USD""",
+            """04/02/2024"";""BUY"";""NEWCO"";""New Company"";""5"";""20"";"""";""0"";""USD""",
             """04/10/2024"";""SELL"";""aaa"";"""";""4"";""15"";""0"";""1"";""USD""", ""}))
         xMain.bbiTransaction.PerformClick()
         Pump()

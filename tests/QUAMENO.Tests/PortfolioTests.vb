@@ -92,6 +92,8 @@ Public Class PortfolioTests
         AddRow(f.grd, "Portfolio", "Retirement", "lnkCurID", 1)
         AddRow(f.grd, "Portfolio", "Retirement", "lnkCurID", 2)
         Assert.Equal("Duplicate Portfolio name!", f.gv.GetColumnError(f.colPortfolio))
+        ' the reason shows on the screen: the refused row's Portfolio cell carries the error mark
+        Assert.Equal("Duplicate Portfolio name!", f.grd.Controls.OfType(Of DataGridView).Single.CurrentRow.Cells.Cast(Of DataGridViewCell).Single(Function(c) c.OwningColumn.Tag Is f.colPortfolio).ErrorText)
         AddRow(f.grd, "Portfolio", "Trading", "lnkCurID", Nothing)
         Assert.Equal("Currency field is required!", f.gv.GetColumnError(f.collnkCurID))
         AddRow(f.grd, "Portfolio", "", "lnkCurID", 2)

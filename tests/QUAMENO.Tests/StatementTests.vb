@@ -172,9 +172,9 @@ Public Class StatementTests
     Public Sub StatementOfOnePortfolio()
         Dim f As fRep = OpenStatements(Sub()
                                            MainScenario()
-                                           ' Side: 2000 cash in both snapshots; 700 in and out again in the period
+                                           ' Side: 2000 cash in both snapshots, deposited on the start snapshot's day; 700 in and out again in the period
                                            Sw.ExecSql("INSERT INTO tblPortFolio (PFID, Portfolio, lnkCurID) VALUES (2, 'Side', 1)")
-                                           Trans(2, "2023-12-20", 3, 0, 0, 0, 0, 2000)
+                                           Trans(2, "2024-01-01", 3, 0, 0, 0, 0, 2000)
                                            Trans(2, "2024-01-12", 3, 0, 0, 0, 0, 700)
                                            Trans(2, "2024-01-13", 4, 0, 0, 0, 0, -700)
                                            For Each xHID In New Long() {1, 2}
