@@ -798,7 +798,7 @@ Namespace DevExpress.XtraGrid
                 End Try
             Next
             _errorCells.Clear()
-            If View Is Nothing Then Return
+            If View Is Nothing OrElse Not View.HasColumnErrors Then Return
             Dim r As Integer = DisplayIndexOf(View.FocusedRowHandle)
             Dim d As ColumnView.DisplayRow = RowAt(r)
             If d Is Nothing OrElse r >= Surface.RowCount OrElse Not (d.Kind = ColumnView.RowKind.Data OrElse d.Kind = ColumnView.RowKind.NewItem) Then Return
