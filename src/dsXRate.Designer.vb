@@ -684,8 +684,8 @@ Public Class dsXRate
             MyBase.Columns.Add(Me.columnPriceS)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnXRID}, true))
             Me.columnXRID.AutoIncrement = true
-            Me.columnXRID.AutoIncrementSeed = 1
-            Me.columnXRID.AutoIncrementStep = 31
+            Me.columnXRID.AutoIncrementSeed = -1
+            Me.columnXRID.AutoIncrementStep = -1
             Me.columnXRID.AllowDBNull = false
             Me.columnXRID.Unique = true
             Me.columnXR.AllowDBNull = false
