@@ -84,6 +84,9 @@ Public Class fActMap
                 ' handler alone commits and saves.
                 e.Handled = True
                 Me.Validate()
+                xValid = False
+                gv.PostEditor()
+                gv.UpdateCurrentRow()
                 If xValid Then
                     Me.TblActMapBindingSource.EndEdit()
                     Me.TblActMapTableAdapter.Update(Me.DsActMap)
