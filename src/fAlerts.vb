@@ -16,7 +16,7 @@ Public Class fAlerts
 
     Private Sub gv_RowCellStyle(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs) Handles gv.RowCellStyle
         ' This shades the auto-filter row's cells.
-        If e.RowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then e.Appearance.BackColor = Color.LightBlue
+        If e.RowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle Then e.Appearance.BackColor = Color.LightBlue
     End Sub
     Private Sub grd_EmbeddedNavigator_ButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.NavigatorButtonClickEventArgs) Handles grd.EmbeddedNavigator.ButtonClick
         ' This must match the hint set on the custom button in Load.
@@ -59,7 +59,7 @@ Public Class fAlerts
             Dim MsgID As Long
 
             ' The auto-filter row has no MsgID, so deleting from it is refused.
-            If gv.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
+            If gv.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle Then
                 Sw.SwMsgE("Filter row!")
             Else
                 MsgID = CLng(gv.GetFocusedRowCellValue(colMsgID))
