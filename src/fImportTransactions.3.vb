@@ -245,6 +245,7 @@ Partial Public Class fImportTransactions
                     ' Matches the symbol exactly or case-insensitively. A result of 0 is taken
                     ' below as not found.
                     xSID = ExecSqlScalar("SELECT SID From TblSecurity where Symbol='" & Replace(xSymbolT, "'", "''") & "' or UPPER(Symbol)='" & Replace(UCase(xSymbolT), "'", "''") & "'")
+                    If xSID = 0 And xSymbolT.Length > 10 Then xSID = ExecSqlScalar("SELECT SID From TblSecurity where Symbol='" & Replace(Strings.Left(xSymbolT, 10), "'", "''") & "'")
                 End If
 
                 If cmbDescription.SelectedIndex >= 0 Then xDesc = CStr(ROW.Cells(cmbDescription.SelectedIndex).Value) Else xDesc = ""
