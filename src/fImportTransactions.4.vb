@@ -278,8 +278,11 @@ Partial Public Class fImportTransactions
                 ElseIf Sw.Dcount("*", "TblTransImportTemp", "[Name]='" & xName.ToString.Replace("'", "") & "'") > 0 Then
                     Select Case XtraMessageBox.Show("Name exists!Override?", xAppTitle, MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
                         Case Windows.Forms.DialogResult.Yes
-                            ' On Yes the old header row is removed, and the new one is inserted
-                            ' below under the same name.
+                            ' On Yes the old header row and its detail rows are removed, and the new
+                            ' one is inserted below under the same name.
+                            Using xCmd As SQLite.SQLiteCommand = Sw.SwCmd("Delete from tblTransImportTempD where lnkID in (Select ID from TblTransImportTemp where [Name]=@p0)", xName.ToString.Replace("'", ""))
+                                xCmd.ExecuteNonQuery()
+                            End Using
                             Sw.ExecSql("Delete from TblTransImportTemp where [Name]='" & xName.ToString.Replace("'", "") & "'")
                             Exit Do
                         ' No asks for another name, and Cancel aborts without saving.
