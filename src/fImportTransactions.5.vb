@@ -95,11 +95,12 @@ Partial Public Class fImportTransactions
         Try
             ' With no portfolio selected, there is nothing to recalculate.
             If Sw.cIntX(cmbPortfolio.EditValue) = 0 Then Exit Sub
-            ' Balances are recalculated first, then share counts. Any error is ignored, so a
-            ' failed refresh leaves the figures as they were without telling the user.
+            ' Balances are recalculated first, then share counts. Any error is reported to the
+            ' user, so a failed refresh is not mistaken for current figures.
             fTransaction.CalculateBalances(cmbPortfolio.EditValue, 0, False)
             fTransaction.CalculateShares(cmbPortfolio.EditValue, 0)
         Catch ex As Exception
+            Sw.SwHata(ex)
         End Try
     End Sub
     ''' <summary>
