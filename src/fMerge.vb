@@ -40,7 +40,7 @@ Public Class fMerge
                 .ShowHeader = True
             End With
         Catch ex As Exception
-
+            Sw.SwHata(ex)
         End Try
     End Sub
 End Class
