@@ -146,10 +146,10 @@ Partial Public Class fPosition
             ' Each preference that is empty, or missing because no row exists, keeps its default
             ' above.
             If DTT.Rows.Count > 0 Then
-                If Not DTT.Rows(0).Item(0).Equals("") Then DateOrder = DTT.Rows(0).Item(0)
-                If Not DTT.Rows(0).Item(1).Equals("") Then DateFormat = DTT.Rows(0).Item(1)
-                If Not DTT.Rows(0).Item(2).Equals("") Then DateSeparator = DTT.Rows(0).Item(2)
-                If Not DTT.Rows(0).Item(3).Equals("") Then DateYear = DTT.Rows(0).Item(3)
+                If Not DTT.Rows(0).Item(0).ToString.Equals("") Then DateOrder = DTT.Rows(0).Item(0)
+                If Not DTT.Rows(0).Item(1).ToString.Equals("") Then DateFormat = DTT.Rows(0).Item(1)
+                If Not DTT.Rows(0).Item(2).ToString.Equals("") Then DateSeparator = DTT.Rows(0).Item(2)
+                If Not DTT.Rows(0).Item(3).ToString.Equals("") Then DateYear = DTT.Rows(0).Item(3)
             End If
 
             ' In .NET date formats a bare "/" is replaced by the culture's separator. Escaping it
