@@ -16,8 +16,8 @@ Partial Public Class fPosition
             Sw.ExecSql(vSQL)
 
             ' A zero xHID means no snapshot is selected.
-            If xHID = 0 Then Exit Sub
-            If Sw.Dcount("*", "tblH", "HID=" & xHID) = 0 Then Exit Sub
+            If xHID = 0 Then FillAdapter() : Exit Sub
+            If Sw.Dcount("*", "tblH", "HID=" & xHID) = 0 Then FillAdapter() : Exit Sub
 
             ' The column lists of the insert and the select must stay in the same order, because
             ' values are matched by position, not by name.
@@ -191,6 +191,7 @@ Partial Public Class fPosition
                         Dim c As Color = ColorTranslator.FromHtml(vC)
                         Dim br As Brush = New Drawing2D.LinearGradientBrush(e.Bounds, c, c, 90.0F)
                         e.Graphics.FillRectangle(br, e.Bounds)
+                        br.Dispose()
                         ControlPaint.DrawBorder3D(e.Graphics, e.Bounds, Border3DStyle.RaisedInner)
                         ' Default painting is suppressed only when a colour was found, so types
                         ' without one keep the normal footer.
@@ -212,6 +213,7 @@ Partial Public Class fPosition
                         Dim c As Color = ColorTranslator.FromHtml(vC)
                         Dim br As Brush = New Drawing2D.LinearGradientBrush(e.Bounds, c, c, 90.0F)
                         e.Graphics.FillRectangle(br, e.Bounds)
+                        br.Dispose()
                         ControlPaint.DrawBorder3D(e.Graphics, e.Bounds, Border3DStyle.RaisedInner)
                         e.Handled = True
                     End If
@@ -241,9 +243,9 @@ Partial Public Class fPosition
     Private Sub gvPXS_CustomColumnDisplayText(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CustomColumnDisplayTextEventArgs) Handles gvPXS.CustomColumnDisplayText
         Try
             Dim gv As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(sender, DevExpress.XtraGrid.Views.Grid.GridView)
-            If gv.GetFocusedRowCellValue(colType2) Is Nothing Then Exit Sub
-            Dim vType As String = gv.GetFocusedRowCellValue(colType2)
-            ' The cash check uses the focused row's type, not the row being drawn.
+            If gv.GetRowCellValue(e.RowHandle, colType2) Is Nothing Then Exit Sub
+            Dim vType As String = gv.GetRowCellValue(e.RowHandle, colType2)
+            ' The cash check uses the type of the row being drawn.
             If vType.Equals("CASH") Then
                 ' This is a substring test on the list text, so any field name that appears inside
                 ' it matches, not only whole entries.
