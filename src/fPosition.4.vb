@@ -195,13 +195,15 @@ Tmm:
                         btnShowMe_Click(sender, Nothing)
                     End If
                 Case DevExpress.XtraEditors.NavigatorButtonType.Remove
-                    ' On Yes, the row is deleted in the database by its TID and e.Handled stays
-                    ' False, so the grid also removes it locally. On No, the grid's removal is
+                    ' On Yes, the row is deleted in the database by its TID and removed locally
+                    ' here, so the grid's own removal is suppressed. On No, the grid's removal is
                     ' cancelled.
                     If DevExpress.XtraEditors.XtraMessageBox.Show("Confirm Delete?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
                         Dim tmmID As Integer = CType(TblTargetsBindingSource.Current, System.Data.DataRowView)("TID")
                         TblTargetsTableAdapter.DeleteQuery(tmmID)
+                        TblTargetsBindingSource.RemoveCurrent()
                         DsTargets.AcceptChanges()
+                        e.Handled = True
                         btnShowMe_Click(sender, Nothing)
                     Else
                         e.Handled = True
@@ -327,6 +329,11 @@ Tmm:
             KalanSure = Business.AU_Time * 60
             Timer2.Enabled = True
         Catch ex As Exception
+            fMain.bsiDownload.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+            Timer2.Interval = Business.xMinuteFactor
+            KalanSure = Business.AU_Time * 60
+            Timer2.Enabled = True
+            Sw.SwHata(ex)
         End Try
     End Sub
 
@@ -338,7 +345,7 @@ Tmm:
             ' list, for example "'PF1','PF2'". The result is empty when none are checked.
             For i = 1 To lstPF.ItemCount - 1
                 If lstPF.GetItemChecked(i) = True Then
-                    SelPFstr = SelPFstr & "'" & lstPF.GetItemText(i) & "',"
+                    SelPFstr = SelPFstr & "'" & Replace(lstPF.GetItemText(i), "'", "''") & "',"
                 End If
             Next i
             If SelPFstr.Length > 0 Then SelPFstr = SelPFstr.Substring(0, SelPFstr.Length - 1)
