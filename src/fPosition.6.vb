@@ -34,7 +34,7 @@ Partial Public Class fPosition
         Dim strRet As String
         If KalanSure > 0 Then
             KalanSure -= 1
-            If KalanSure > 60 Then
+            If KalanSure >= 60 Then
                 Dim Dak As Long = KalanSure \ 60
                 Dim Sn As Long = KalanSure - (Dak * 60)
                 strRet = Dak.ToString & ":" & Strings.Right("0" & Sn.ToString, 2)
@@ -83,6 +83,7 @@ Partial Public Class fPosition
                         Dim Clr As Color = ColorTranslator.FromHtml(ColorStr)
                         Dim brush As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(e.Bounds, Clr, Clr, 90)
                         e.Graphics.FillRectangle(brush, e.Bounds)
+                        brush.Dispose()
                         ControlPaint.DrawBorder3D(e.Graphics, e.Bounds, Border3DStyle.RaisedInner)
                         e.Handled = True
                     End If
@@ -324,7 +325,7 @@ Partial Public Class fPosition
                         Dim GainP As Decimal = Gain / BaseCost * 100
                         ' Makes the sign follow the gain when the cost is negative, e.g. Gain -50
                         ' and BaseCost -1000 give 5, which is shown as -5.
-                        If Gain < 0 And GainP > 0 Then GainP = -GainP
+                        If (Gain < 0 And GainP > 0) Or (Gain > 0 And GainP < 0) Then GainP = -GainP
                         e.Info.DisplayText = String.Format("{0:n2} %", GainP)
                         If GainP < 0 Then e.Appearance.ForeColor = Color.Red
                     Else
