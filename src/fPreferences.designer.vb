@@ -926,7 +926,7 @@ Partial Class fPreferences
         'btnApply
         '
         Me.btnApply.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnApply.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnApply.DialogResult = System.Windows.Forms.DialogResult.None
         Me.btnApply.Enabled = False
         Me.btnApply.Location = New System.Drawing.Point(230, 380)
         Me.btnApply.Name = "btnApply"
