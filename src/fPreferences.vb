@@ -98,7 +98,7 @@ Public Class fPreferences
                     If Not row.Item("AU_Type").ToString.Equals("") Then rgAU_Type.SelectedIndex = row.Item("AU_Type") - 1
                     ' Market hours are read only for type 3. For the other types the editors keep
                     ' 00:00.
-                    If row.Item("AU_Type") = 3 Then
+                    If Not IsDBNull(row.Item("AU_Type")) AndAlso row.Item("AU_Type") = 3 Then
                         If Not row.Item("AU_Open").ToString.Equals("") Then AU_Open.EditValue = row.Item("AU_Open").ToString
                         If Not row.Item("AU_Close").ToString.Equals("") Then AU_Close.EditValue = row.Item("AU_Close").ToString
                     End If
@@ -151,7 +151,7 @@ Public Class fPreferences
 
     Private Sub btnOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOK.Click
         If SaveData() = False Then Exit Sub
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub btnApply_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnApply.Click
@@ -185,7 +185,7 @@ Public Class fPreferences
 
         If F_Time.Text = "12h (11:30 PM)" Then
             ' Example: 23:05 shows as "11:05 PM". Minutes are padded to two digits.
-            LabTime.Text = IIf(Now.Hour > 12, (Now.Hour.ToString - 12), Now.Hour.ToString) & ":" & IIf(Now.Minute < 10, "0" & Now.Minute.ToString, Now.Minute.ToString) & " " & IIf(Now.Hour >= 12, "PM", "AM")
+            LabTime.Text = IIf(Now.Hour > 12, (Now.Hour.ToString - 12), IIf(Now.Hour = 0, "12", Now.Hour.ToString)) & ":" & IIf(Now.Minute < 10, "0" & Now.Minute.ToString, Now.Minute.ToString) & " " & IIf(Now.Hour >= 12, "PM", "AM")
         Else
             ' Example: 9:05 shows as "09:05".
             LabTime.Text = IIf(Now.Hour < 10, "0" & Now.Hour.ToString, Now.Hour.ToString) & ":" & IIf(Now.Minute < 10, "0" & Now.Minute.ToString, Now.Minute.ToString)
