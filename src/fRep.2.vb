@@ -96,7 +96,7 @@ Partial Public Class fRep
     End Sub
     ''' <summary>
     ''' Both lookups are cleared first so a repeated call starts from an empty column list. Any
-    ''' error is swallowed, so a failure on tStart also leaves tEnd unfilled.
+    ''' error is passed on to the caller, so a failure on tStart also leaves tEnd unfilled.
     ''' </summary>
     Public Sub FillCombos()
         Try
@@ -121,6 +121,7 @@ Partial Public Class fRep
             tStart.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
             tEnd.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 #End Region
