@@ -211,6 +211,7 @@ Partial Public Class fRep
             Sq = Sq & ";Delete from tblR_Transfer where TrAmt=0 or TrAmt is null"
             Sw.ExecSql(Sq)
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
@@ -260,6 +261,7 @@ Partial Public Class fRep
             Sq = Sq & ";Delete from tblR_Int where IntAmt=0 or IntAmt is null"
             Sw.ExecSql(Sq)
         Catch ex As Exception
+            Throw
         End Try
 
     End Sub
