@@ -39,7 +39,7 @@ Partial Public Class fRep
         For i = 0 To dt.Rows.Count - 1
           ' The max date gets a midnight time appended, so this match depends on TDate being
           ' stored in that exact form.
-          nBal = Sw.cIntX(Sw.ExecSqlScalar("Select ShareBal from tblTransaction where TDate='" & Sw.SqlTar(dt(i)(2)) & " 00:00:00' and lnkSID=" & dt(i)(1) & " and lnkPFID=" & dt(i)(0)))
+          nBal = Sw.cIntX(Sw.ExecSqlScalar("Select ShareBal from tblTransaction where TDate='" & Sw.SqlTar(dt(i)(2)) & " 00:00:00' and lnkSID=" & dt(i)(1) & " and lnkPFID=" & dt(i)(0) & " order by OrderNo desc LIMIT 1"))
           ' A zero balance means the position is closed, so it gets no unrealised row.
           If nBal <> 0 Then
             Dim nPF, nPB, nACF, nCB As Decimal, sCur As String
@@ -72,6 +72,7 @@ Partial Public Class fRep
         Next i
       End If
     Catch ex As Exception
+      Sw.SwHata(ex)
 
     End Try
 
