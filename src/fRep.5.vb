@@ -39,6 +39,7 @@ Partial Public Class fRep
             Sw.ExecSql(sql)
 
         Catch ex As Exception
+            Sw.SwHata(ex)
         End Try
     End Sub
 
@@ -60,6 +61,7 @@ Partial Public Class fRep
             Sw.ExecSql(sql)
 
         Catch ex As Exception
+            Sw.SwHata(ex)
         End Try
     End Sub
 
@@ -79,6 +81,7 @@ Partial Public Class fRep
             sql &= ";Delete from tblR_OF where OFAmt=0 or OFAmt is null"
             Sw.ExecSql(sql)
         Catch ex As Exception
+            Sw.SwHata(ex)
         End Try
     End Sub
 
