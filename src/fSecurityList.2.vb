@@ -176,6 +176,7 @@ Partial Class fSecurityList
             Me.TblSecurityTableAdapter.Fill(Me.DsSecurity.tblSecurity)
             ComboData()
         Catch ex As Exception
+            Sw.SwHata(ex)
             Exit Try
         End Try
     End Sub
