@@ -157,6 +157,7 @@ Partial Public Class fSecurityList
                     If isLoaded("fTransaction") Then fTransaction.DataRefresh()
 
                 ElseIf e.Button.Tag = "DelSec" Then
+                    If gv.FocusedRowHandle = GridControl.NewItemRowHandle Then Call SwMsgE("Filter row!") : Exit Sub
                     xsid = gv.GetFocusedRowCellValue(colSID)
                     If Dcount("*", "tblTransaction", "lnkSID=" & xsid) > 0 Then
                         Call SwMsgE("You can't delete security.There are relational transactions.")
