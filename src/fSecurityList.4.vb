@@ -166,7 +166,7 @@ Partial Public Class fSecurityList
 
             SecListD &= "}"
         Catch ex As Exception
-
+            Sw.SwHata(ex)
         End Try
     End Sub
 
@@ -391,6 +391,8 @@ Partial Public Class fSecurityList
 
 
         Catch ex As Exception
+            fMain.bsiDownload.Caption = "Download failed: " & ex.Message
+            pStop_Click(sender, e)
         End Try
     End Sub
 
