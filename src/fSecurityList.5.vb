@@ -8,7 +8,7 @@ Partial Public Class fSecurityList
         ' text.
         If KalanSure > 0 Then
             KalanSure -= 1
-            If KalanSure > 60 Then
+            If KalanSure >= 60 Then
                 ' Splits the seconds into m:ss. For example, 125 gives 2 and 5, shown as "2:05".
                 NextMins = KalanSure \ 60
                 NextScnds = KalanSure - (NextMins * 60)
