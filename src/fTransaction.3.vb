@@ -8,8 +8,8 @@ Partial Public Class fTransaction
     Inherits DevExpress.XtraEditors.XtraForm
 
     Private Sub gv_CellValueChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles gv.CellValueChanged
-        ' Any exception ends the handler silently. Values already written stay set, and the steps
-        ' after the failing line are skipped.
+        ' Any exception ends the handler with a message. Values already written stay set, and the
+        ' steps after the failing line are skipped.
         Try
             ' SetRowCellValue raises CellValueChanged again. Writes made while this flag is set
             ' end here, so a write never starts a second round of fills.
@@ -55,6 +55,10 @@ Partial Public Class fTransaction
                     ' Description and price factor are read from the open lookup editor, so these
                     ' fills rely on the security being picked through that editor.
                     Dim look As DevExpress.XtraEditors.LookUpEdit = TryCast(gv.ActiveEditor, DevExpress.XtraEditors.LookUpEdit)
+                    If look Is Nothing Then
+                        xCellValueChangedStart = False
+                        Exit Sub
+                    End If
                     ' A description the user typed is kept. The lookup's description replaces it
                     ' only when the current cell is empty.
                     If Not xDescriptionDirty Then
@@ -82,6 +86,7 @@ Partial Public Class fTransaction
                                 If gv.GetRowCellValue(e.RowHandle, colQuantity) * gv.GetRowCellValue(e.RowHandle, colPrice) <> gv.GetRowCellValue(e.RowHandle, colAmount) Then
                                     Dim dlg As New fTransactionA
                                     dlg.ShowDialog()
+                                    dlg.Dispose()
 
                                     ' The recalculation type is read after the dialog closes and
                                     ' picks which value is derived. None leaves all three as
@@ -203,6 +208,8 @@ Partial Public Class fTransaction
                     xCellValueChangedStart = False
             End Select
         Catch ex As Exception
+            xCellValueChangedStart = False
+            Sw.SwHata(ex)
         End Try
     End Sub
 
