@@ -320,7 +320,7 @@ Partial Public Class fTransaction
                     xSID = cIntX(gv.GetFocusedRowCellValue(collnkSID))
                     ' The scroll position and handle are kept to restore the view after the
                     ' refill. The handle then points to whichever row now sits at that position.
-                    xGV = gv.GetVisibleIndex(gv.FocusedRowHandle)
+                    xGV = gv.TopRowIndex
                     xGV1 = gv.FocusedRowHandle
                     Me.Cursor = Cursors.WaitCursor
                     xGd.DeleteRow(xGd.FocusedRowHandle)
