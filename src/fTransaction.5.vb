@@ -16,7 +16,7 @@ Partial Public Class fTransaction
                 ' The name is wrapped in brackets so only exact field names match. "[Amount]"
                 ' matches, "[Base]" does not.
                 If "[Amount],[Balance],[AmountBase]".IndexOf("[" & e.Column.FieldName & "]") <> -1 Then
-                    If e.CellValue < 0 Then e.Appearance.ForeColor = Color.Red
+                    If IsNumeric(e.CellValue) AndAlso e.CellValue < 0 Then e.Appearance.ForeColor = Color.Red
 
 
                 End If
