@@ -24,6 +24,8 @@ Partial Public Class fTransaction
                     numQty = 0
                     numCost = 0
                     numCostB = 0
+                    numAvgCost = 0
+                    numAvgCostB = 0
                     If TransTab.Rows.Count > 0 Then
                         For j As Integer = 0 To TransTab.Rows.Count - 1
                             ' Rows with these actions leave the share balance unchanged.
@@ -146,6 +148,7 @@ Partial Public Class fTransaction
                 Next
             End If
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
