@@ -25,7 +25,7 @@ Partial Public Class fTransaction
                 DsTransaction.AcceptChanges()
                 ' Scroll position and focus are taken before the reload below, because the Fill
                 ' replaces every row in the grid.
-                Dim xTopRowVisibleIndex As Integer = gv.GetVisibleIndex(gv.FocusedRowHandle)
+                Dim xTopRowVisibleIndex As Integer = gv.TopRowIndex
                 Dim xFocusedRowHandle As Integer = gv.FocusedRowHandle
                 Dim xNewItemRow As Boolean = False
                 If gv.FocusedRowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
@@ -144,12 +144,13 @@ Partial Public Class fTransaction
                     End If
                 End If
             Case DevExpress.XtraEditors.NavigatorButtonType.Remove
-                ' The default button is No. On Yes, e.Handled stays unset, so the navigator still
-                ' does its own remove after the database row is deleted by TID.
+                ' The default button is No. On Yes, the database row is deleted by TID and the row
+                ' is taken out of the table here, so the navigator's own remove is skipped.
                 If DevExpress.XtraEditors.XtraMessageBox.Show("Confirm Delete?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                     Dim xTransactionID As Integer = TblTransactionBindingSource.Current("TID")
                     TblTransactionTableAdapter.DeleteQuery(xTransactionID)
-                    DsTransaction.AcceptChanges()
+                    DsTransaction.tblTransaction.Rows.Remove(CType(TblTransactionBindingSource.Current, DataRowView).Row)
+                    e.Handled = True
                     'enable fPosition warning after insert from section2
                     If isLoaded("fPosition") = True Then
                         fPosition.btnWarn.Visible = True
