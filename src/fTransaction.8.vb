@@ -226,8 +226,8 @@ Partial Public Class fTransaction
                 End If
                 ' Keeps the moved row in view and focused after the reload, which replaces the
                 ' grid rows.
-                If vi > 1 Then vi -= 1
-                If fh > 1 Then fh -= 1
+                If vi > 0 Then vi -= 1
+                If fh > 0 Then fh -= 1
                 If gv.RowCount >= vi Then
                     gv.TopRowIndex = vi
                     gv.FocusedRowHandle = fh
