@@ -27,7 +27,7 @@ Partial Public Class fTransaction
 
 
         Catch ex As Exception
-
+            Sw.SwHata(ex)
         End Try
     End Sub
 
@@ -52,6 +52,7 @@ Partial Public Class fTransaction
         Try
             Dim CF As New fMerge
             CF.ShowDialog()
+            CF.Dispose()
         Catch ex As Exception
 
         End Try
