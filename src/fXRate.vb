@@ -55,10 +55,10 @@ Public Class fXRate
             xSQL = "Select F_DateOrder,F_DateFormat,F_DateSeparator,F_YearFormat from sysPref"
             Dim dt As DataTable = ExecSqlDT(xSQL)
             If dt.Rows.Count > 0 Then
-                If Not dt.Rows(0)(0).Equals("") Then TDO = dt.Rows(0)(0)
-                If Not dt.Rows(0)(1).Equals("") Then TDF = dt.Rows(0)(1)
-                If Not dt.Rows(0)(2).Equals("") Then TDS = dt.Rows(0)(2)
-                If Not dt.Rows(0)(3).Equals("") Then TYF = dt.Rows(0)(3)
+                If Not dt.Rows(0)(0).ToString.Equals("") Then TDO = dt.Rows(0)(0)
+                If Not dt.Rows(0)(1).ToString.Equals("") Then TDF = dt.Rows(0)(1)
+                If Not dt.Rows(0)(2).ToString.Equals("") Then TDS = dt.Rows(0)(2)
+                If Not dt.Rows(0)(3).ToString.Equals("") Then TYF = dt.Rows(0)(3)
             End If
             ' In a .NET date format a bare "/" is replaced by the culture's separator, so escaping
             ' it keeps a literal slash.
@@ -465,6 +465,7 @@ Public Class fXRate
                     TblXRateTableAdapter.DeleteQuery(xXRID)
                     DsXRate.AcceptChanges()
                     TblXRateTableAdapter.Fill(DsXRate.tblXRate)
+                    OtherFormRefresh()
                     ' Scroll and focus are restored only if enough rows remain.
                     If gv.RowCount >= xTR Then
                         gv.TopRowIndex = xTR
@@ -687,8 +688,8 @@ Public Class fXRate
 
     ''' <summary>
     ''' This downloads every Yahoo Finance rate (empty symbol list), then pStop_Click restarts both
-    ''' timers and the countdown. An exception skips the restart, and Timer1 stays enabled, so it
-    ''' tries again after the same interval.
+    ''' timers and the countdown. An exception is reported, and pStop_Click is still called so the
+    ''' countdown starts again.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
@@ -701,6 +702,9 @@ Public Class fXRate
             fMain.bsiDownload.Caption = "Last update from Yahoo Finance : " & Today.ToShortDateString & " " & Now.ToLongTimeString
             pStop_Click(sender, e)
         Catch ex As Exception
+            fMain.bsiDownload.Caption = "Update from Yahoo Finance failed"
+            SwHata(ex)
+            pStop_Click(sender, e)
         End Try
     End Sub
 
