@@ -250,10 +250,10 @@ Public Class fXRateE
                     'old value for Y_Inverse
                     xPrev_InverseY = Y_Inverse.Checked
 
-                    If Not MyDT.Rows(0).Item("MS_PriceFactor").ToString.Equals("") = 1 Then
+                    If Not MyDT.Rows(0).Item("MS_PriceFactor").ToString.Equals("") Then
                         MS_PriceFactor.EditValue = MyDT.Rows(0).Item("MS_PriceFactor")
                     End If
-                    If Not MyDT.Rows(0).Item("Y_PriceFactor").ToString.Equals("") = 1 Then
+                    If Not MyDT.Rows(0).Item("Y_PriceFactor").ToString.Equals("") Then
                         Y_PriceFactor.EditValue = MyDT.Rows(0).Item("Y_PriceFactor")
                     End If
                 End If
@@ -490,8 +490,8 @@ Public Class fXRateE
             MyQ = MyQ & "Country=" & IIf(tCountry.Text.Equals(""), "null", "'" & tCountry.Text.Replace("'", "''") & "'") & ","
             MyQ = MyQ & "Description=" & IIf(tDescription.Text.Equals(""), "null", "'" & tDescription.Text.Replace("'", "''") & "'") & ","
             MyQ = MyQ & IIf(xUnit.Equals(""), "XRUSD=" & xXRUSD, xUnit) & ","
-            MyQ = MyQ & "MS_PriceFactor=" & MS_PriceFactor.EditValue.ToString.Replace(",", ".") & ","
-            MyQ = MyQ & "Y_PriceFactor=" & Y_PriceFactor.EditValue.ToString.Replace(",", ".") & ","
+            MyQ = MyQ & "MS_PriceFactor=" & SqlNumber(MS_PriceFactor.EditValue.ToString) & ","
+            MyQ = MyQ & "Y_PriceFactor=" & SqlNumber(Y_PriceFactor.EditValue.ToString) & ","
             MyQ = MyQ & "lnkSourceID=" & lnkSourceID.EditValue & ","
             MyQ = MyQ & "SymbolM=" & IIf(SymbolM.Text.Equals(""), "null", "'" & SymbolM.Text.Replace("'", "''") & "'") & ","
             MyQ = MyQ & "MS_Date=" & IIf(MS_Date.Text.Equals(""), "null", "'" & MS_Date.Text.Replace("'", "''") & "'") & ","
@@ -532,8 +532,8 @@ Public Class fXRateE
             MyQ = MyQ & IIf(tCountry.Text.Equals(""), "null", "'" & tCountry.Text.Replace("'", "''") & "'") & ","
             MyQ = MyQ & IIf(tDescription.Text.Equals(""), "null", "'" & tDescription.Text.Replace("'", "''") & "'") & ","
             MyQ = MyQ & tXRUSD.EditValue.ToString.Replace(",", ".") & ","
-            MyQ = MyQ & MS_PriceFactor.EditValue.ToString.Replace(",", ".") & ","
-            MyQ = MyQ & Y_PriceFactor.EditValue.ToString.Replace(",", ".") & ","
+            MyQ = MyQ & SqlNumber(MS_PriceFactor.EditValue.ToString) & ","
+            MyQ = MyQ & SqlNumber(Y_PriceFactor.EditValue.ToString) & ","
             MyQ = MyQ & lnkSourceID.EditValue & ","
             MyQ = MyQ & IIf(SymbolM.Text.Equals(""), "null", "'" & SymbolM.Text.Replace("'", "''") & "'") & ","
             MyQ = MyQ & IIf(MS_Date.Text.Equals(""), "null", "'" & MS_Date.Text.Replace("'", "''") & "'") & ","
