@@ -47,12 +47,12 @@ Partial Class fSecurityList
             ' With no sysPref row the defaults apply: "MM DD YY", "XX/XX/XX", "." and "4 Digit"
             ' give "MM.dd.yyyy".
             If dt.Rows.Count > 0 Then
-                ' Only an empty string keeps the default. Any other stored value replaces it, even
-                ' one that no Case below matches.
-                If Not dt.Rows(0).Item(0).Equals("") Then xDateOrder = dt.Rows(0).Item(0)
-                If Not dt.Rows(0).Item(1).Equals("") Then xDateFormat = dt.Rows(0).Item(1)
-                If Not dt.Rows(0).Item(2).Equals("") Then xDateSeparator = dt.Rows(0).Item(2)
-                If Not dt.Rows(0).Item(3).Equals("") Then xYearFormat = dt.Rows(0).Item(3)
+                ' Only an empty or null value keeps the default. Any other stored value replaces it,
+                ' even one that no Case below matches.
+                If Not dt.Rows(0).Item(0).ToString.Equals("") Then xDateOrder = dt.Rows(0).Item(0)
+                If Not dt.Rows(0).Item(1).ToString.Equals("") Then xDateFormat = dt.Rows(0).Item(1)
+                If Not dt.Rows(0).Item(2).ToString.Equals("") Then xDateSeparator = dt.Rows(0).Item(2)
+                If Not dt.Rows(0).Item(3).ToString.Equals("") Then xYearFormat = dt.Rows(0).Item(3)
             End If
             ' In .NET custom date formats a bare "/" is replaced by the culture's date separator,
             ' so it is escaped to "\/" to show a literal slash.

@@ -99,10 +99,10 @@ Partial Public Class fTransaction
             Dim Sql As String = "Select F_DateOrder,F_DateFormat,F_DateSeparator,F_YearFormat from sysPref"
             Dim Dt As DataTable = ExecSqlDT(Sql)
             If Dt.Rows.Count > 0 Then
-                If Not Dt.Rows(0).Item(0).Equals("") Then Ord = Dt.Rows(0).Item(0)
-                If Not Dt.Rows(0).Item(1).Equals("") Then Format = Dt.Rows(0).Item(1)
-                If Not Dt.Rows(0).Item(2).Equals("") Then Sep = Dt.Rows(0).Item(2)
-                If Not Dt.Rows(0).Item(3).Equals("") Then Year = Dt.Rows(0).Item(3)
+                If Not Dt.Rows(0).Item(0).ToString.Equals("") Then Ord = Dt.Rows(0).Item(0)
+                If Not Dt.Rows(0).Item(1).ToString.Equals("") Then Format = Dt.Rows(0).Item(1)
+                If Not Dt.Rows(0).Item(2).ToString.Equals("") Then Sep = Dt.Rows(0).Item(2)
+                If Not Dt.Rows(0).Item(3).ToString.Equals("") Then Year = Dt.Rows(0).Item(3)
             End If
             ' In .NET date patterns a bare "/" stands for the culture's date separator, so it is
             ' escaped here to always print a literal slash.

@@ -73,16 +73,16 @@ Public Class fXRateE
             SRecordset = Sw.ExecSqlDT(strsql)
             ' Only the first sysPref row is read; an empty column keeps the default above.
             If SRecordset.Rows.Count > 0 Then
-                If Not SRecordset.Rows(0).Item(0).Equals("") Then
+                If Not SRecordset.Rows(0).Item(0).ToString.Equals("") Then
                     xFormat = SRecordset.Rows(0).Item(0)
                 End If
-                If Not SRecordset.Rows(0).Item(1).Equals("") Then
+                If Not SRecordset.Rows(0).Item(1).ToString.Equals("") Then
                     xShow = SRecordset.Rows(0).Item(1)
                 End If
-                If Not SRecordset.Rows(0).Item(2).Equals("") Then
+                If Not SRecordset.Rows(0).Item(2).ToString.Equals("") Then
                     xSeparator = SRecordset.Rows(0).Item(2)
                 End If
-                If Not SRecordset.Rows(0).Item(3).Equals("") Then
+                If Not SRecordset.Rows(0).Item(3).ToString.Equals("") Then
                     xYear = SRecordset.Rows(0).Item(3)
                 End If
             End If
