@@ -82,6 +82,9 @@ Partial Public Class fImportTransactions
             ' The second button (No) is the default, so pressing Enter does not delete.
             If XtraMessageBox.Show("Confirm delete?", Business.xAppTitle, MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.No Then Exit Sub
 
+            Using xCmd As SQLite.SQLiteCommand = Sw.SwCmd("Delete from tblTransImportTempD where lnkID in (Select ID from TblTransImportTemp where [Name]=@p0)", cmbTemplate.Text.Replace("'", ""))
+                xCmd.ExecuteNonQuery()
+            End Using
             Dim myStr As String = "Delete from TblTransImportTemp where [Name]='" & cmbTemplate.Text.Replace("'", "") & "'"
             Sw.ExecSql(myStr)
             cmbTemplate.Properties.Columns.Clear()
