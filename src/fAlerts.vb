@@ -63,7 +63,7 @@ Public Class fAlerts
                 Sw.SwMsgE("Filter row!")
             Else
                 MsgID = CLng(gv.GetFocusedRowCellValue(colMsgID))
-                CurrentRowTopIndex = gv.GetVisibleIndex(gv.FocusedRowHandle)
+                CurrentRowTopIndex = gv.TopRowIndex
                 CurrentRowHandle = gv.FocusedRowHandle
 
                 ' Button2 is the default, so pressing Enter answers No and nothing is deleted.

@@ -49,7 +49,7 @@ Public Class fSecurityChanges
                 Exit Sub
             End If
             Dim ID As Long = CLng(gv.GetFocusedRowCellValue(colChangeID))
-            Dim gvFRI As Integer = gv.GetVisibleIndex(gv.FocusedRowHandle)
+            Dim gvFRI As Integer = gv.TopRowIndex
             Dim gvrfh As Integer = gv.FocusedRowHandle
             If DevExpress.XtraEditors.XtraMessageBox.Show("Confirm Delete?", "", _
                                                           MessageBoxButtons.YesNo, MessageBoxIcon.Question, _

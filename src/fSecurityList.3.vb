@@ -352,7 +352,7 @@ Partial Public Class fSecurityList
             xNewSymbol = ""
             ' The visible index restores the scroll position, and the handle restores focus, after
             ' the rows are reloaded.
-            FRH = gv.GetVisibleIndex(gv.FocusedRowHandle)
+            FRH = gv.TopRowIndex
             FocRow = gv.FocusedRowHandle
             fSecurity.pNR = True
             Dim fSecurityResult As System.Windows.Forms.DialogResult = fSecurity.ShowDialog
@@ -389,7 +389,7 @@ Partial Public Class fSecurityList
                 Call SwMsgE("You can't delete security.There are relational transactions.")
                 Exit Sub
             End If
-            FRH = gv.GetVisibleIndex(gv.FocusedRowHandle)
+            FRH = gv.TopRowIndex
             FocRow = gv.FocusedRowHandle
             If XtraMessageBox.Show("Confirm Delete?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question,
                                    MessageBoxDefaultButton.Button2) = DialogResult.Yes Then

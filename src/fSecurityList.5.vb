@@ -66,7 +66,7 @@ Partial Public Class fSecurityList
     ''' </summary>
     Public Sub UpdateCurrent(Optional ByVal Src As Integer = 1, Optional ByVal Tip As Integer = 1)
         Dim ExceptionMessageItem As System.Exception
-        Dim TV As Integer 'visible index of the focused row
+        Dim TV As Integer 'visible index of the top row
         Dim RH As Integer 'focused row handle
         Dim SIDs As String
         Dim r As Integer
@@ -76,7 +76,7 @@ Partial Public Class fSecurityList
 
         Try
             ' Saves the scroll and focus position so it can be put back after SecurityFormRefresh.
-            TV = gv.GetVisibleIndex(gv.FocusedRowHandle)
+            TV = gv.TopRowIndex
             RH = gv.FocusedRowHandle
 
             If Tip = 1 Then

@@ -483,7 +483,7 @@ Partial Public Class fTransaction
                 ' focused row is a different one. The balance recalculation uses these IDs.
                 Dim xPortfolioID As Long = cIntX(gv.GetFocusedRowCellValue(collnkPFID))
                 Dim xSecurityID As Long = cIntX(gv.GetFocusedRowCellValue(collnkSID))
-                Dim xTopRowVisibleIndex As Integer = gv.GetVisibleIndex(gv.FocusedRowHandle)
+                Dim xTopRowVisibleIndex As Integer = gv.TopRowIndex
                 Dim xFocusedRowHandle As Integer = gv.FocusedRowHandle
                 gv.DeleteRow(gv.FocusedRowHandle)
                 Me.Validate()

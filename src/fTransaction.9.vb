@@ -143,7 +143,7 @@ Partial Public Class fTransaction
             Else
                 Me.Cursor = Cursors.WaitCursor
                 ' The position is saved before the refill so it can be restored afterwards.
-                Dim vIndex As Integer = gv.GetVisibleIndex(gv.FocusedRowHandle)
+                Dim vIndex As Integer = gv.TopRowIndex
                 Dim vRow As Integer = gv.FocusedRowHandle
 
                 Dim vBackFromAutoFilter As Boolean = False

@@ -224,7 +224,7 @@ Public Class fXRate
             ' Fill clears and reloads the table (ClearBeforeFill), so the scroll position and
             ' focused handle are saved first and restored after. The handle is a position, so it
             ' may land on another rate if rows were added or removed.
-            Dim xTR As Integer = gv.GetVisibleIndex(gv.FocusedRowHandle)
+            Dim xTR As Integer = gv.TopRowIndex
             Dim xRow = gv.FocusedRowHandle
             TblXRateTableAdapter.Fill(DsXRate.tblXRate)
             gv.TopRowIndex = xTR
@@ -426,7 +426,7 @@ Public Class fXRate
             ' xNewXR is cleared before and after the dialog, so only a value written while it is
             ' open moves focus to a rate by its XR code.
             xNewXR = ""
-            Dim xTR As Integer = gv.GetVisibleIndex(gv.FocusedRowHandle)
+            Dim xTR As Integer = gv.TopRowIndex
             Dim xRow As Integer = gv.FocusedRowHandle
             fXRateE.pNR = True : fXRateE.pID = 0
             Dim x As DialogResult = fXRateE.ShowDialog()
@@ -455,7 +455,7 @@ Public Class fXRate
             If xid >= 1 And xid <= 30 Then
                 SwMsgE("System XRate can't be deleted!")
             Else
-                Dim xTR As Integer = gv.GetVisibleIndex(gv.FocusedRowHandle)
+                Dim xTR As Integer = gv.TopRowIndex
                 Dim xRow As Integer = gv.FocusedRowHandle
                 If DevExpress.XtraEditors.XtraMessageBox.Show("Confirm Delete?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                     ' XRID comes from the binding source's current row, which follows the grid's
