@@ -446,6 +446,7 @@ Partial Public Class fSecurityList
         xF.pFrm = Me.Name
         xF.pGrd = grd.Name
         xF.ShowDialog()
+        xF.Dispose()
     End Sub
 
     ''' <summary>

@@ -364,6 +364,7 @@ Partial Public Class fTransaction
                 fNew.pNR = True
                 fNew.pNewSymbol = e.DisplayValue
                 fNew.ShowDialog()
+                fNew.Dispose()
                 ' The list is reloaded before the cell is set so that a newly saved SID has a
                 ' matching row in the lookup.
                 SecurityCmb()
@@ -394,6 +395,7 @@ Partial Public Class fTransaction
             ' opens the existing security.
             If xTwoQ <= 0 Then f.pNR = True Else f.pID = xTwoQ
             f.ShowDialog()
+            f.Dispose()
             ' The symbol list is rebuilt after the dialog so that changes made there appear in the
             ' lookup.
             ResetSymbol()

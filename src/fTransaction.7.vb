@@ -365,6 +365,7 @@ Partial Public Class fTransaction
         xform.pFrm = Me.Name
         xform.pGrd = grd.Name
         xform.ShowDialog()
+        xform.Dispose()
     End Sub
 
 

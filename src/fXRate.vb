@@ -512,6 +512,7 @@ Public Class fXRate
         Dim idfrm As New fGrdLyt
         idfrm.pFrm = Me.Name : idfrm.pGrd = grd.Name
         idfrm.ShowDialog()
+        idfrm.Dispose()
     End Sub
 
     Private Sub GrdLayoutDef(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
