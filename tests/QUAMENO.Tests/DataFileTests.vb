@@ -39,13 +39,20 @@ Public Class DataFileTests
     <Fact>
     Public Sub PreferencesAreSavedAndFormatDates()
         Dim xMain As fMain = OpenMain()
+        Dim xAfterApply As DialogResult
         WithDialogs(Sub(f)
                         Dim xP As fPreferences = f
+                        xP.DP_Amount.EditValue = 4
+                        ' Apply saves and leaves the dialog open
+                        xP.btnApply.PerformClick()
+                        xAfterApply = xP.DialogResult
                         xP.F_DateOrder.EditValue = "YY MM DD"
                         xP.F_DateSeparator.EditValue = "-"
                         xP.F_Time.EditValue = "24h (23:30)"
                         xP.btnOK.PerformClick()
                     End Sub, Sub() xMain.bbiPreferences.PerformClick())
+        Assert.Equal(DialogResult.None, xAfterApply)
+        Assert.Equal(4L, Scalar("SELECT DP_Amount FROM sysPref"))
         Assert.Equal("YY MM DD", Scalar("SELECT F_DateOrder FROM sysPref"))
         Assert.Equal("2012-01-31 23:59", Sw.SwFormatDate("20120131 23:59"))
         xMain.Close()

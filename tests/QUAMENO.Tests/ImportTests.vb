@@ -129,8 +129,9 @@ Public Class ImportTests
             """Date"";""Action"";""Symbol"";""Description"";""Qty"";""Price"";""Amount"";""Comm"";""Cur""",
             """03/01/2024"";""DEP"";"""";""Cash in"";""0"";""0"";""1000"";""0"";""USD""",
             """03/15/2024"";""BUY"";""AAA"";"""";""10"";""12,5"";""0"";""1"";""USD""",
-            """04/02/2024"";""BUY"";""NEWCO"";""New Company"";""5"";""20"";"""";""0"";""USD""",
-            """04/10/2024"";""SELL"";""aaa"";"""";""4"";""15"";""0"";""1"";""USD""", ""}))
+            """04/02/2024"";""BUY"";""NEWCOMPANYX"";""New Company"";""5"";""20"";"""";""0"";""USD""",
+            """04/10/2024"";""SELL"";""aaa"";"""";""4"";""15"";""0"";""1"";""USD""",
+            """04/20/2024"";""BUY"";""NEWCOMPANYX"";""New Company"";""1"";""20"";"""";""0"";""USD""", ""}))
         xMain.bbiTransaction.PerformClick()
         Pump()
         Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Always, xMain.mnuImportT.Visibility)
@@ -138,7 +139,7 @@ Public Class ImportTests
         Dim xF As fImportTransactions = Forms.fImportTransactions
         xF.cFieldSeparator.EditValue = ";"
         WithDialogs(Sub(f) AnswerDialog(f, xCsv), Sub() xF.btnLocation.PerformClick())
-        Assert.Equal(4, xF.DataGridView1.RowCount)
+        Assert.Equal(5, xF.DataGridView1.RowCount)
         Assert.Equal("03/15/2024|BUY|AAA||10|12,5|0|1|USD", String.Join("|", xF.DataGridView1.Rows(1).Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value)))
         MapColumns(xF)
         MapActions(xF, New Dictionary(Of String, Integer) From {{"DEP", 3}, {"BUY", 1}, {"SELL", 2}})
@@ -147,8 +148,10 @@ Public Class ImportTests
         XtraMessageBox.Answers.Enqueue(DialogResult.OK)
         xF.SimpleButton2.PerformClick()
         Assert.StartsWith("Import completed!" & vbNewLine & "New security(ies) added", XtraMessageBox.Shown.Last)
-        Assert.Equal("2024-03-01:3:0:0:0:0:1000:1000:Cash in|2024-03-15:1:1:10:12.5:1:-126:874:Alpha|2024-04-02:1:2:5:20:0:-100:774:New Company|2024-04-10:2:1:4:15:1:59:833:Alpha", Transactions())
-        Assert.Equal("NEWCO:New Company:1:3:1:20", String.Join(":", Sw.ExecSqlDT("SELECT Symbol, Description, lnkTypeID, lnkSourceID, lnkCurrencyID, Price FROM tblSecurity WHERE SID=2").Rows(0).ItemArray))
+        Assert.Equal("2024-03-01:3:0:0:0:0:1000:1000:Cash in|2024-03-15:1:1:10:12.5:1:-126:874:Alpha|2024-04-02:1:2:5:20:0:-100:774:New Company|2024-04-10:2:1:4:15:1:59:833:Alpha|2024-04-20:1:2:1:20:0:-20:813:New Company", Transactions())
+        Assert.Equal("NEWCOMPANY:New Company:1:3:1:20", String.Join(":", Sw.ExecSqlDT("SELECT Symbol, Description, lnkTypeID, lnkSourceID, lnkCurrencyID, Price FROM tblSecurity WHERE SID=2").Rows(0).ItemArray))
+        ' a symbol over ten characters is stored cut to ten, and its second row finds it
+        Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM tblSecurity WHERE Symbol='NEWCOMPANY'"))
         Assert.Equal(6.0, CDbl(Scalar("SELECT ShareBal FROM tblTransaction WHERE TDate LIKE '2024-04-10%'")))
         Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM tblTransaction WHERE lnkPFID<>1 OR lnkStatusID<>1 OR lnkLotID<>1 OR XRate<>1 OR lnkCurID<>1")))
         Assert.False(xF.Visible)

@@ -65,7 +65,11 @@ Public Class StatementTests
                                            MainScenario()
                                            ' a withdrawal in the period: a negative transfer
                                            Trans(1, "2024-01-28", 4, 0, 0, 0, 0, -300)
-                                           Forms.fTransaction.CalculateBalances(1, 0, False)
+                                           ' two buys on one day: the later one holds the period-end balance
+                                           Trans(1, "2024-01-29", 1, 1, 10, 50, 0, -500)
+                                           Trans(1, "2024-01-29", 1, 1, 5, 50, 0, -250)
+                                           Sw.ExecSql("UPDATE tblTransaction SET OrderNo=TID")
+                                           Forms.fTransaction.CalculateBalances(1, 1)
                                        End Sub)
         f.tStart.ItemIndex = 0
         f.tEnd.ItemIndex = 1
@@ -90,7 +94,7 @@ Public Class StatementTests
         Assert.Equal(New String() {"15"}, Column(f.GridView6, "TaxAmt"))
         Assert.Equal(New String() {"10", "8"}, Column(f.GridView7, "CommAmt"))
         Assert.Equal(New String() {"R"}, Column(f.gvCGR, "Type"))
-        Assert.Equal(New String() {"60"}, Column(f.gvCGU, "ShareBal"))
+        Assert.Equal(New String() {"75"}, Column(f.gvCGU, "ShareBal"))
 
         ' the withdrawal's amount is drawn red on the transfer tab, the deposit's not
         f.xtc.SelectedTabPage = f.tp2

@@ -198,6 +198,8 @@ Public Class TransactionTests
         AddTx(1, "2024-01-03", 1, 1, 50, 12, 0, -600, 1)
         AddTx(1, "2024-01-03", 2, 1, 30, 15, 5, 445, 2)
         AddTx(1, "2024-01-03", 16, 1, 0, 0, 0, 20, 3)
+        ' BBB's first row is a dividend, which sets no average cost of its own
+        AddTx(1, "2024-01-04", 16, 2, 0, 0, 0, 5, 0)
         AddTx(1, "2024-01-04", 3, 2, 10, 50, 0, 500, 1)
         AddTx(1, "2024-01-04", 1, 2, 10, 60, 0, -600, 2)
         AddTx(2, "2024-01-02", 3, 0, 0, 0, 0, 500, 3)
@@ -217,10 +219,10 @@ Public Class TransactionTests
         xF.lnkPFID.EditValue = 0L
         xF.gv.FocusedRowHandle = 0
         xF.btnWarn.PerformClick()
-        Assert.Equal("1:3:10000:0:|2:1:8995:100:10.05|1:1:8395:150:10.7|2:2:8840:120:10.7|3:16:8860:120:10.7|1:3:8860:10:50|2:1:8260:20:55", Rows(1))
-        Assert.Equal("1284,1100", Scalar("SELECT AmtBal||','||(SELECT AmtBal FROM tblTransaction WHERE lnkSID=2 AND OrderNo=2) FROM tblTransaction WHERE lnkActionID=16").ToString)
+        Assert.Equal("1:3:10000:0:|2:1:8995:100:10.05|1:1:8395:150:10.7|2:2:8840:120:10.7|3:16:8860:120:10.7|0:16:8865:0:0|1:3:8865:10:50|2:1:8265:20:55", Rows(1))
+        Assert.Equal("1284,1100", Scalar("SELECT AmtBal||','||(SELECT AmtBal FROM tblTransaction WHERE lnkSID=2 AND OrderNo=2) FROM tblTransaction WHERE lnkActionID=16 AND lnkSID=1").ToString)
         Assert.Equal("3:3:500:0:|4:4:300:0:|1:3:400:0:", Rows(2))
-        Assert.Equal(8260.0, CDbl(Scalar("SELECT PFBalance FROM tblPortFolio WHERE PFID=1")))
+        Assert.Equal(8265.0, CDbl(Scalar("SELECT PFBalance FROM tblPortFolio WHERE PFID=1")))
         Assert.Equal(400.0, CDbl(Scalar("SELECT PFBalance FROM tblPortFolio WHERE PFID=2")))
         Assert.False(xF.ckhOnOff.Checked)
         Assert.False(xF.btnWarn.Visible)
