@@ -115,8 +115,8 @@ Public Class fPortFolio
     End Sub
     Private Sub gv_RowCellStyle(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs) Handles gv.RowCellStyle
         Try
-            ' Only the row with this handle gets the light blue background.
-            If e.RowHandle = -999997 Then
+            ' Only the auto-filter row gets the light blue background.
+            If e.RowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle Then
                 e.Appearance.BackColor = Color.LightBlue
             End If
             If e.Column Is colBalance Then

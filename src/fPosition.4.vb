@@ -95,8 +95,8 @@ Partial Public Class fPosition
     End Sub
 
     Private Sub gvTAT_RowCellStyle(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs) Handles gvTAT.RowCellStyle
-        ' Only the row with this fixed handle is tinted.
-        If e.RowHandle = -999997 Then e.Appearance.BackColor = Color.LightBlue
+        ' Only the auto-filter row is tinted.
+        If e.RowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle Then e.Appearance.BackColor = Color.LightBlue
     End Sub
 
     Private Sub gvTAT_RowUpdated(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowObjectEventArgs) Handles gvTAT.RowUpdated

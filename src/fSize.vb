@@ -13,7 +13,7 @@ Public Class fSize
         Dim view As DevExpress.XtraGrid.Views.Grid.GridView = _
             CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
         If e.KeyCode = Keys.Delete Then
-            If gv.FocusedRowHandle <> -999997 Then
+            If gv.FocusedRowHandle <> GridControl.AutoFilterRowHandle Then
                 If gv.GetFocusedRowCellValue(colSizeID) >= 0 And gv.GetFocusedRowCellValue(colSizeID) <= 12 Then
                     Sw.SwMsgE("System based defined data can't be deleted!")
                     e.Handled = True

@@ -20,9 +20,8 @@ Public Class fStyle
     Private Sub gv_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gv.KeyDown
         Dim ViewMain As GridView = CType(sender, GridView)
         If e.KeyCode = Keys.Delete Then
-            ' -999997 is the grid's new-item row handle. That row has no saved StyleID, so the
-            ' built-in check is skipped for it.
-            If gv.FocusedRowHandle <> -999997 Then
+            ' The auto-filter row has no saved StyleID, so the built-in check is skipped for it.
+            If gv.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.AutoFilterRowHandle Then
                 ' Styles with ID 1 to 7 are built in. They can't be deleted here, and
                 ' gv_ShowingEditor also keeps them from being edited.
                 If gv.GetFocusedRowCellValue(colStyleID) >= 1 And gv.GetFocusedRowCellValue(colStyleID) <= 7 Then
@@ -57,8 +56,8 @@ Public Class fStyle
     End Sub
 
     Private Sub gv_RowCellStyle(ByVal sender As Object, ByVal e As RowCellStyleEventArgs) Handles gv.RowCellStyle
-        ' Marks the new-item row in light blue.
-        If e.RowHandle = -999997 Then
+        ' Marks the auto-filter row in light blue.
+        If e.RowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle Then
             e.Appearance.BackColor = Color.LightBlue
         End If
     End Sub

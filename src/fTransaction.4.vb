@@ -308,9 +308,9 @@ Partial Public Class fTransaction
             If e.KeyCode = Keys.Delete Then
                 ' The auto-filter row and the new-item row are not stored records, so there is
                 ' nothing to delete.
-                If gv.FocusedRowHandle = -999997 Then SwMsgE("Filter Row") : Exit Sub
+                If gv.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle Then SwMsgE("Filter Row") : Exit Sub
 
-                If gv.FocusedRowHandle = -2147483647 Then SwMsgE("New Item Row") : Exit Sub
+                If gv.FocusedRowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then SwMsgE("New Item Row") : Exit Sub
 
                 If DevExpress.XtraEditors.XtraMessageBox.Show("Confirm Delete?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                     ' Portfolio and security are read before DeleteRow, because the row's values

@@ -469,9 +469,8 @@ Partial Public Class fTransaction
         '#27 DELETION of Rows should be more rapid. Orders row deleted instantly like this
         Try
             If lnkPFID.Text.Equals("") Then SwMsgE("Please Select Portfolio!") : Exit Sub
-            ' -999997 is the grid's auto-filter row handle (GridControl.AutoFilterRowHandle). That
-            ' row and the new-item row hold no stored transaction to delete.
-            If gv.FocusedRowHandle = -999997 Then
+            ' The auto-filter row and the new-item row hold no stored transaction to delete.
+            If gv.FocusedRowHandle = GridControl.AutoFilterRowHandle Then
                 SwMsgE("Filter Row")
                 Exit Sub
             End If

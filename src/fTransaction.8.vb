@@ -177,16 +177,16 @@ Partial Public Class fTransaction
         Try
             xDescriptionDirty = False
             Dim x As String
-            ' -999997 is the grid's auto-filter row, as the "Filter row!" messages show. The
-            ' update buttons are disabled while it is focused, and field locks are reset.
-            If e.FocusedRowHandle = -999997 Then
+            ' The update buttons are disabled while the auto-filter row is focused, and field locks
+            ' are reset.
+            If e.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle Then
                 If fMain.bsiUS.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Then fMain.bsiUS.Enabled = False
                 If fMain.bsiUA.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Then fMain.bsiUA.Enabled = False
             Else
                 If fMain.bsiUS.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Then fMain.bsiUS.Enabled = True
                 If fMain.bsiUA.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Then fMain.bsiUA.Enabled = True
             End If
-            If gv.FocusedRowHandle <> -999997 Then
+            If gv.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.AutoFilterRowHandle Then
                 If gv.GetFocusedRowCellValue(collnkActionID) Is Nothing Then Exit Sub
                 x = gv.GetFocusedRowCellValue(collnkActionID).ToString
                 ' Which fields can be edited depends on the row's action ID.
@@ -201,7 +201,7 @@ Partial Public Class fTransaction
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             ' The filter row and a grid with a single row cannot be reordered.
-            If gv.FocusedRowHandle = -999997 Then Sw.SwMsgE("Filter row!") : Exit Sub
+            If gv.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle Then Sw.SwMsgE("Filter row!") : Exit Sub
             If gv.RowCount = 1 Then Sw.SwMsgE("No record to sort!") : Exit Sub
             Me.Cursor = Cursors.WaitCursor
             Dim vi As Integer = gv.GetVisibleIndex(gv.FocusedRowHandle), fh As Integer = gv.FocusedRowHandle
@@ -242,7 +242,7 @@ Partial Public Class fTransaction
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Try
-            If gv.FocusedRowHandle = -999997 Then Sw.SwMsgE("Filter row!") : Exit Sub
+            If gv.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle Then Sw.SwMsgE("Filter row!") : Exit Sub
             If gv.RowCount = 1 Then Sw.SwMsgE("No record to sort!") : Exit Sub
             Dim vi As Integer = gv.GetVisibleIndex(gv.FocusedRowHandle), fh As Integer = gv.FocusedRowHandle
             Dim IARows As Integer = gv.GetSelectedRows()(0)
@@ -329,7 +329,7 @@ Partial Public Class fTransaction
     End Sub
     Public Sub RefreshXRate()
         Try
-            If gv.FocusedRowHandle = -999997 Then Sw.SwMsgE("Filter row!") : Exit Sub
+            If gv.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle Then Sw.SwMsgE("Filter row!") : Exit Sub
             If gv.RowCount = 1 Then Sw.SwMsgE("No record to update!") : Exit Sub
             Dim lTID As Long = SwNz.NZ(gv.GetFocusedRowCellValue(colTID), 0)
             Dim lCurID As Long = SwNz.NZ(gv.GetFocusedRowCellValue(collnkCurID), 0)

@@ -146,12 +146,12 @@ Partial Public Class fTransaction
                 Dim vIndex As Integer = gv.TopRowIndex
                 Dim vRow As Integer = gv.FocusedRowHandle
 
-                Dim vBackFromAutoFilter As Boolean = False
+                Dim vBackToNewItemRow As Boolean = False
 
-                ' This is the grid's auto-filter row handle. Focus goes back to the filter row
-                ' instead of to a data row.
-                If gv.FocusedRowHandle = -2147483647 Then 'startA geldimsd
-                    vBackFromAutoFilter = True
+                ' From the new-item row, focus goes back to the new-item row instead of to a data
+                ' row.
+                If gv.FocusedRowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then 'startA geldimsd
+                    vBackToNewItemRow = True
                 End If
 
                 Dim DT As DataTable
@@ -186,8 +186,8 @@ Partial Public Class fTransaction
                     Me.TblTransactionTableAdapter.Fill(Me.DsTransaction.tblTransaction)
                 End If
 
-                If vBackFromAutoFilter Then
-                    gv.FocusedRowHandle = -2147483647 'startA ya gitsin
+                If vBackToNewItemRow Then
+                    gv.FocusedRowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle 'startA ya gitsin
                 Else
                     gv.TopRowIndex = vIndex
                     gv.FocusedRowHandle = vRow

@@ -207,8 +207,8 @@ Public Class fXRate
     End Sub
 
     Private Sub gv_RowCellStyle(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs) Handles gv.RowCellStyle
-        ' -999997 is the auto filter row. The USD check runs second, so its colour wins.
-        If e.RowHandle = -999997 Then e.Appearance.BackColor = System.Drawing.Color.LightBlue
+        ' The auto filter row is tinted. The USD check runs second, so its colour wins.
+        If e.RowHandle = GridControl.AutoFilterRowHandle Then e.Appearance.BackColor = System.Drawing.Color.LightBlue
         If cIntX(gv.GetRowCellValue(e.RowHandle, colXRID)) = 1 Then e.Appearance.BackColor = System.Drawing.Color.Salmon
     End Sub
 
@@ -267,7 +267,7 @@ Public Class fXRate
 
     Private Sub gv_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles gv.DoubleClick
         If QUAMENO_isDemo Then Exit Sub
-        If gv.RowCount > 0 And gv.FocusedRowHandle <> -999997 Then
+        If gv.RowCount > 0 And gv.FocusedRowHandle <> GridControl.AutoFilterRowHandle Then
             ' USD (XRID 1) can't be edited, and the demo build allows no editing.
             If gv.GetFocusedRowCellValue(colXRID) = 1 Then
                 SwMsgE("USD attributes can't be changed")
@@ -450,7 +450,7 @@ Public Class fXRate
     Public Sub DEL_Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         Try
             ' The auto filter row has no data row.
-            If gv.FocusedRowHandle = -999997 Then SwMsgE("Filter row!") : Exit Sub
+            If gv.FocusedRowHandle = GridControl.AutoFilterRowHandle Then SwMsgE("Filter row!") : Exit Sub
             Dim xid As Long = CLng(gv.GetRowCellValue(gv.FocusedRowHandle, colXRID))
             If xid >= 1 And xid <= 30 Then
                 SwMsgE("System XRate can't be deleted!")
@@ -777,7 +777,7 @@ Public Class fXRate
             If Tip = 1 Then
                 Dim xIDS As String = "", xSymbol As String = "", dtRaw As DataTable
                 If gv.RowCount = 0 Then SwMsgE("Table emtpy!") : Exit Sub
-                If gv.FocusedRowHandle = -999997 Then SwMsgE("Filter Row!") : Exit Sub
+                If gv.FocusedRowHandle = GridControl.AutoFilterRowHandle Then SwMsgE("Filter Row!") : Exit Sub
                 If gv.SelectedRowsCount = 0 Then SwMsgE("No selected row!") : Exit Sub
                 Dim rowHandles() As Integer = gv.GetSelectedRows()
                 For i As Integer = 0 To rowHandles.Length - 1
@@ -841,7 +841,7 @@ Public Class fXRate
         Try
             ' The update commands are disabled on the filter row. They are only touched while
             ' shown, which is while this form is active.
-            If e.FocusedRowHandle = -999997 Then
+            If e.FocusedRowHandle = GridControl.AutoFilterRowHandle Then
                 If fMain.bsiUS.Visibility = BarItemVisibility.Always Then fMain.bsiUS.Enabled = False
                 If fMain.bsiUA.Visibility = BarItemVisibility.Always Then fMain.bsiUA.Enabled = False
             Else
