@@ -466,7 +466,7 @@ Partial Public Class fTransaction
     End Sub
 
     Public Sub DEL_Click(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
-        '#27 DELETION of Rows should be more rapid. Orders row deleted instantly like this
+        'DELETION of Rows should be more rapid. Orders row deleted instantly like this
         Try
             If lnkPFID.Text.Equals("") Then SwMsgE("Please Select Portfolio!") : Exit Sub
             ' The auto-filter row and the new-item row hold no stored transaction to delete.
