@@ -1,4 +1,0 @@
-Partial Class fTransaction
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class
