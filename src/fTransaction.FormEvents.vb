@@ -18,7 +18,7 @@ Partial Public Class fTransaction
     'QUAMENO EXPORT START
     'QUAMENO EXPORT END
     
-    Private Sub fSecurityList_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub fTransaction_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Try
             Cursor = Cursors.WaitCursor
             MasterMenuUpdate(True)
@@ -190,7 +190,7 @@ Partial Public Class fTransaction
         Catch : End Try
     End Sub
 
-    Private Sub fSecurityList_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub fTransaction_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
             Cursor = Cursors.WaitCursor
             MasterMenuUpdate(False)
