@@ -324,16 +324,14 @@ Tmm:
             fMain.xYahooFinanceXR("")
             btnShowMe_Click(sender, e)
             fMain.bsiDownload.Caption = "Last update from Yahoo Finance : " & Today.ToShortDateString & " " & Now.ToLongTimeString
-            ' The countdown restarts from the full period after each download.
-            Timer2.Interval = Business.xMinuteFactor
-            KalanSure = Business.AU_Time * 60
-            Timer2.Enabled = True
         Catch ex As Exception
             fMain.bsiDownload.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+            Sw.SwHata(ex)
+        Finally
+            ' The countdown restarts from the full period after each download, failed or not.
             Timer2.Interval = Business.xMinuteFactor
             KalanSure = Business.AU_Time * 60
             Timer2.Enabled = True
-            Sw.SwHata(ex)
         End Try
     End Sub
 

@@ -387,11 +387,10 @@ Partial Public Class fSecurityList
 
             fMain.bsiDownload.Caption = "Last update from Yahoo Finance: " & Today.ToShortDateString & " " & Now.ToLongTimeString
 
-            pStop_Click(sender, e)
-
 
         Catch ex As Exception
             fMain.bsiDownload.Caption = "Download failed: " & ex.Message
+        Finally
             pStop_Click(sender, e)
         End Try
     End Sub

@@ -701,10 +701,10 @@ Public Class fXRate
             fMain.xYahooFinanceXR("")
             DataRefresh()
             fMain.bsiDownload.Caption = "Last update from Yahoo Finance : " & Today.ToShortDateString & " " & Now.ToLongTimeString
-            pStop_Click(sender, e)
         Catch ex As Exception
             fMain.bsiDownload.Caption = "Update from Yahoo Finance failed"
             SwHata(ex)
+        Finally
             pStop_Click(sender, e)
         End Try
     End Sub
