@@ -82,9 +82,7 @@ Partial Public Class fImportTransactions
             ' The second button (No) is the default, so pressing Enter does not delete.
             If XtraMessageBox.Show("Confirm delete?", Business.xAppTitle, MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.No Then Exit Sub
 
-            Using xCmd As SQLite.SQLiteCommand = Sw.SwCmd("Delete from tblTransImportTempD where lnkID in (Select ID from TblTransImportTemp where [Name]=@p0)", cmbTemplate.Text.Replace("'", ""))
-                xCmd.ExecuteNonQuery()
-            End Using
+            DeleteTemplateDetails(cmbTemplate.Text.Replace("'", ""))
             Dim myStr As String = "Delete from TblTransImportTemp where [Name]='" & cmbTemplate.Text.Replace("'", "") & "'"
             Sw.ExecSql(myStr)
             cmbTemplate.Properties.Columns.Clear()
@@ -93,6 +91,12 @@ Partial Public Class fImportTransactions
         Catch ex As Exception
             Sw.SwHata(ex)
         End Try
+    End Sub
+    ''' <summary>Deletes the detail rows (action mapping) of the template stored under this name.</summary>
+    Private Sub DeleteTemplateDetails(ByVal name As String)
+        Using xCmd As SQLite.SQLiteCommand = Sw.SwCmd("Delete from tblTransImportTempD where lnkID in (Select ID from TblTransImportTemp where [Name]=@p0)", name)
+            xCmd.ExecuteNonQuery()
+        End Using
     End Sub
     Private Sub CalculateBalances()
         Try

@@ -280,9 +280,7 @@ Partial Public Class fImportTransactions
                         Case Windows.Forms.DialogResult.Yes
                             ' On Yes the old header row and its detail rows are removed, and the new
                             ' one is inserted below under the same name.
-                            Using xCmd As SQLite.SQLiteCommand = Sw.SwCmd("Delete from tblTransImportTempD where lnkID in (Select ID from TblTransImportTemp where [Name]=@p0)", xName.ToString.Replace("'", ""))
-                                xCmd.ExecuteNonQuery()
-                            End Using
+                            DeleteTemplateDetails(xName.ToString.Replace("'", ""))
                             Sw.ExecSql("Delete from TblTransImportTemp where [Name]='" & xName.ToString.Replace("'", "") & "'")
                             Exit Do
                         ' No asks for another name, and Cancel aborts without saving.
