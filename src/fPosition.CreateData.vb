@@ -167,10 +167,9 @@ Partial Public Class fPosition
                         Base = Sw.cDecX(Sw.Dlookup("XRUSD", "tblXRate", "XR='" & gTable.Rows(J)(0) & "'"))
                         Dim LastUpdX As String = SwNz.NZ(Sw.ExecSqlScalar("Select LastUpdateSrc from tblXRate where XR='" & gTable.Rows(J)(0) & "'"), "")
                         If Not LastUpdX.Equals("") Then
-                            ' The inverse flag column is chosen by the report currency's
-                            ' LastUpdateSrc, not by this row's LastUpdX; LastUpdX only decides
-                            ' whether the flag is read at all.
-                            If Sw.cIntX(Sw.Dlookup(IIf(LastUpdateSrc.Equals("MetaStock"), "MS_Inverse", "Y_Inverse"), "tblXRate", "XR='" & gTable.Rows(J)(0) & "'")) = 1 Then
+                            ' The inverse flag is read from the column of the source that last
+                            ' updated this currency's rate.
+                            If Sw.cIntX(Sw.Dlookup(IIf(LastUpdX.Equals("MetaStock"), "MS_Inverse", "Y_Inverse"), "tblXRate", "XR='" & gTable.Rows(J)(0) & "'")) = 1 Then
                                 Base = Math.Round(1 / Base, 4)
                             End If
                         End If
@@ -320,11 +319,11 @@ Partial Public Class fPosition
 
             Dim SUMtT As Double = Sw.Dsum("Targeted", "tblTAA", "")
             ' Cash absorbs the gap so that Targeted sums to PFVAL. For example, with PFVAL 100000
-            ' and targets summing to 90000, cash Targeted becomes 10000 and TargetedP becomes 10;
-            ' targets summing to 110000 make it -10000 and -10.
+            ' and targets summing to 90000, a cash Targeted of 0 becomes 10000 and TargetedP 10;
+            ' targets summing to 110000 take 10000 off it, making it -10000 and -10.
             If SUMtT > PFVAL Then
                 Dim DiffX As Double = SUMtT - PFVAL
-                sqlu = "Update tblTAA set Targeted=-" & DiffX.ToString.Replace(",", ".") & " where Type='CASH';"
+                sqlu = "Update tblTAA set Targeted=Targeted-" & DiffX.ToString.Replace(",", ".") & " where Type='CASH';"
                 sqlu &= "Update tblTAA set TargetedP=(Targeted/" & PFVAL.ToString.Replace(",", ".") & ")*100 where Type='CASH';"
                 sqlu &= "Update tblTAA set Rebalancing=round(TargetedP-CurrentP,2) where Type='CASH'"
                 Sw.ExecSql(sqlu)
@@ -390,8 +389,9 @@ Partial Public Class fPosition
 
             FillAdapter()
         Catch ex As Exception
-            ' The exception is not rethrown, so FillAdapter is skipped when an error occurs.
+            ' FillAdapter is skipped when an error occurs, and the error is reported.
             Fx.Close()
+            Sw.SwHata(ex)
         Finally
             btnWarn.Visible = False
             Fx.Close()

@@ -117,7 +117,7 @@ Public Class PositionTests
     <Fact>
     Public Sub PositionRulesForRatesFactorsGainsAndChoices()
         Dim xF As fPosition = OpenPosition(
-            "UPDATE tblXRate SET XRUSD=0.5,LastUpdateSrc='Yahoo Finance',Y_Inverse=1 WHERE XR='GBP';" &
+            "UPDATE tblXRate SET XRUSD=0.5,LastUpdateSrc='MetaStock',MS_Inverse=1 WHERE XR='GBP';" &
             "INSERT INTO tblPortFolio (PFID,Portfolio,lnkCurID,PFBalance) VALUES (3,'UK',3,100);" &
             "UPDATE tblSecurity SET PriceFactor=0 WHERE Symbol='AAA';" &
             "UPDATE tblTransaction SET AmtBalB=-500 WHERE lnkSID=3")
@@ -132,7 +132,7 @@ Public Class PositionTests
         Assert.Equal(1.0, G("XRate", "BBB"))
         Assert.Equal(200.0, G("BaseValue", "BBB"))
         Assert.Equal(1624.94, Math.Round(G("BaseValue", "AAA"), 2))
-        ' GBP: 0.5 stored inverted is 2 USD, 2/1.2 = 1.6667 EUR
+        ' GBP: 0.5 stored inverted by MetaStock is 2 USD, 2/1.2 = 1.6667 EUR
         Assert.Equal(1.6667, CDbl(Scalar("SELECT XRate FROM tblPosition WHERE Portfolio='UK'")))
         Assert.Equal(1333.3 + 166.67, Math.Round(G("BaseValue", "CASH"), 2))
 
@@ -154,8 +154,8 @@ Public Class PositionTests
 
     ''' <summary>
     ''' The targets grid: a target added through the navigator is saved and aims the allocation;
-    ''' a second target for the same type is refused; an edit is saved; targets over 100 % make
-    ''' the cash target negative; Del asks first (No keeps), the navigator's Remove deletes.
+    ''' a second target for the same type is refused; an edit is saved; targets over 100 % take
+    ''' the excess off the cash target; Del asks first (No keeps), the navigator's Remove deletes.
     ''' </summary>
     <Fact>
     Public Sub TargetsGridAddsEditsAndDeletesTargets()
@@ -192,8 +192,13 @@ Public Class PositionTests
         xGV.SetRowCellValue(xGV.FocusedRowHandle, "Target", 50)
         xNav.PerformClick(xNav.Buttons.EndEdit)
         Pump()
+        xNav.PerformClick(xNav.Buttons.Append)
+        xGV.SetRowCellValue(xGV.FocusedRowHandle, "lnkSTID", 9)
+        xGV.SetRowCellValue(xGV.FocusedRowHandle, "Target", 10)
+        xNav.PerformClick(xNav.Buttons.EndEdit)
+        Pump()
         Assert.Equal({60.0, 50.0}, {CDbl(Scalar("SELECT Target FROM tblTargets WHERE lnkSTID=1")), CDbl(Scalar("SELECT Target FROM tblTargets WHERE lnkSTID=2"))})
-        ' 110 %: 5214 + 4345 = 9559, 869 over 8690; cash is -869, -10 %
+        ' 120 %: 5214 + 4345 + 869 (cash) = 10428, 1738 over 8690; cash is 869 - 1738 = -869, -10 %
         Assert.Equal({-869.0, -10.0}, {TAA("Targeted", "CASH"), Math.Round(TAA("TargetedP", "CASH"), 2)})
         Assert.Equal({-869.0, 10.0}, {CDbl(xF.SpinEdit6.EditValue), CDbl(xF.SpinEdit8.EditValue)})
 
@@ -201,13 +206,13 @@ Public Class PositionTests
         Dim xSurface As Control = xF.grdTAT.Controls.OfType(Of DataGridView)().First()
         Answer(DialogResult.No)
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(xSurface, New Object() {New KeyEventArgs(Keys.Delete)})
-        Assert.Equal(2L, CLng(Scalar("SELECT count(*) FROM tblTargets")))
+        Assert.Equal(3L, CLng(Scalar("SELECT count(*) FROM tblTargets")))
         Answer(DialogResult.Yes)
         xNav.PerformClick(xNav.Buttons.Remove)
         Pump()
         Assert.Equal(0L, CLng(Scalar("SELECT count(*) FROM tblTargets WHERE lnkSTID=2")))
         Assert.Equal(0.0, TAA("TargetedP", "Bond"))
-        Assert.Equal(1, xGV.DataRowCount)
+        Assert.Equal(2, xGV.DataRowCount)
         Assert.Equal({"Confirm Delete?", "Confirm Delete?"}, XtraMessageBox.Shown.ToArray)
         Forms.fMain.Close()
     End Sub
