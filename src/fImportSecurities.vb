@@ -39,6 +39,8 @@ Public Class fImportSecurities
                 ' Removes a carriage return together with the character after it when that
                 ' character is not a line feed, so only CR LF pairs stay as line breaks.
                 str = System.Text.RegularExpressions.Regex.Replace(str, ("\r[^\n]"), "")
+                ' A last line without a line break gets one, so the loop below takes it too.
+                If Not str.EndsWith(ControlChars.Lf) Then str &= ControlChars.NewLine
                 ' ControlChars.NewLine is passed where a Char is expected, so only its first
                 ' character, the carriage return, splits the text. Every line after the first then
                 ' starts with a line feed.
@@ -76,7 +78,7 @@ Public Class fImportSecurities
                     i2 = 1
                 End If
 
-                ' The last element, whatever follows the final carriage return, is never added.
+                ' The last element, the line feed after the final carriage return, is never added.
                 ' With cFirst checked, element 0 is skipped as the header line.
                 For i = i2 To headers.Length - 2
 
@@ -240,8 +242,8 @@ Public Class fImportSecurities
             Dim source As String = ""
             Dim nsource As Integer
 
-            ' Index 0 is the CSV source. nsource only picks which INSERT runs below, and both
-            ' write lnkSourceID as 3.
+            ' Index 0 is the CSV source. nsource picks which INSERT runs below and is the
+            ' lnkSourceID written for the security.
             If cmbSource.SelectedIndex = 0 Then
                 nsource = yahooID
             Else
@@ -319,14 +321,14 @@ Public Class fImportSecurities
                     If MsgBox("Symbol """ + symbol + """ already exists, overwrite?", MsgBoxStyle.YesNoCancel) = MsgBoxResult.Yes Then
                         ' An overwrite changes only the description, type, source and currency.
                         ' Location and the MS_ price fields keep their values.
-                        Sw.ExecSql("UPDATE TblSecurity SET Description='" & SqlText(Desc) & "',lnkTypeID=" & nstype & ",lnkSourceID=3,lnkCurrencyID=" & nsCurrcency & " WHERE Symbol='" & SqlText(symbol) & "'")
+                        Sw.ExecSql("UPDATE TblSecurity SET Description='" & SqlText(Desc) & "',lnkTypeID=" & nstype & ",lnkSourceID=" & nsource & ",lnkCurrencyID=" & nsCurrcency & " WHERE Symbol='" & SqlText(symbol) & "'")
                     End If
                 Else
 
                     If nsource = metaID Then
-                        Sw.ExecSql("INSERT INTO TblSecurity(Symbol,Description,lnkTypeID,lnkSourceID,FixPrice,lnkCurrencyID,Location,MS_DATE,MS_OPEN,MS_HIGH,MS_LOW,MS_CLOSE,MS_VOLUME,MS_PERIODICITY,Price,MS_ForVal,DescriptionM,SymbolM,SymbolY) values ('" & SqlText(symbol) & "','" & SqlText(Desc) & "'," & nstype & ",3,0," & nsCurrcency & ",'" & SqlText(source) & "','" & SqlText(vtime) & "','" & SqlText(vopen.Replace(",", ".")) & "','" & SqlText(vhigh.Replace(",", ".")) & "','" & SqlText(vlow.Replace(",", ".")) & "','" & SqlText(vdate) & "','" & SqlText(vvolume.Replace(",", ".")) & "','" & SqlText(vclose) & "'," & vdate & ",4,'" & SqlText(Desc) & "','" & SqlText(symbol) & "','" & SqlText(symbol) & "')")
+                        Sw.ExecSql("INSERT INTO TblSecurity(Symbol,Description,lnkTypeID,lnkSourceID,FixPrice,lnkCurrencyID,Location,MS_DATE,MS_OPEN,MS_HIGH,MS_LOW,MS_CLOSE,MS_VOLUME,MS_PERIODICITY,Price,MS_ForVal,DescriptionM,SymbolM,SymbolY) values ('" & SqlText(symbol) & "','" & SqlText(Desc) & "'," & nstype & "," & nsource & ",0," & nsCurrcency & ",'" & SqlText(source) & "','" & SqlText(vtime) & "','" & SqlText(vopen.Replace(",", ".")) & "','" & SqlText(vhigh.Replace(",", ".")) & "','" & SqlText(vlow.Replace(",", ".")) & "','" & SqlText(vdate) & "','" & SqlText(vvolume.Replace(",", ".")) & "','" & SqlText(vclose) & "'," & vdate & ",4,'" & SqlText(Desc) & "','" & SqlText(symbol) & "','" & SqlText(symbol) & "')")
                     Else
-                        Sw.ExecSql("INSERT INTO TblSecurity(Symbol,Description,lnkTypeID,lnkSourceID,FixPrice,lnkCurrencyID,Location,Price,SymbolY) values ('" & SqlText(symbol) & "','" & SqlText(Desc) & "'," & nstype & ",3,0," & nsCurrcency & ",'" & SqlText(source) & "',0,'" & SqlText(symbol) & "')")
+                        Sw.ExecSql("INSERT INTO TblSecurity(Symbol,Description,lnkTypeID,lnkSourceID,FixPrice,lnkCurrencyID,Location,Price,SymbolY) values ('" & SqlText(symbol) & "','" & SqlText(Desc) & "'," & nstype & "," & nsource & ",0," & nsCurrcency & ",'" & SqlText(source) & "',0,'" & SqlText(symbol) & "')")
                     End If
                 End If
             Next

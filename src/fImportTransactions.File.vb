@@ -49,6 +49,8 @@ Partial Public Class fImportTransactions
             ' A CR not followed by LF is removed together with the character after it, so only
             ' CRLF pairs remain to mark row ends for the split below.
             TRow = Regex.Replace(TRow, "\r[^\n]", "")
+            ' A last row without a line break gets one, so the loop below takes it too.
+            If Not TRow.EndsWith(ControlChars.Lf) Then TRow &= ControlChars.CrLf
 
             Dim Lines() As String = TRow.Split(ControlChars.CrLf) 'SPLIT ROWS
 
@@ -95,8 +97,8 @@ Partial Public Class fImportTransactions
             ' Skips the header row only when it was used for column names.
             If cFirst.Checked = True Then y = 1
 
-            ' Stops one short of the end, so the last split piece is never added; it is empty when
-            ' the file ends with a line break.
+            ' Stops one short of the end, so the last split piece, the line feed after the final
+            ' line break, is never added.
             For I As Integer = y To Lines.Length - 2
                 Dim Line As String
                 Line = Lines(I)

@@ -14,14 +14,15 @@ Public Class ImportTests
     End Sub
 
     ''' <summary>
-    ''' A CSV with a header row; symbol and description from columns, type and currency filled with
-    ''' fixed values; Select All; the existing symbol is overwritten on Yes, the others are added.
+    ''' A CSV with a header row and no line break after its last line; symbol and description from
+    ''' columns, type and currency filled with fixed values; Select All; the existing symbol is
+    ''' overwritten on Yes, the others are added, all with the CSV's source (Yahoo Finance).
     ''' </summary>
     <Fact>
     Public Sub ImportSecuritiesFromCsv()
         Dim xMain As fMain = OpenMain()
         Sw.ExecSql("INSERT INTO tblSecurity (Symbol, Description, lnkTypeID, lnkSourceID, lnkCurrencyID, Price) VALUES ('AAA', 'Old', 1, 4, 1, 7)")
-        Dim xCsv As String = NewFile("sec.csv", "Symbol,Name,Kind,Cur" & vbCrLf & "AAA,Alpha Inc,Stock,USD" & vbCrLf & "BBB,Beta Corp,Bond,EUR" & vbCrLf & "CCC,Gamma Fund,Fund,GBP" & vbCrLf)
+        Dim xCsv As String = NewFile("sec.csv", "Symbol,Name,Kind,Cur" & vbCrLf & "AAA,Alpha Inc,Stock,USD" & vbCrLf & "BBB,Beta Corp,Bond,EUR" & vbCrLf & "CCC,Gamma Fund,Fund,GBP")
         xMain.bbiSecurityList.PerformClick()
         Pump()
         Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Always, xMain.mnuImportS.Visibility)
@@ -42,7 +43,7 @@ Public Class ImportTests
         WithDialogs(Sub(f) xAsked.Add(AnswerMsgBox(f, If(xAsked.Count = 0, "Yes", "OK"))), Sub() xF.SimpleButton2.PerformClick())
         Assert.Equal({"Symbol ""AAA"" already exists, overwrite?", "Import completed"}, xAsked.ToArray)
         Assert.True(xMain.Visible)
-        Assert.Equal("AAA:Alpha Inc:2:3:2:7|BBB:Beta Corp:2:3:2:0|CCC:Gamma Fund:2:3:2:0", Securities())
+        Assert.Equal("AAA:Alpha Inc:2:2:2:7|BBB:Beta Corp:2:2:2:0|CCC:Gamma Fund:2:2:2:0", Securities())
         Assert.Equal("BBB", Scalar("SELECT SymbolY FROM tblSecurity WHERE Symbol='BBB'"))
         Assert.False(xF.Visible)
         Assert.Equal(3, Forms.fSecurityList.DsSecurity.tblSecurity.Rows.Count)
@@ -51,7 +52,8 @@ Public Class ImportTests
 
     ''' <summary>
     ''' A MetaStock folder through the MetaStock stand-in: one preview row per security with data
-    ''' (the last record's prices); Import writes them with the MS_ fields, the chosen type and currency.
+    ''' (the last record's prices); Import writes them with the MS_ fields, the chosen type and currency
+    ''' and the MetaStock source.
     ''' </summary>
     <Fact>
     Public Sub ImportSecuritiesFromMetaStockFolder()
@@ -73,7 +75,7 @@ Public Class ImportTests
         xF.SimpleButton1.PerformClick()
         XtraMessageBox.Answers.Enqueue(DialogResult.OK)
         xF.SimpleButton2.PerformClick()
-        Assert.Equal("AAA:Alpha Inc:4:3:3:11.25|BBB:Beta, Corp:4:3:3:20.5", Securities())
+        Assert.Equal("AAA:Alpha Inc:4:1:3:11.25|BBB:Beta, Corp:4:1:3:20.5", Securities())
         Dim xR As DataRow = Sw.ExecSqlDT("SELECT * FROM tblSecurity WHERE Symbol='AAA'").Rows(0)
         Assert.Equal(xDir, xR("Location"))
         Assert.Equal("20240315", xR("MS_Date"))
@@ -112,7 +114,7 @@ Public Class ImportTests
         xF.SimpleButton1.PerformClick()
         XtraMessageBox.Answers.Enqueue(DialogResult.OK)
         WithDialogs(Sub(f) AnswerMsgBox(f, "No"), Sub() xF.SimpleButton2.PerformClick())
-        Assert.Equal("AAA:Old:1:4:1:7|DDD:Delta, Ltd:2:3:2:0|EEE:Epsilon:1:3:4:0", Securities())
+        Assert.Equal("AAA:Old:1:4:1:7|DDD:Delta, Ltd:2:2:2:0|EEE:Epsilon:1:2:4:0", Securities())
         xMain.Close()
     End Sub
 
@@ -176,7 +178,7 @@ Public Class ImportTests
         Import(xF)
         Assert.Equal("Import completed!", XtraMessageBox.Shown.Last)
 
-        xF = LoadFile(xMain, ";", """Date"";""Action"";""Symbol"";""Description"";""Qty"";""Price"";""Amount"";""Comm"";""Cur""" & vbCrLf & """05 04 2024"";""SELL"";""AAA"";"""";""1"";""12"";""0"";""0"";""USD""" & vbCrLf)
+        xF = LoadFile(xMain, ";", """Date"";""Action"";""Symbol"";""Description"";""Qty"";""Price"";""Amount"";""Comm"";""Cur""" & vbCrLf & """05 04 2024"";""SELL"";""AAA"";"""";""1"";""12"";""0"";""0"";""USD""")
         xF.cmbDateFormat.SelectedIndex = 1
         xF.cmbDateOrder.SelectedIndex = 1
         Assert.Equal("31 12 " & Now.Year, xF.lSample.Text)
