@@ -309,9 +309,9 @@ checkAgain:
     End Sub
 
     Public Function SwTblID(ByVal xTbl As String) As Long
-        Dim xSql As String = "Select IDENT_CURRENT('" & xTbl & "')"
-
-        Return CType(ExecSqlScalar(xSql).ToString, Long)
+        Using xCmd As SQLite.SQLiteCommand = SwCmd("Select seq from sqlite_sequence where name=@p0", xTbl)
+            Return CType(xCmd.ExecuteScalar().ToString, Long)
+        End Using
     End Function
 
     ''' <summary>
@@ -641,7 +641,7 @@ checkAgain:
                     If Not xArrayList Is Nothing Then
                         For i As Integer = 0 To xArrayList.Count - 1
                             If Not TryCast(xArrayList(i), DevExpress.XtraTab.XtraTabPage).Controls(field.ColumnName) Is Nothing Then
-                                If Not field.MaxLength = 0 Then
+                                If Not field.MaxLength = 0 AndAlso TypeOf (TryCast(xArrayList(i), DevExpress.XtraTab.XtraTabPage).Controls(field.ColumnName)) Is SwTextEdit Then
                                     TryCast(TryCast(xArrayList(i), DevExpress.XtraTab.XtraTabPage).Controls(field.ColumnName), SwTextEdit).Properties.MaxLength = field.MaxLength
                                 End If
                                 Exit For
@@ -878,7 +878,7 @@ checkAgain:
                 msDate = msDateX
             End If
 
-            ' These defaults apply when sysPref has no row or a field is empty. The strings must
+            ' These defaults apply when sysPref has no row or a field is empty or null. The strings must
             ' match the Case labels below exactly.
             Dim xDateFormat As String = "MM DD YY"
             Dim xDateRaw As String = "XX/XX/XX"
@@ -895,11 +895,11 @@ checkAgain:
             dt = ExecSqlDT(sql)
 
             If dt.Rows.Count > 0 Then
-                If Not dt.Rows(0).Item(0).Equals("") Then xDateFormat = dt.Rows(0).Item(0)
-                If Not dt.Rows(0).Item(1).Equals("") Then xDateRaw = dt.Rows(0).Item(1)
-                If Not dt.Rows(0).Item(2).Equals("") Then xDateSeparator = dt.Rows(0).Item(2)
-                If Not dt.Rows(0).Item(3).Equals("") Then xYearFormat = dt.Rows(0).Item(3)
-                If Not dt.Rows(0).Item(4).Equals("") Then xTime_Pref = dt.Rows(0).Item(4)
+                If Not dt.Rows(0).Item(0).ToString.Equals("") Then xDateFormat = dt.Rows(0).Item(0)
+                If Not dt.Rows(0).Item(1).ToString.Equals("") Then xDateRaw = dt.Rows(0).Item(1)
+                If Not dt.Rows(0).Item(2).ToString.Equals("") Then xDateSeparator = dt.Rows(0).Item(2)
+                If Not dt.Rows(0).Item(3).ToString.Equals("") Then xYearFormat = dt.Rows(0).Item(3)
+                If Not dt.Rows(0).Item(4).ToString.Equals("") Then xTime_Pref = dt.Rows(0).Item(4)
             End If
 
 

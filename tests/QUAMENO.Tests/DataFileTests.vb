@@ -72,6 +72,9 @@ Public Class DataFileTests
         Assert.Equal("not a date", Sw.SwFormatDate("not a date"))
         Sw.ExecSql("UPDATE sysPref SET F_DateSeparator='-'")
         Assert.Equal(Today.ToString("dd-MM-yyyy"), Sw.SwToday())
+        ' a null preference keeps its default ("MM DD YY")
+        Sw.ExecSql("UPDATE sysPref SET F_DateOrder=NULL")
+        Assert.Equal("01312012", Sw.SwFormatDate("20120131"))
     End Sub
 
     <Fact>

@@ -185,6 +185,7 @@ Public Class SecurityTests
                         xS.btnOK.PerformClick()
                     End Sub, Sub() f.btnAppendSecurity.PerformClick())
         Dim xSID As Long = Scalar("SELECT SID FROM tblSecurity WHERE Symbol='GOV'")
+        Assert.Equal(xSID, Sw.SwTblID("tblSecurity"))
         Dim xSaved As String = Scalar("SELECT " & String.Join(" || '|' || ", {"Description", "lnkTypeID", "lnkCurrencyID", "lnkSourceID", "Price", "PriceFactor", "FixPrice", "Interest",
             "PaymentDate", "ExpirationDate", "lnkSectorID", "lnkSizeID", "lnkStyleID", "lnkRegID", "GrID", "Note", "SymbolM", "MS_ForVal", "Location",
             "DescriptionM", "SymbolY", "DescriptionY"}) & " FROM tblSecurity WHERE SID=" & xSID).ToString
