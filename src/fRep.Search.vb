@@ -234,6 +234,7 @@ Partial Public Class fRep
             Sq = Sq & ";Delete from tblR_Div where DivAmt=0 or DivAmt is null"
             Sw.ExecSql(Sq)
         Catch ex As Exception
+            Throw
         End Try
 
     End Sub

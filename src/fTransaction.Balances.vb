@@ -188,7 +188,7 @@ Partial Public Class fTransaction
             If xSID <> Nothing Then SID = CLng(xSID) Else SID = cIntX(gv.GetFocusedRowCellValue(collnkSID))
             CalculateShares(PFID, SID)
         Catch ex As Exception
-
+            Sw.SwHata(ex)
         End Try
     End Sub
 
