@@ -878,8 +878,8 @@ checkAgain:
                 msDate = msDateX
             End If
 
-            ' These defaults apply when sysPref has no row or a field is empty or null. The strings must
-            ' match the Case labels below exactly.
+            ' These defaults apply when sysPref has no row or a field is empty or null. The strings
+            ' must match the Case labels below exactly.
             Dim xDateFormat As String = "MM DD YY"
             Dim xDateRaw As String = "XX/XX/XX"
             Dim xDateSeparator As String = "."
